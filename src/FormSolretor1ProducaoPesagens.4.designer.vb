@@ -1,0 +1,4 @@
+Partial Class FormSolretor1ProducaoPesagens
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,72 @@
+Partial Class FormSolretor3CriaEtiquetas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelScrEtiq1GuiaRemessa As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq1SSCCEliminado As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq1Requisicao As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents BarcodeProfessional3 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents BarcodeProfessional2 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents BarcodeProfessional1 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents ButtonLimpaDadosEtiq As System.Windows.Forms.Button
+    Friend WithEvents LabelScrEtiq1CodInterno As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSolretorEtiqCodInt As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+
+    Friend WithEvents GroupBoxCX As System.Windows.Forms.GroupBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxEtiq2QtdPorCX As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxEtiq2CXQtdCx As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonCx As System.Windows.Forms.Button
+    Friend WithEvents ButtonPal As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents BarcodeProfessional4 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelScrEtiq2NomeLicença As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2CodInterno As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2Descricao As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2CodArtigo As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2Lote As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2Validade As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2GTIN As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2Qtd As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq2Requisicao As System.Windows.Forms.Label
+    Friend WithEvents LabelEtiqCXEstado As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq1Num As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxEtiq2Num1Cx As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSolretorEtiqNomeCliente As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents LabelScrEtiq1NomeCliente As System.Windows.Forms.Label
+    Friend WithEvents DateTimePickerProducao As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonEtiqPequena As Windows.Forms.Button
+    Friend WithEvents GroupBoxSolretorEtiqPequena As Windows.Forms.GroupBox
+    Friend WithEvents Label34 As Windows.Forms.Label
+    Friend WithEvents TextBoxEtiq3QtdCaixas As Windows.Forms.TextBox
+    Friend WithEvents Panel3 As Windows.Forms.Panel
+    Friend WithEvents Label68 As Windows.Forms.Label
+    Friend WithEvents TextBoxEtiq3Qtd As Windows.Forms.TextBox
+End Class

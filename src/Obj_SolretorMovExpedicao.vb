@@ -1,0 +1,368 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Shipment headers (M2010) and lines (M2011), customer returns and supplier returns (M2018).
+''' </summary>
+Public Class Obj_SolretorMovExpedicao
+
+    ''' <summary>
+    ''' Acts only when intM2001NumDocumentoInterno is 0; otherwise nothing is inserted and the ByRef
+    ''' arguments are left as they were. On success intM2001Id holds the id of the new header.
+    ''' </summary>
+    Public Sub NovoBDMovCab(ByRef intM2001Id As Integer, ByVal intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByVal strM2001TipoDocumentoExterno As String, ByVal intM2001NumDocumentoExterno As Integer, ByVal StrM2001CodCliente As String, ByVal intM2010IdDirecao As Integer, ByVal dtmM2001DataMovimento As String, ByVal strM2001Utilizador As String, ByVal strM2001Matricula As String, ByVal intM2001TipoDepartamento As Integer, ByVal dtmM2001DataRegisto As String)
+
+        If intM2001NumDocumentoInterno = 0 Then
+
+            ' If no header of this type exists yet, the number comes back as 0, so the first
+            ' document gets 1; e.g. a last number of 57 gives 58.
+            Call ProcuraNumDocInterno(intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, intM2001Id)
+            intM2001NumDocumentoInterno = intM2001NumDocumentoInterno + 1
+
+            Try
+                Dim Mycon As SqlConnection
+                Mycon = New SqlConnection(conecçao)
+
+                Mycon.Open()
+                Dim cmdINS As SqlCommand
+                cmdINS = New SqlCommand
+                cmdINS.Connection = Mycon
+                '*****************************************
+                '*** SQL para inserir um novo registo
+                '*****************************************
+                Dim SqlInsert1 As String = "insert into USR_Solretor2_M2010_MovimentosExpedicao_Cab " + _
+                "(intM2010NumDocumentoInterno,intM2010IdTipoDocumentoInterno, strM2010TipoDocumentoExterno,intM2010NumDocumentoExterno,strM2010CodCliente,intM2010IdDirecao,dtmM2010DataMovimento,strM2010Utilizador,strM2010Matricula, dtmM2010DataRegisto)"
+                ' Integer values are written into the SQL text, while strings and dates go in as
+                ' parameters.
+                Dim SqlInsert2 As String = _
+                " values(" & intM2001NumDocumentoInterno & "," & intM2001TipoDocumentointerno & ",@TipoDocumentoExterno," & intM2001NumDocumentoExterno & _
+                ",@CodCliente," & intM2010IdDirecao & ",@DataMovimento,@Utilizador,@Matricula" & _
+                ",@DataRegisto)"
+                cmdINS.CommandText = SqlInsert1 & SqlInsert2
+                ' Nothing is replaced by an empty string because a parameter whose value is
+                ' Nothing is not sent, and the command then fails for a missing parameter.
+                cmdINS.Parameters.AddWithValue("@TipoDocumentoExterno", If(strM2001TipoDocumentoExterno, String.Empty))
+                cmdINS.Parameters.AddWithValue("@CodCliente", If(StrM2001CodCliente, String.Empty))
+                cmdINS.Parameters.AddWithValue("@DataMovimento", If(dtmM2001DataMovimento, String.Empty))
+                cmdINS.Parameters.AddWithValue("@Utilizador", If(strM2001Utilizador, String.Empty))
+                cmdINS.Parameters.AddWithValue("@Matricula", If(strM2001Matricula, String.Empty))
+                cmdINS.Parameters.AddWithValue("@DataRegisto", If(dtmM2001DataRegisto, String.Empty))
+
+                cmdINS.ExecuteNonQuery()
+                ' The logged text holds the parameter names, not their values.
+                Dim ExecutionTime As Integer = InsereNoLog(True, cmdINS.CommandText, False)
+                Mycon.Close()
+                ' Reads back the row just inserted by type and number to get its id. The literal
+                ' zeros fill ByRef slots, so whatever procuraExpedicao writes to them is
+                ' discarded.
+                Call procuraExpedicao(intM2001Id, intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, 0, 0, 0, 0, 0, 0)
+            Catch ex As Exception
+
+
+
+                ' The error is reported by SMS, e-mail and log and is not rethrown. By now the
+                ' document number has already been incremented, so a non-zero value does not prove
+                ' the insert succeeded.
+                Dim alertaerros As obj_SolretorAlertaErros = New obj_SolretorAlertaErros
+                Dim mensagemSMS As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovCab User: " + GlobalUtilizador + "."
+                Dim mensagemEmailLog As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovCab User: " + GlobalUtilizador + "." + vbNewLine + "------------------------------------------------" + vbNewLine + _
+                ex.Message + _
+                 vbLf & "Fonte:" & ex.Source + _
+                 vbLf & "Detalhe:" & ex.StackTrace
+                Dim subject As String = "Sir- " & BDados & " # " & Now & " # Erro no módulo: Expedicao - NovoBDMovCab"
+                'Enviar SMS
+                alertaerros.EnviaSMS(mensagemSMS)
+                'Enviar EMAIL
+                alertaerros.Enviaemail(subject, mensagemEmailLog)
+                'Log
+                Dim ExecutionTime As Integer = InsereNoLog(True, mensagemEmailLog, True)
+
+            End Try
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Returns the highest document number and the highest id for the given type. With no rows,
+    ''' reading throws, the number is set to 0 and idCab keeps its value.
+    ''' </summary>
+    Public Sub ProcuraNumDocInterno(ByVal intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByRef idCab As Integer)
+
+        Try
+            Dim Mycon As SqlConnection
+            Mycon = New SqlConnection(conecçao)
+            Mycon.Open()
+
+            Dim cmdSEL As SqlCommand
+            cmdSEL = New SqlCommand("SELECT intM2010IdTipoDocumentoInterno AS TipoDocumento, MAX(intM2010NumDocumentoInterno) AS UltimoNumDocInterno, MAX(intM2010Id) AS Id FROM dbo.USR_Solretor2_M2010_MovimentosExpedicao_Cab " + _
+                                    "GROUP BY intM2010IdTipoDocumentoInterno having intM2010IdTipoDocumentoInterno = " & intM2001TipoDocumentointerno & "", Mycon)
+            Dim MyReader As SqlDataReader = cmdSEL.ExecuteReader
+            '*****************************************
+            '*  Lê a informação da tabela USR_Solretor2_M2010_MovimentosExpedicao_Cab
+            '*****************************************
+            MyReader.Read()
+            ' The parameter is ByVal, so this assignment does not reach the caller.
+            intM2001TipoDocumentointerno = CInt(MyReader("TipoDocumento"))
+            intM2001NumDocumentoInterno = CInt(MyReader("UltimoNumDocInterno"))
+            idCab = CInt(MyReader("Id"))
+            MyReader.Close()
+            Mycon.Close()
+        Catch ex As Exception
+            intM2001NumDocumentoInterno = 0
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Finds a shipment for the order that is not yet integrated (bitM2010IntegradoEti is null).
+    ''' Only the first row is read. No match, or any other error, sets blnTemExpedicao to False and
+    ''' leaves intIdCab unchanged.
+    ''' </summary>
+    Public Sub ProcuraExpedicaoEncomenda(ByVal intNumEncomenda As Integer, ByRef intIdCab As Integer, ByRef blnTemExpedicao As Boolean)
+
+        Try
+            Dim Mycon As SqlConnection
+            Mycon = New SqlConnection(conecçao)
+            Mycon.Open()
+
+            Dim cmdSEL As SqlCommand
+            cmdSEL = New SqlCommand("SELECT intM2010Id, intM2011NumEncomenda  FROM dbo.USR_Solretor2SAP_View_ExpedicaoEncomendas WHERE bitM2010IntegradoEti is null and intM2011NumEncomenda = " & intNumEncomenda & "", Mycon)
+            Dim MyReader As SqlDataReader = cmdSEL.ExecuteReader
+            '*****************************************
+            '*  Lê a informação da vista USR_Solretor2SAP_View_ExpedicaoEncomendas
+            '*****************************************
+            MyReader.Read()
+            intIdCab = CInt(MyReader("intM2010Id"))
+            intNumEncomenda = CInt(MyReader("intM2011NumEncomenda"))
+            MyReader.Close()
+            Mycon.Close()
+
+            blnTemExpedicao = True
+        Catch ex As Exception
+
+            blnTemExpedicao = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads a header by type and number, only if it is not yet integrated. intM2001IdFornecedor
+    ''' and intM2001TipoDepartamento are never written. A missing row or a null text column raises a
+    ''' message box, and fields not yet read keep their values.
+    ''' </summary>
+    Public Sub procuraExpedicao(ByRef intM2001Id As Integer, ByRef intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByRef strM2001TipoDocumentoExterno As String, ByRef intM2001NumDocumentoExterno As Integer, ByRef intM2001IdFornecedor As Integer, ByRef dtmM2001DataMovimento As String, ByRef strM2001Matricula As String, ByRef intM2001TipoDepartamento As Integer)
+
+        Try
+            Dim Mycon As SqlConnection
+            Mycon = New SqlConnection(conecçao)
+            Mycon.Open()
+
+
+            Dim cmdSel As SqlCommand
+            cmdSel = New SqlCommand("SELECT intM2010Id, intM2010NumDocumentoInterno, intM2010IdTipoDocumentoInterno, strM2010TipoDocumentoExterno, intM2010NumDocumentoExterno, strM2010Matricula, bitM2010IntegradoEti, intM2010TipoDepartamento, dtmM2010DataMovimento " + _
+                                    "FROM dbo.USR_Solretor2_M2010_MovimentosExpedicao_Cab WHERE bitM2010IntegradoEti is null and intM2010IdTipoDocumentoInterno = " & intM2001TipoDocumentointerno & _
+                                    " and intM2010NumDocumentoInterno = " & intM2001NumDocumentoInterno & "", Mycon)
+            Dim MyReader As SqlDataReader = cmdSel.ExecuteReader
+            '*****************************************
+            '*  Lê a informação da tabela USR_Solretor2_M2010_MovimentosExpedicao_Cab
+            '*****************************************
+            MyReader.Read()
+            intM2001Id = CInt(MyReader("intM2010Id"))
+            intM2001TipoDocumentointerno = CInt(MyReader("intM2010IdTipoDocumentoInterno"))
+            intM2001NumDocumentoInterno = CInt(MyReader("intM2010NumDocumentoInterno"))
+            strM2001TipoDocumentoExterno = CStr(MyReader("strM2010TipoDocumentoExterno"))
+            intM2001NumDocumentoExterno = CInt(MyReader("intM2010NumDocumentoExterno"))
+            dtmM2001DataMovimento = CStr(MyReader("dtmM2010DataMovimento"))
+            strM2001Matricula = CStr(MyReader("strM2010Matricula"))
+
+            MyReader.Close()
+            Mycon.Close()
+
+        Catch ex As Exception
+            MsgBox("Erro: " + ex.Message + _
+                      vbLf & "Fonte:" & ex.Source + _
+                       vbLf & "Detalhe:" & ex.StackTrace)
+
+        End Try
+
+    End Sub
+
+    Public Sub NovoBDMovLin(ByRef intM2011IdMovimentoCab As Integer, ByRef intM2011NumLinha As Integer, ByVal intM2011IdEncLin As Integer, ByVal intM2011SSCCLinID As Integer, ByVal intM2011NumEncomenda As Integer, ByVal strM2011SSCC As String, ByVal strM2011LoteInterno As String, ByVal fltM2011Quantidade As Integer, ByVal dtmM2011DataRegisto As String, ByVal strM2011User As String, ByVal bitM2011Bonus As Boolean)
+
+        Dim strM2011LoteInternoMaiusculas As String = UCase(strM2011LoteInterno)
+
+        Try
+            If intM2011NumLinha = 0 Then
+                intM2011NumLinha = intM2011NumLinha + 1
+            End If
+
+            Dim MyconInsertLinhas As SqlConnection
+            MyconInsertLinhas = New SqlConnection(conecçao)
+
+            MyconInsertLinhas.Open()
+
+
+            Dim cmdINSLinha As SqlCommand
+            cmdINSLinha = New SqlCommand
+            cmdINSLinha.Connection = MyconInsertLinhas
+
+
+            '*****************************************
+            '*** SQL para inserir um novo registo
+            '*****************************************
+            Dim SqlInsert1 As String = "insert into USR_Solretor2_M2011_MovimentosExpedicao_Lin " + _
+            "(intM2011IdMovimentoCab,intM2011IdEncLin,intM2011SSCCLinID,intM2011NumLinha, intM2011NumEncomenda,strM2011SSCC,strM2011LoteInterno,fltM2011Quantidade,dtmM2011DataRegisto,strM2011User,bitM2011Bonus )"
+            Dim SqlInsert2 As String = _
+           " values(" & intM2011IdMovimentoCab & "," & intM2011IdEncLin & _
+           "," & intM2011SSCCLinID & "," & intM2011NumLinha & "," & intM2011NumEncomenda & ",@SSCC,@LoteInterno" & _
+           "," & fltM2011Quantidade & ",@DataRegisto,@User,'" & bitM2011Bonus & "')"
+            cmdINSLinha.CommandText = SqlInsert1 & SqlInsert2
+            cmdINSLinha.Parameters.AddWithValue("@SSCC", If(strM2011SSCC, String.Empty))
+            cmdINSLinha.Parameters.AddWithValue("@LoteInterno", If(strM2011LoteInterno, String.Empty))
+            cmdINSLinha.Parameters.AddWithValue("@DataRegisto", If(dtmM2011DataRegisto, String.Empty))
+            cmdINSLinha.Parameters.AddWithValue("@User", If(strM2011User, String.Empty))
+            cmdINSLinha.ExecuteNonQuery()
+            Dim ExecutionTime As Integer = InsereNoLog(True, cmdINSLinha.CommandText, False)
+            MyconInsertLinhas.Close()
+            intM2011NumLinha = intM2011NumLinha + 1
+
+        Catch ex As Exception
+
+            Dim alertaerros As obj_SolretorAlertaErros = New obj_SolretorAlertaErros
+            Dim mensagemSMS As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovLin User: " + GlobalUtilizador + "."
+            Dim mensagemEmailLog As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovLin User: " + GlobalUtilizador + "." + vbNewLine + "------------------------------------------------" + vbNewLine + _
+            ex.Message + _
+             vbLf & "Fonte:" & ex.Source + _
+             vbLf & "Detalhe:" & ex.StackTrace
+            Dim subject As String = "Sir- " & BDados & " # " & Now & " # Erro no móduloExpedicao - : NovoBDMovLin"
+            'Enviar SMS
+            alertaerros.EnviaSMS(mensagemSMS)
+            'Enviar EMAIL
+            alertaerros.Enviaemail(subject, mensagemEmailLog)
+            'Log
+            Dim ExecutionTime As Integer = InsereNoLog(True, mensagemEmailLog, True)
+
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' There is no Try here: failures reach the caller as exceptions, and erro is only ever set to
+    ''' False.
+    ''' </summary>
+    Public Sub InsereDevolucaoLin(ByVal CodCliente As String, ByVal obs As String, ByVal SSCC As String, ByVal CodArtigo As String, ByVal DescArtigo As String, ByVal Lote As String, ByVal Validade As Date, ByVal Quantidade As Double, ByVal NaoConforme As Boolean, ByVal Armazem As String, ByRef erro As Boolean)
+        Dim strLoteMaiusculas As String = UCase(Lote)
+
+        erro = False
+
+        Dim MyconInsertLinhas As SqlConnection
+        MyconInsertLinhas = New SqlConnection(conecçao)
+
+        MyconInsertLinhas.Open()
+
+        Dim cmdINSLinha As SqlCommand
+        cmdINSLinha = New SqlCommand
+        cmdINSLinha.Connection = MyconInsertLinhas
+
+        '*****************************************
+        '*** SQL para inserir um novo registo
+        '*****************************************
+        Dim SqlInsert1 As String = "insert into USR_Solretor2_M2010_MovimentosDevolucao " + _
+        "(strM2017CodCliente,strM2017Obs, strM2017SSCC,strM2017CodArtigo,strM2017Descricao,strM2017Lote,strM2017Validade,fltM2017Qtd,bitM2017NaoConforme,strM2017Armazem,strM2017User, dtmM2017DataRegisto)"
+        Dim SqlInsert2 As String = _
+        " values(@CodCliente,@Obs,@SSCC,@CodArtigo,@Descricao,@Lote,@Validade," & _
+         DoubleToQuery(Quantidade) & ",'" & NaoConforme & "',@Armazem,@User,'" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "')"
+        cmdINSLinha.CommandText = SqlInsert1 & SqlInsert2
+        cmdINSLinha.Parameters.AddWithValue("@CodCliente", If(CodCliente, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Obs", If(obs, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@SSCC", If(SSCC, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@CodArtigo", If(CodArtigo, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Descricao", If(DescArtigo, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Lote", If(Lote, String.Empty))
+        ' CStr on a Date follows the current culture's date format, so the stored text depends on
+        ' the machine's settings.
+        cmdINSLinha.Parameters.AddWithValue("@Validade", CStr(Validade))
+        cmdINSLinha.Parameters.AddWithValue("@Armazem", If(Armazem, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@User", If(GlobalUtilizador, String.Empty))
+        cmdINSLinha.ExecuteNonQuery()
+        Dim ExecutionTime As Integer = InsereNoLog(True, cmdINSLinha.CommandText, False)
+        MyconInsertLinhas.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Rows start with bitM2018Integrado and bitM2018Eliminado both false. Errors propagate as
+    ''' exceptions, as in InsereDevolucaoLin.
+    ''' </summary>
+    Public Sub InsereDevolucaoLinFornecedor(ByVal CodFornecedor As String, ByVal obs As String, ByVal SSCC As String, ByVal CodArtigo As String, ByVal DescArtigo As String, ByVal Lote As String, ByVal Quantidade As Double, ByVal NaoConforme As Boolean, ByVal Armazem As String, ByVal CodMotivoDev As String, ByRef erro As Boolean)
+        Dim strLoteMaiusculas As String = UCase(Lote)
+        erro = False
+
+        Dim MyconInsertLinhas As SqlConnection
+        MyconInsertLinhas = New SqlConnection(conecçao)
+
+        MyconInsertLinhas.Open()
+
+        Dim cmdINSLinha As SqlCommand
+        cmdINSLinha = New SqlCommand
+        cmdINSLinha.Connection = MyconInsertLinhas
+
+        '*****************************************
+        '*** SQL para inserir um novo registo
+        '*****************************************
+        Dim SqlInsert1 As String = "insert into USR_Solretor2_M2018_MovimentosDevolucaoFornecedor " + _
+        "(strM2018CodFornecedor,strM2018Obs, strM2018SSCC,strM2018CodArtigo,strM2018Descricao,strM2018Lote,fltM2018Qtd,bitM2018NaoConforme,strM2018CodArmazem,strM2018User, dtmM2018DataRegisto,bitM2018Integrado,bitM2018Eliminado,StrM2018CodMotivoDev)"
+        Dim SqlInsert2 As String = _
+        " values(@CodFornecedor,@Obs,@SSCC,@CodArtigo,@Descricao,@Lote," & _
+         DoubleToQuery(Quantidade) & ",'" & NaoConforme & "',@Armazem,@User,'" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "','false','false',@CodMotivoDev)"
+        cmdINSLinha.CommandText = SqlInsert1 & SqlInsert2
+        cmdINSLinha.Parameters.AddWithValue("@CodFornecedor", If(CodFornecedor, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Obs", If(obs, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@SSCC", If(SSCC, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@CodArtigo", If(CodArtigo, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Descricao", If(DescArtigo, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Lote", If(Lote, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@Armazem", If(Armazem, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@User", If(GlobalUtilizador, String.Empty))
+        cmdINSLinha.Parameters.AddWithValue("@CodMotivoDev", If(CodMotivoDev, String.Empty))
+        cmdINSLinha.ExecuteNonQuery()
+        Dim ExecutionTime As Integer = InsereNoLog(True, cmdINSLinha.CommandText, False)
+        MyconInsertLinhas.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Soft delete: flags every row for this supplier and SSCC as eliminated and records the user
+    ''' and time. Errors are swallowed. An update that matches no rows is not an error.
+    ''' </summary>
+    Public Sub RemoveDevolucaoLinFornecedor(ByVal CodFornecedor As String, ByVal SSCC As String)
+        Dim MyConInsert As SqlConnection
+        MyConInsert = New SqlConnection(conecçao)
+        Try
+            MyConInsert.Open()
+
+            Dim cmdINS As SqlCommand
+            cmdINS = New SqlCommand
+            cmdINS.Connection = MyConInsert
+
+
+            Dim sqlUpdate As String = "update USR_Solretor2_M2018_MovimentosDevolucaoFornecedor set bitM2018Eliminado = 'true', strM2018UserAlteracao = @User, dtmM2018DataAltercao= '" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "' where strM2018CodFornecedor = @CodFornecedor and strM2018SSCC = @SSCC"
+            cmdINS.CommandText = sqlUpdate
+            cmdINS.Parameters.AddWithValue("@User", If(GlobalUtilizador, String.Empty))
+            cmdINS.Parameters.AddWithValue("@CodFornecedor", If(CodFornecedor, String.Empty))
+            cmdINS.Parameters.AddWithValue("@SSCC", If(SSCC, String.Empty))
+
+            cmdINS.ExecuteNonQuery()
+
+            Dim ExecutionTime As Integer = InsereNoLog(True, cmdINS.CommandText, False)
+
+            MyConInsert.Close()
+
+            ' Reached only after the update has run without an exception.
+            Dim ObjSolretorMovSSCC As obj_SolretorMovSSCC = New obj_SolretorMovSSCC()
+            ObjSolretorMovSSCC.RecuperaSSCC(SSCC)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Declares no members, so its instances carry no state or behaviour.
+''' </summary>
+Public Class Obj_SolretorSisBd
+
+End Class
