@@ -411,21 +411,6 @@ Partial Public Class FormSolretor1Triagens
 
     End Sub
 
-    ''' <summary>
-    ''' Turns a decimal comma into a point for SQL text, e.g. "1,5" gives "1.5". Because Value is
-    ''' ByRef, the caller's string is changed too.
-    ''' </summary>
-    Public Shared Function DoubleToQuery(ByRef Value As String) As String
-        Try
-            Value = Value.Replace(",", ".")
-        Catch ex As Exception
-            MsgBox("Erro: " + ex.Message + vbLf + "Fonte:" + ex.Source + vbLf + "Detalhe:" + ex.StackTrace, vbExclamation, tituloMensagem)
-        End Try
-
-
-        Return Value
-
-    End Function
 
     Private Sub AbateQtdEncomenda()
 

@@ -1,0 +1,251 @@
+-- RENLENO business database (connection conecçao): program tables, ERP stand-in tables, views
+CREATE TABLE [dbo].[USR_Solretor2_M2001_MovimentosEntrada_Cab] ([intM2001Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2001NumDocumentoInterno] int, [intM2001IdTipoDocumentoInterno] int, [strM2001TipoDocumentoExterno] nvarchar(50), [intM2001NumDocumentoExterno] int, [StrM2001CodFornecedor] nvarchar(50), [dtmM2001DataMovimento] datetime, [strM2001Utilizador] nvarchar(50), [strM2001Matricula] nvarchar(50), [dtmM2001DataRegisto] datetime, [intM2001TipoDepartamento] int, [bitM2001IntegradoEti] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2002_MovimentosEntrada_Lin] ([intM2002IdMovimentoLin] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2002IdMovimentoCab] int, [strM2002CodArmazem] nvarchar(50), [intM2002NumLinha] int, [intM2002IdEncLin] int, [intM2002NumEncomenda] int, [strM2002SSCC] nvarchar(50), [strM2002LoteFornecedor] nvarchar(50), [strM2002LoteInterno] nvarchar(50), [intM2002IdLoteInterno] int, [fltM2002Quantidade] float, [dtmM2002DataRegisto] datetime, [strM2002User] nvarchar(50), [strM2002CodArtigo] nvarchar(50), [dtmM2002DataAlteracao] datetime, [StrM2002UserAlteracao] nvarchar(50), [bitM2002Eliminado] bit, [bitM2002Integrado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([intM2003IdCabSSCC] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2003ArtigoCodigo] nvarchar(50), [strM2003ArtigoDescricao] nvarchar(255), [intM2003ArtigoId] int, [dtmM2003DataMovimento] datetime, [strM2003IA_00_SSCC] nvarchar(50), [strM2003IA_01_GTIN] nvarchar(50), [strM2003IA_02_EAN] nvarchar(50), [strM2003IA_03_] nvarchar(50), [strM2003IA_04_] nvarchar(50), [strM2003IA_10_Lote] nvarchar(50), [strM2003IA_11_DataProducao] nvarchar(50), [dtmM2003IA_11_DataPesagem] datetime, [strM2003IA_13_DataEmbalagem] nvarchar(50), [strM2003IA_14_] nvarchar(50), [strM2003IA_15_DataMinimaValidade] nvarchar(50), [strM2003IA_16_] nvarchar(50), [strM2003IA_17_DataMaximaValidade] nvarchar(50), [strM2003IA_18_] nvarchar(50), [strM2003IA_18_DataPostura] nvarchar(50), [strM2003IA_19_] nvarchar(50), [strM2003IA_20_VarianteDoProduto] nvarchar(50), [strM2003IA_21_NumeroSerie] nvarchar(50), [strM2003IA_22_HIBCC] nvarchar(50), [strM2003IA_30_Quantidade] nvarchar(50), [strM2003IA_31_] nvarchar(50), [strM2003IA_32_] nvarchar(50), [strM2003IA_33_] nvarchar(50), [strM2003IA_34_] nvarchar(50), [strM2003IA_35_] nvarchar(50), [strM2003IA_36_] nvarchar(50), [strM2003IA_37_QtdNumeroUnidades] nvarchar(50), [strM2003IA_41_] nvarchar(50), [strM2003IA_400_NumRequesicao] nvarchar(50), [strM2003IA_401_NumConsignacao] nvarchar(50), [strM2003IA_402_NumEncomenda] nvarchar(50), [strM2003IA_403_CodRota] nvarchar(50), [strM2003IA_422_PaisOrigem] nvarchar(50), [fltM2003QuantidadeInicial] float, [fltM2003QtdReservada] float, [fltM2003QtdActual] float, [fltM2003QuantidadeActual] float, [intM2003QtdEmUnidades] int, [intM2003QtdUnCx] int, [intM2003QtdAgrupamento] int, [intM2003CodLocalizacaoArmazem] int, [intM2003CodTipoMovimento] int, [fltM2003Peso] float, [dtmM2003DataRegisto] datetime, [strM2003User] nvarchar(50), [dtmM2003DataAlteracao] datetime, [strM2003UserAlteracao] nvarchar(50), [strM2003Modulo] nvarchar(50), [strM2003LinhaProducao] nvarchar(50), [strM2003TipoPalete] nvarchar(50), [strM2003EstadoPalete] nvarchar(50), [strM2003Natureza] nvarchar(50), [bitM2003SSCCMisto] bit, [bitM2003Eliminado] bit, [intM2003DocEntrySAP] int, [StrM2003DocumentoSAP] nvarchar(50), [intM2003DocumentoERP] int, [strM2003DocumentoERP] nvarchar(50), [strM2003CodAbate] nvarchar(50), [strCodArmazem] nvarchar(50), [StrM2003Localizacao] nvarchar(50), [dtmM2003DataHoraEntArmazem] datetime, [dtmM2003ValidadeLote] datetime, [dtmM2003Abertura] datetime, [Base] nvarchar(50), [Caixa] nvarchar(50), [Categoria] nvarchar(50), [Classe] nvarchar(50), [intBase] int, [intCaixa] int, [intCategoria] int, [intClasse] int, [intLoteId] int, [intProdutor] int, [intTipoOvo] int, [intPavilhao] int, [tipoProduto] int, [DestinoId] int, [maquina] int, [linhaProducao_Maquina] int, [dtm_DataPostura] datetime)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2004_SSCC_Lin] ([intM2004IdLinSSCC] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2003IdCabSSCC] int, [intM2004LineNum] int, [strM2003SSCCCab] nvarchar(50), [intM2004NumItem] int, [strM2004SSCCOrigem] nvarchar(50), [strM2004CodArtigo] nvarchar(50), [intM2004ArtigoId] int, [strM2004Lote] nvarchar(50), [fltM2004Quantidade] float, [dtmM2004DataRegisto] datetime, [strM2004User] nvarchar(50), [dtmM2004DataAlteracao] datetime, [strM2004UserAlteracao] nvarchar(50), [intM2004DocEntryERP] int, [strM2004DocumentoERP] nvarchar(50), [strM2004DocumentoSAP] nvarchar(50), [bitM2004Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2005_Lotes] ([intM2005IdLote] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2005Lote] nvarchar(50), [StrM2005CodArtigo] nvarchar(50), [dtmM2005DataValidadeMin] datetime, [dtmM2005DataValidadeMax] datetime, [dtmM2005DataRegisto] datetime, [strM2005User] nvarchar(50))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2007_Lembretes] ([intM2007IdLembrete] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [IntM2007UserId] int, [strM2007User] nvarchar(50), [strM2007ToUser] nvarchar(50), [strM2007Tipo] nvarchar(50), [strM2007Titulo] nvarchar(255), [strM2007Lembrete] nvarchar(max), [dtmM2007DataLembrete] datetime, [dtmM2007DataRegisto] datetime, [bitM2007Concluido] bit, [bitM2007Lembrete] bit, [bitM2007email] bit, [bitM2007sms] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosExpedicao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [intM2010TipoDepartamento] int, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2011_MovimentosExpedicao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011Bonus] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011SSCCDividido] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosDevolucao] ([intM2017Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2017CodCliente] nvarchar(50), [strM2017Obs] nvarchar(255), [strM2017SSCC] nvarchar(50), [strM2017CodArtigo] nvarchar(50), [strM2017Descricao] nvarchar(255), [strM2017Lote] nvarchar(50), [strM2017Validade] nvarchar(50), [fltM2017Qtd] float, [bitM2017NaoConforme] bit, [strM2017Armazem] nvarchar(50), [strM2017User] nvarchar(50), [dtmM2017DataRegisto] datetime)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2013_Inventarios_Cab] ([intM2013Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2013CodInventario] nvarchar(50), [strM2013Descricao] nvarchar(255), [strM2013Exercicio] nvarchar(50), [dtmM2013DataInventario] datetime, [bitM2013Fechado] bit, [bitM2013Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2014_Inventarios_Lin] ([intM2014Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2014IdCab] int, [strM2014SSCC] nvarchar(50), [fltM2014QtdActual] float, [strM2014User] nvarchar(50), [strM2014CodArmazem] nvarchar(50), [dtmM2014DataPicking] datetime, [bitSSCCEliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2018_MovimentosDevolucaoFornecedor] ([intM2018Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2018CodFornecedor] nvarchar(50), [strM2018Obs] nvarchar(255), [strM2018SSCC] nvarchar(50), [strM2018CodArtigo] nvarchar(50), [strM2018Descricao] nvarchar(255), [strM2018Lote] nvarchar(50), [fltM2018Qtd] float, [bitM2018NaoConforme] bit, [strM2018CodArmazem] nvarchar(50), [strM2018User] nvarchar(50), [dtmM2018DataRegisto] datetime, [StrM2018CodMotivoDev] nvarchar(50), [dtmM2018DataAltercao] datetime, [strM2018UserAlteracao] nvarchar(50), [bitM2018Integrado] bit, [bitM2018Eliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_M2021_Historico] ([intM2021Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2021IdSSCC] int, [intM2021IdAcao] int, [strM2021Modulo] nvarchar(50), [strM2021Posto] nvarchar(50), [strM2021Versao] nvarchar(50), [dtmM2021Registo] datetime, [strM2021User] nvarchar(50))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2006_Departamentos] ([intT2006IdDepartamento] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2006Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2007_TiposDocumento] ([intT2007IdDocumento] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2007Abreviatura] nvarchar(50), [strT2007Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2008_LinhasDeProducao] ([intT2008idLinha] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2008CodBotao] nvarchar(50), [strT2008Abreviatura] nvarchar(50), [strT2008Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2010_ModulosRastreio] ([strT2010Codigo] nvarchar(50) NOT NULL PRIMARY KEY, [strT2010Descrição] nvarchar(255), [intT2007IdDocumento] int, [intT2006IdDepartamento] int)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2019_Artigos] ([IntId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [StrCodigo] nvarchar(50), [StrDescricao] nvarchar(255), [StrCodInt] nvarchar(50), [StrEAN13] nvarchar(50), [StrObs] nvarchar(255), [BitEliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2019_Localizacoes] ([strT2019Codigo] nvarchar(50) NOT NULL PRIMARY KEY, [strT2019Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2020_GTIN] ([IntId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [StrCodArtigo] nvarchar(50), [StrGTIN] nvarchar(50), [FltQtdCX] float, [FltQtdPalete] float, [BitEliminado] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2020_MotivosDeAcertoStock] ([intT2020Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2020Descritivo] nvarchar(255), [strT2020TipoDocEntrada] nvarchar(50), [strT2020TipoDocSaida] nvarchar(50), [bitT2020Positivo] bit, [bitT2020Negativo] bit)
+GO
+CREATE TABLE [dbo].[USR_Solretor2_T2021_TiposAcoes] ([intT2021IdAcao] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [str2021DescricaoAcao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2_HistoricoPesagem] ([PesoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strIA_00_SSCC] nvarchar(50), [Peso] float, [DataPesagem] datetime, [strUser] nvarchar(50))
+GO
+CREATE TABLE [dbo].[Base] ([BaseId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Caixa] ([CaixaId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Categoria] ([CategoriaId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [Observacao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Classe] ([ClasseId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [IntervaloClasse] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Destino] ([DestinoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Pavilhao] ([PavilhaoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Produtor] ([ProdutorId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[Maquina] ([MaquinaId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [Observacao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[LinhaMaquina] ([LinhaMId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [MaquinaId] int)
+GO
+CREATE TABLE [dbo].[TipoOvo] ([TipoOvoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[TipoProducao] ([TipoProducaoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[TipoIntervencao] ([TipoInterId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[TipoArtigo] ([TipoArtigoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[TipoAgrupamento] ([TipoAgrupamentoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [Quantidade] decimal(18,5))
+GO
+CREATE TABLE [dbo].[Recolhas_Cab] ([Recolhas_Id_Cab] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [DataHoraInicio] datetime, [DataHoraFim] datetime, [MaquinaId] int, [PavilhaoId] int, [Utilizador] nvarchar(50))
+GO
+CREATE TABLE [dbo].[Recolhas_Lin] ([RecolhaLinId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [RecolhaCabId] int, [int2003SSCC_Cab] int, [Utilizador] nvarchar(50), [Peso Inicial] float, [DataHoraRegisto] datetime)
+GO
+CREATE TABLE [dbo].[Intervencao] ([IntervencaoId] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [TipoInterId] int, [PavilhaoId] int, [Motivo] nvarchar(255), [Observacao] nvarchar(255), [DataIntervencao] datetime, [DataRegisto] datetime, [bitEliminado] bit)
+GO
+CREATE TABLE [dbo].[Encomenda_Lin] ([NumEncomenda] nvarchar(50), [CodArtigo] nvarchar(50), [QtdUnidade] float, [QtdSatisfeita] float, [QtdPendente] float)
+GO
+CREATE TABLE [dbo].[Artigos] ([StrCodigo] nvarchar(50) NOT NULL PRIMARY KEY, [CategoriaId] int, [ClasseID] int, [BaseId] int, [CaixaId] int)
+GO
+CREATE TABLE [dbo].[Tbl_Gce_Armazens] ([strCodigo] nvarchar(50) NOT NULL PRIMARY KEY, [strDescricao] nvarchar(255))
+GO
+-- ERP (Primavera) data the program reads through views: plain stand-in tables
+CREATE TABLE [dbo].[View_Solretor2PRI_Artigos] ([Artigo] nvarchar(50) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [ArmazemSugestao] nvarchar(50), [DescArm] nvarchar(255), [cat] nvarchar(50), [cl] nvarchar(50), [b] nvarchar(50), [cx] nvarchar(50), [PrecoMedio] float)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_Armazens] ([Armazem] nvarchar(50) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_SOLRETOR2PRI_View_Integracao_Artigos] ([Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [Armazem] nvarchar(50), [Localizacao] nvarchar(50), [Lote] nvarchar(50), [cat] nvarchar(50), [cls] nvarchar(50), [b] nvarchar(50), [c] nvarchar(50), [Peso] float, [StkActual] float, [DataFabrico] datetime, [Validade] datetime)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_ListaComponentesArtigo] ([ArtigoComposto] nvarchar(50), [Componente] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [Armazem] nvarchar(50), [Quantidade] float)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] ([Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [LoteArtigo] nvarchar(50), [Armazem] nvarchar(50), [ArmERP] nvarchar(50), [StockBeTrace] float, [StockERP] float)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] ([Artigo] nvarchar(50) NOT NULL PRIMARY KEY, [QuantidadeStock] float)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRi_StockByArtigo] ([Cod.Artigo] nvarchar(50), [Arm] nvarchar(255), [DataEntrArm] datetime, [DataVal] nvarchar(50), [Qtd.Actual] float)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_GetDadosCliente_By_Enco] ([Num Doc] int, [Serie] nvarchar(50), [Entidade] nvarchar(50), [Nome] nvarchar(255), [Morada] nvarchar(255), [Localidade] nvarchar(255), [CodPostal] nvarchar(50), [CodPostalLocalidade] nvarchar(255), [NumContribuinte] nvarchar(50), [ModoPag] nvarchar(50), [DataVencimento] nvarchar(50), [Observacoes] nvarchar(255))
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_GetLinhasEncomenda] ([Id] int NOT NULL PRIMARY KEY, [NumDoc] int, [Serie] nvarchar(50), [Artigo] nvarchar(50), [Descricao] nvarchar(255), [Qtd.Dz] float, [Qtd.Satisfeita] float, [Fechado] int)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_Qtds_Encomenda_por_Linha] ([Id] int, [NumDoc] nvarchar(50), [Artigo] nvarchar(50), [Descricao] nvarchar(255), [Armazem] nvarchar(50), [DescArm] nvarchar(255), [Qtd.Dz] float, [Qtd.Satisfeita] float)
+GO
+CREATE TABLE [dbo].[USR_Solretor2PRI_View_DocumentosCompra] ([Documento] nvarchar(50) NOT NULL PRIMARY KEY, [Descricao] nvarchar(255))
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorCab] ([NumDoc] nvarchar(50), [Serie] nvarchar(50), [Entidade] nvarchar(50), [Nome] nvarchar(255), [Morada] nvarchar(255), [DataDoc] nvarchar(50), [DataVencimento] nvarchar(50), [Observacoes] nvarchar(255), [StatusCab] int)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorLin] ([IdLin] int NOT NULL PRIMARY KEY, [NumDoc] nvarchar(50), [Serie] nvarchar(50), [Artigo] nvarchar(50), [Descricao] nvarchar(255), [Armazem] nvarchar(50), [Quantidade] float, [PrecUnit] float, [QtdPendenteEncLin] float, [DataDoc] nvarchar(50), [DataVencimento] nvarchar(50), [DataEntrada] datetime, [Nome] nvarchar(255), [Observacoes] nvarchar(255), [StatusCab] int)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_TotalPorArtigoEncomendas] ([TipoDoc] nvarchar(50), [NumDoc] nvarchar(50), [Nome] nvarchar(255), [DataEntrega] datetime, [Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [cat] nvarchar(50), [cl] nvarchar(50), [b] nvarchar(50), [cx] nvarchar(50), [Qtd.Dz] float, [Qtd.Unid] float)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_QtdProduzir] ([Cod.Artigo] nvarchar(50) NOT NULL PRIMARY KEY, [Qtd.DzProd] float, [Qtd.UnidProd] float)
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_RastreabilidadeTEMPInternaMontanteLoteArtigo] ([CodArtigo] nvarchar(50), [LoteArtigo] nvarchar(50), [CodArtigoMontante] nvarchar(50), [DescArtigoMontante] nvarchar(255), [LoteArtigoMontante] nvarchar(50), [LoteFornecedor] nvarchar(50), [CodigoFornecedor] nvarchar(50), [NomeFornecedor] nvarchar(255), [EncomendaFornecedor] nvarchar(50), [TipoDocFornecedor] nvarchar(50), [NumDocFornecedor] nvarchar(50), [Matricula] nvarchar(50))
+GO
+CREATE TABLE [dbo].[View_USR_Solretor2PRI_RastreabilidadeInternaJuzanteLoteArtigo] ([CodArtigo] nvarchar(50), [LoteArtigo] nvarchar(50), [CodArtigoJuzante] nvarchar(50), [DescArtigoJuzante] nvarchar(255), [LoteArtigoJuzante] nvarchar(50), [NumEncomenda] nvarchar(50), [CodigoCliente] nvarchar(50), [NomeCliente] nvarchar(255))
+GO
+-- ERP views derived from the stand-in tables above
+CREATE VIEW [dbo].[USR_Solretor2PRI_ConsultaArtigo_Recolha] AS SELECT Artigo, Descricao, CodBarras, ArmazemSugestao, DescArm FROM View_Solretor2PRI_Artigos
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_ConsultaArtigoTriagem] AS SELECT Artigo, Descricao, cat, cl, b, cx, CodBarras, ArmazemSugestao, DescArm FROM View_Solretor2PRI_Artigos
+GO
+CREATE VIEW [dbo].[View_USR_Solretor2PRI_ConsultaArtigo_Armazem] AS SELECT Artigo, Descricao, ArmazemSugestao AS Armazem FROM View_Solretor2PRI_Artigos
+GO
+CREATE VIEW [dbo].[View_USR_Solretor2PRI_ConsultaArtigoPrecoMedio] AS SELECT Artigo, PrecoMedio AS PCMedio FROM View_Solretor2PRI_Artigos
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_GetArtigoByEAN] AS SELECT Artigo, CodBarras FROM View_Solretor2PRI_Artigos
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_ConsultaComponentePai_Artigo] AS SELECT ArtigoComposto, Componente FROM USR_Solretor2PRI_View_ListaComponentesArtigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_GetNomeCliente] AS SELECT Entidade AS Cliente, Nome FROM USR_Solretor2PRI_View_GetDadosCliente_By_Enco GROUP BY Entidade, Nome
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_SeriesVenda] AS SELECT Serie FROM USR_Solretor2PRI_View_GetDadosCliente_By_Enco GROUP BY Serie
+GO
+CREATE VIEW [dbo].[USR_SOLRETOR2PRI_View_SerieCompras] AS SELECT Serie FROM View_USR_Solretor2PRI_ENC_ComprasFornecedorCab GROUP BY Serie
+GO
+CREATE VIEW [dbo].[USR_SOLRETOR2PRI_View_ListarEncomendas_Calendario] AS SELECT DataEntrega, [Qtd.Dz], [Qtd.Unid] FROM View_USR_Solretor2PRI_TotalPorArtigoEncomendas
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdGlobalArtigo_Produzir] AS SELECT [Cod.Artigo] AS Artigo, [Qtd.DzProd] FROM View_USR_Solretor2PRI_QtdProduzir
+GO
+-- views over program tables
+CREATE VIEW [dbo].[USR_Solretor2_View_SSCCEmStock] AS SELECT intM2003IdCabSSCC, strM2003IA_00_SSCC, strM2003IA_01_GTIN, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, strM2003IA_11_DataProducao, strM2003IA_15_DataMinimaValidade, strM2003IA_17_DataMaximaValidade, strCodArmazem, fltM2003QtdActual, fltM2003QuantidadeActual, bitM2003Eliminado FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND (fltM2003QtdActual > 0 OR fltM2003QuantidadeActual > 0)
+GO
+CREATE VIEW [dbo].[USR_Solretor2sap_View_SSCCEmStock] AS SELECT intM2003IdCabSSCC, strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, strCodArmazem, fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND fltM2003QtdActual > 0
+GO
+CREATE VIEW [dbo].[USR_Solretor2_View_QuantidadeGeralArtigoBeTrace] AS SELECT strM2003ArtigoCodigo AS [Cod.Artigo], SUM(fltM2003QtdActual) AS [Qtd.Actual] FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL GROUP BY strM2003ArtigoCodigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2_View_SSCCAbertos] AS SELECT strM2003IA_00_SSCC, strM2003IA_10_Lote, intM2003ArtigoId, strM2003ArtigoCodigo, strCodArmazem, fltM2003QtdActual, fltM2003QuantidadeActual, intM2003QtdEmUnidades FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND dtmM2003Abertura IS NOT NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_SSCCAbertos] AS SELECT strM2003IA_00_SSCC, strM2003IA_10_Lote, intM2003ArtigoId, strM2003ArtigoCodigo, strCodArmazem, fltM2003QtdActual, intM2003QtdUnCx FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND dtmM2003Abertura IS NOT NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaSSCCPorLoteEmArmazem] AS SELECT strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003IA_10_Lote, strM2003IA_15_DataMinimaValidade, strCodArmazem, fltM2003QtdActual, dtmM2003DataHoraEntArmazem, bitM2003Eliminado FROM USR_Solretor2_M2003_SSCC_Cab
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_LotesEmProducao] AS SELECT intM2003IdCabSSCC, strM2003ArtigoCodigo AS CodArtigo, strM2003IA_10_Lote AS Lote, dtmM2003ValidadeLote AS Validade, strM2003LinhaProducao AS LinhaProd, StrM2003Localizacao, fltM2003QtdActual AS QtdSSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_StockArmazem] AS SELECT strM2003ArtigoCodigo, SUM(fltM2003QtdActual) AS stock FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL GROUP BY strM2003ArtigoCodigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_StockArmazem] AS SELECT strM2003ArtigoCodigo, SUM(fltM2003QtdActual) AS stock FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL GROUP BY strM2003ArtigoCodigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaArtigosAbateNaoConforme] AS SELECT strM2003ArtigoCodigo, strCodArmazem, SUM(fltM2003QtdActual) AS qtd FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND strM2003CodAbate IS NULL AND strCodArmazem LIKE 'NC%' GROUP BY strM2003ArtigoCodigo, strCodArmazem
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaArtigosAbateNaoConformePorLote] AS SELECT strM2003ArtigoCodigo, strCodArmazem, strM2003IA_10_Lote, SUM(fltM2003QtdActual) AS Qtd FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL AND strM2003CodAbate IS NULL AND strCodArmazem LIKE 'NC%' GROUP BY strM2003ArtigoCodigo, strCodArmazem, strM2003IA_10_Lote
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaSSCCLin] AS SELECT strM2003SSCCCab AS StrM2003SSCCCab, strM2004SSCCOrigem, strM2004CodArtigo, strM2004Lote, SUM(fltM2004Quantidade) AS qtd FROM USR_Solretor2_M2004_SSCC_Lin WHERE bitM2004Eliminado IS NULL GROUP BY strM2003SSCCCab, strM2004SSCCOrigem, strM2004CodArtigo, strM2004Lote
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaSSCCLinAgrupado] AS SELECT strM2003SSCCCab AS StrM2003SSCCCab, intM2004LineNum, strM2004CodArtigo FROM USR_Solretor2_M2004_SSCC_Lin WHERE bitM2004Eliminado IS NULL GROUP BY strM2003SSCCCab, intM2004LineNum, strM2004CodArtigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaSSCCLinAgrupado_Lotes] AS SELECT L.strM2003SSCCCab AS StrM2003SSCCCab, L.strM2004CodArtigo, L.strM2004Lote, O.strCodArmazem, SUM(L.fltM2004Quantidade) AS Qtd FROM USR_Solretor2_M2004_SSCC_Lin L LEFT JOIN USR_Solretor2_M2003_SSCC_Cab O ON O.strM2003IA_00_SSCC = L.strM2004SSCCOrigem WHERE L.bitM2004Eliminado IS NULL GROUP BY L.strM2003SSCCCab, L.strM2004CodArtigo, L.strM2004Lote, O.strCodArmazem
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_MovimentosSSCCLin] AS SELECT intM2004IdLinSSCC, intM2003IdCabSSCC, strM2003SSCCCab AS strM2003IA_00_SSCC, strM2004SSCCOrigem, strM2004CodArtigo, strM2004Lote, fltM2004Quantidade FROM USR_Solretor2_M2004_SSCC_Lin WHERE bitM2004Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_UltimoIDLinSSCC] AS SELECT intM2003IdCabSSCC AS idcabsscc, MAX(intM2004IdLinSSCC) AS idlinsscc FROM USR_Solretor2_M2004_SSCC_Lin GROUP BY intM2003IdCabSSCC
+GO
+CREATE VIEW [dbo].[USR_Rts2PRI_View_QtdAgrupadaSSCCMisto] AS SELECT strM2003SSCCCab AS strM2003IA_00_SSCC, strM2004CodArtigo, SUM(fltM2004Quantidade) AS Qtd_Agrupada FROM USR_Solretor2_M2004_SSCC_Lin WHERE bitM2004Eliminado IS NULL GROUP BY strM2003SSCCCab, strM2004CodArtigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_ConsultaExpediçoesPorIntergrar] AS SELECT C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente AS StrM2010CodCliente, C.intM2010IdTipoDocumentoInterno AS intT2007IdDocumento, L.intM2011NumEncomenda FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010IntegradoEti IS NULL AND C.bitM2010Eliminado IS NULL AND L.bitM2011Eliminado IS NULL GROUP BY C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente, C.intM2010IdTipoDocumentoInterno, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaExpediçoesPorIntergrar] AS SELECT C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente AS StrM2010CodCliente, C.intM2010IdTipoDocumentoInterno AS intT2007IdDocumento, L.intM2011NumEncomenda AS intM2010NumEncomenda FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010IntegradoEti IS NULL AND C.bitM2010Eliminado IS NULL AND L.bitM2011Eliminado IS NULL GROUP BY C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente, C.intM2010IdTipoDocumentoInterno, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaExpediçoesPorIntegrar_Eliminar] AS SELECT C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente AS StrM2010CodCliente, C.intM2010IdTipoDocumentoInterno AS intT2007IdDocumento, C.dtmM2010DataRegisto, L.intM2011NumEncomenda AS intM2010NumEncomenda FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010IntegradoEti IS NULL AND C.bitM2010Eliminado IS NULL GROUP BY C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente, C.intM2010IdTipoDocumentoInterno, C.dtmM2010DataRegisto, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaExpediçoesPorIntergrarConsignacao] AS SELECT C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente AS StrM2010CodCliente, C.intM2010IdTipoDocumentoInterno AS intT2007IdDocumento, L.intM2011NumEncomenda AS intM2010NumEncomenda FROM USR_Solretor2_M2010_MovExpConsignacao_Cab C INNER JOIN USR_Solretor2_M2010_MovExpConsignacao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010IntegradoEti IS NULL AND C.bitM2010Eliminado IS NULL AND L.bitM2011Eliminado IS NULL GROUP BY C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente, C.intM2010IdTipoDocumentoInterno, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ConsultaExpediçoesPorIntergrarConsignacao_Eliminar] AS SELECT C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente AS StrM2010CodCliente, C.intM2010IdTipoDocumentoInterno AS intT2007IdDocumento, C.dtmM2010DataRegisto, L.intM2011NumEncomenda AS intM2010NumEncomenda FROM USR_Solretor2_M2010_MovExpConsignacao_Cab C INNER JOIN USR_Solretor2_M2010_MovExpConsignacao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010IntegradoEti IS NULL AND C.bitM2010Eliminado IS NULL GROUP BY C.intM2010Id, C.intM2010NumDocumentoInterno, C.strM2010CodCliente, C.intM2010IdTipoDocumentoInterno, C.dtmM2010DataRegisto, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdExpedida] AS SELECT intM2011NumEncomenda, intM2011IdEncLin, SUM(fltM2011Quantidade) AS Expedido FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_QtdExpedida] AS SELECT intM2011NumEncomenda AS intM2010NumEncomenda, intM2011IdEncLin, SUM(fltM2011Quantidade) AS Expedido FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_QtdExpedidaConsignacao] AS SELECT L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdEncLin, S.strM2003ArtigoCodigo, SUM(L.fltM2011Quantidade) AS Expedido FROM USR_Solretor2_M2010_MovExpConsignacao_Lin L INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.strM2003IA_00_SSCC = L.strM2011SSCC WHERE L.bitM2011Eliminado IS NULL GROUP BY L.intM2011NumEncomenda, L.intM2011IdEncLin, S.strM2003ArtigoCodigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_QtdExpedidaPorArtigo] AS SELECT L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdMovimentoCab, L.intM2011SSCCLinID, L.strM2011User, S.strM2003ArtigoCodigo, S.strM2003IA_00_SSCC, SUM(L.fltM2011Quantidade) AS Expedido FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin L INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.strM2003IA_00_SSCC = L.strM2011SSCC WHERE L.bitM2011Eliminado IS NULL GROUP BY L.intM2011NumEncomenda, L.intM2011IdMovimentoCab, L.intM2011SSCCLinID, L.strM2011User, S.strM2003ArtigoCodigo, S.strM2003IA_00_SSCC
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdExpAcomulada] AS SELECT intM2011NumEncomenda, intM2011IdEncLin, SUM(fltM2011Quantidade) AS QtdTotal FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_QtdExpAcomulada] AS SELECT intM2011NumEncomenda AS intM2010NumEncomenda, intM2011IdEncLin, SUM(fltM2011Quantidade) AS QtdTotal FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_QtdExpAcomuladaConsignacao] AS SELECT intM2011NumEncomenda AS intM2010NumEncomenda, intM2011IdEncLin, SUM(fltM2011Quantidade) AS QtdTotal FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE bitM2011Eliminado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_SSCCExpedidos] AS SELECT strM2011SSCC, bitM2011Integrado, intM2011IdMovimentoCab, intM2011NumEncomenda FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_SSCCExpedidosConsignacao] AS SELECT L.strM2011SSCC, L.bitM2011Integrado, L.bitM2011SSCCDividido, L.dtmM2011DataRegisto, L.fltM2011Quantidade, L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdMovimentoCab, S.strM2003IA_10_Lote AS Lote, S.strM2003IA_15_DataMinimaValidade AS Validade, S.strCodArmazem, S.strM2003ArtigoCodigo, S.strM2003ArtigoDescricao FROM USR_Solretor2_M2010_MovExpConsignacao_Lin L LEFT JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.strM2003IA_00_SSCC = L.strM2011SSCC WHERE L.bitM2011Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ExpedicaoIntegrar_Lin] AS SELECT C.intM2010NumDocumentoInterno, L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdEncLin, L.intM2011IdMovimentoCab, L.bitM2011Bonus AS bonus, SUM(L.fltM2011Quantidade) AS Qtd_Expedida FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE L.bitM2011Eliminado IS NULL AND L.bitM2011Integrado IS NULL GROUP BY C.intM2010NumDocumentoInterno, L.intM2011NumEncomenda, L.intM2011IdEncLin, L.intM2011IdMovimentoCab, L.bitM2011Bonus
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ExpedicaoIntegrar_Lin_lotes] AS SELECT intM2011NumEncomenda AS intM2010NumEncomenda, intM2011IdEncLin, intM2011IdMovimentoCab, strM2011LoteInterno, SUM(fltM2011Quantidade) AS Qtd_Expedida FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE bitM2011Eliminado IS NULL AND bitM2011Integrado IS NULL GROUP BY intM2011NumEncomenda, intM2011IdEncLin, intM2011IdMovimentoCab, strM2011LoteInterno
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ExpedicaoEncomendas] AS SELECT C.intM2010Id, C.bitM2010IntegradoEti, L.intM2011NumEncomenda FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE C.bitM2010Eliminado IS NULL GROUP BY C.intM2010Id, C.bitM2010IntegradoEti, L.intM2011NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_SSCCExpedConsigAgrupado] AS SELECT C.intM2010NumDocumentoInterno, L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdMovimentoCab, S.strM2003ArtigoCodigo, SUM(L.fltM2011Quantidade) AS qtd FROM USR_Solretor2_M2010_MovExpConsignacao_Cab C INNER JOIN USR_Solretor2_M2010_MovExpConsignacao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.strM2003IA_00_SSCC = L.strM2011SSCC WHERE L.bitM2011Eliminado IS NULL GROUP BY C.intM2010NumDocumentoInterno, L.intM2011NumEncomenda, L.intM2011IdMovimentoCab, S.strM2003ArtigoCodigo
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_SSCCExpedConsigAgrupadoLotes] AS SELECT L.intM2011NumEncomenda AS intM2010NumEncomenda, L.intM2011IdMovimentoCab, S.strM2003ArtigoCodigo, S.strM2003IA_10_Lote AS Lote, S.strM2003IA_15_DataMinimaValidade AS Validade, SUM(L.fltM2011Quantidade) AS qtdLote FROM USR_Solretor2_M2010_MovExpConsignacao_Lin L INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.strM2003IA_00_SSCC = L.strM2011SSCC WHERE L.bitM2011Eliminado IS NULL GROUP BY L.intM2011NumEncomenda, L.intM2011IdMovimentoCab, S.strM2003ArtigoCodigo, S.strM2003IA_10_Lote, S.strM2003IA_15_DataMinimaValidade
+GO
+CREATE VIEW [dbo].[USR_SolreTor2_View_GetSSCC_Expedicao_Expedidos] AS SELECT C.intM2010NumDocumentoInterno, L.strM2011SSCC FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab C INNER JOIN USR_Solretor2_M2011_MovimentosExpedicao_Lin L ON L.intM2011IdMovimentoCab = C.intM2010Id WHERE L.bitM2011Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_SolreTor2_View_GetSSCC_Entrada_Rececionados] AS SELECT C.intM2001NumDocumentoInterno, L.strM2002SSCC FROM USR_Solretor2_M2001_MovimentosEntrada_Cab C INNER JOIN USR_Solretor2_M2002_MovimentosEntrada_Lin L ON L.intM2002IdMovimentoCab = C.intM2001Id WHERE L.bitM2002Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2_GetNumDocInterno] AS SELECT C.intM2001NumDocumentoInterno, C.intM2001NumDocumentoExterno, C.strM2001TipoDocumentoExterno, C.strM2001Matricula, L.intM2002IdMovimentoCab, L.intM2002NumEncomenda FROM USR_Solretor2_M2001_MovimentosEntrada_Cab C INNER JOIN USR_Solretor2_M2002_MovimentosEntrada_Lin L ON L.intM2002IdMovimentoCab = C.intM2001Id WHERE L.bitM2002Eliminado IS NULL GROUP BY C.intM2001NumDocumentoInterno, C.intM2001NumDocumentoExterno, C.strM2001TipoDocumentoExterno, C.strM2001Matricula, L.intM2002IdMovimentoCab, L.intM2002NumEncomenda
+GO
+CREATE VIEW [dbo].[USR_Solretor2_view_QtdEncAcomulado] AS SELECT intM2002IdEncLin, intM2002IdMovimentoCab, SUM(fltM2002Quantidade) AS fltM2002TotalQtd FROM USR_Solretor2_M2002_MovimentosEntrada_Lin WHERE bitM2002Eliminado IS NULL GROUP BY intM2002IdEncLin, intM2002IdMovimentoCab
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_ConsultaQtdSatisfeita_MovEntrdasLin] AS SELECT intM2002IdEncLin, intM2002IdMovimentoLin, fltM2002Quantidade AS [Qtd.Satisfeita] FROM USR_Solretor2_M2002_MovimentosEntrada_Lin WHERE bitM2002Eliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2_View_LembretesPendentes] AS SELECT intM2007IdLembrete, dtmM2007DataLembrete, strM2007Titulo, strM2007Lembrete, bitM2007Concluido, strM2007User, strM2007ToUser FROM USR_Solretor2_M2007_Lembretes WHERE bitM2007Concluido IS NULL OR bitM2007Concluido = 0
+GO
+CREATE VIEW [dbo].[USR_Solretor2_View_NumeroLembretesPendentes] AS SELECT strM2007ToUser AS utilizador, dtmM2007DataLembrete AS DataDoLembrete, COUNT(*) AS qtdLembretes FROM USR_Solretor2_M2007_Lembretes WHERE bitM2007Concluido IS NULL OR bitM2007Concluido = 0 GROUP BY strM2007ToUser, dtmM2007DataLembrete
+GO
+CREATE VIEW [dbo].[USR_Talnozo_View_ConsultaHistorico] AS SELECT H.intM2021IdSSCC, S.strM2003IA_00_SSCC, A.str2021DescricaoAcao, H.strM2021Posto, H.strM2021Versao, M.[strT2010Descrição], H.dtmM2021Registo, H.dtmM2021Registo AS DataRegStr, H.strM2021User AS strM2021user FROM USR_Solretor2_M2021_Historico H LEFT JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.intM2003IdCabSSCC = H.intM2021IdSSCC LEFT JOIN USR_Solretor2_T2021_TiposAcoes A ON A.intT2021IdAcao = H.intM2021IdAcao LEFT JOIN USR_Solretor2_T2010_ModulosRastreio M ON M.strT2010Codigo = H.strM2021Modulo
+GO
+CREATE VIEW [dbo].[USR_Solretor2_View_Consulta_IntervencaoByPavilhao] AS SELECT I.IntervencaoId, P.Descricao AS Pavilhao, T.Descricao AS Nome_Interv, I.Motivo, I.Observacao, I.DataIntervencao FROM Intervencao I INNER JOIN Pavilhao P ON P.PavilhaoId = I.PavilhaoId INNER JOIN TipoIntervencao T ON T.TipoInterId = I.TipoInterId WHERE I.bitEliminado IS NULL
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_view_ValoresPorDefeitoNoModulo] AS SELECT M.strT2010Codigo, D.intT2007IdDocumento, D.strT2007Abreviatura, P.intT2006IdDepartamento, P.strT2006Descricao FROM USR_Solretor2_T2010_ModulosRastreio M INNER JOIN USR_Solretor2_T2007_TiposDocumento D ON D.intT2007IdDocumento = M.intT2007IdDocumento LEFT JOIN USR_Solretor2_T2006_Departamentos P ON P.intT2006IdDepartamento = M.intT2006IdDepartamento
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_ConsultaTipoDocMotivoAcertoStock] AS SELECT strT2020Descritivo, strT2020TipoDocEntrada, strT2020TipoDocSaida, bitT2020Positivo, bitT2020Negativo FROM USR_Solretor2_T2020_MotivosDeAcertoStock
+GO
+CREATE VIEW [dbo].[USR_Solretor2SAP_View_ListaLocalizacoes] AS SELECT strT2019Codigo, strT2019Descricao FROM USR_Solretor2_T2019_Localizacoes
+GO
+CREATE VIEW [dbo].[View_USR_Solretor2PRI_ListaLocalizacoesEntradas] AS SELECT strT2019Codigo, strT2019Descricao FROM USR_Solretor2_T2019_Localizacoes
+GO
+-- reads the users of the ScreenSistema database
+CREATE VIEW [dbo].[USR_Solretor2_View_LembreteToUser] AS SELECT L.strM2007Tipo, L.strM2007User, L.strM2007Titulo AS Titulo, L.strM2007Lembrete, L.bitM2007Lembrete AS Lembrete, L.bitM2007email AS email, L.bitM2007sms AS sms, P.Str1001email AS str1001email, P.Str1001telemovel AS Str1001Telemovel, D.Str1001email AS de_email, D.Str1001telemovel AS de_telemovel, D.Str1001voipuser AS de_voipuser, D.Str1001voippassword AS de_voippassword, 'smtp.empresa.example' AS smtpserver FROM USR_Solretor2_M2007_Lembretes L LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] P ON P.IntT1001IdUtilizador = L.strM2007ToUser LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] D ON D.StrT1001Login = L.strM2007User
+GO
