@@ -326,7 +326,9 @@ Public Class FormSolretor0Principal
         End If
 
         acturalizaconecçao()
-        PictureBoxSAPLinkOFF.Visible = True
+        ' The ERP link follows the login: the lit picture shows when oCompany connected.
+        PictureBoxSAPLinkON.Visible = (Module2.LigaSAP() = 0)
+        PictureBoxSAPLinkOFF.Visible = Not PictureBoxSAPLinkON.Visible
 
         FormSolretor0Login.Close()
 

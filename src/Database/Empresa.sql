@@ -249,3 +249,58 @@ GO
 -- reads the users of the ScreenSistema database
 CREATE VIEW [dbo].[USR_Solretor2_View_LembreteToUser] AS SELECT L.strM2007Tipo, L.strM2007User, L.strM2007Titulo AS Titulo, L.strM2007Lembrete, L.bitM2007Lembrete AS Lembrete, L.bitM2007email AS email, L.bitM2007sms AS sms, P.Str1001email AS str1001email, P.Str1001telemovel AS Str1001Telemovel, D.Str1001email AS de_email, D.Str1001telemovel AS de_telemovel, D.Str1001voipuser AS de_voipuser, D.Str1001voippassword AS de_voippassword, 'smtp.empresa.example' AS smtpserver FROM USR_Solretor2_M2007_Lembretes L LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] P ON P.IntT1001IdUtilizador = L.strM2007ToUser LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] D ON D.StrT1001Login = L.strM2007User
 GO
+-- ERP (SAP Business One) tables of the company database that the program and the SAPbobsCOM stand-in read and write
+CREATE TABLE [dbo].[OITM] ([ItemCode] nvarchar(50) NOT NULL PRIMARY KEY, [ItemName] nvarchar(100), [CodeBars] nvarchar(50), [DfltWH] nvarchar(50), [ManBtchNum] nvarchar(1), [OnHand] float, [QryGroup1] nvarchar(1), [U_XX_ITF14] nvarchar(50), [U_MG_Alergeneos] nvarchar(254))
+GO
+CREATE TABLE [dbo].[OWHS] ([WhsCode] nvarchar(50) NOT NULL PRIMARY KEY, [WhsName] nvarchar(100))
+GO
+CREATE TABLE [dbo].[OITW] ([ItemCode] nvarchar(50) NOT NULL, [WhsCode] nvarchar(50) NOT NULL, [OnHand] float, PRIMARY KEY ([ItemCode], [WhsCode]))
+GO
+CREATE TABLE [dbo].[OCRD] ([CardCode] nvarchar(50) NOT NULL PRIMARY KEY, [CardName] nvarchar(100), [Country] nvarchar(3))
+GO
+CREATE TABLE [dbo].[CRD1] ([CardCode] nvarchar(50) NOT NULL, [Address] nvarchar(50) NOT NULL, [Street] nvarchar(100), [Block] nvarchar(100), [ZipCode] nvarchar(20), [City] nvarchar(100), PRIMARY KEY ([CardCode], [Address]))
+GO
+CREATE TABLE [dbo].[NNM1] ([Series] int NOT NULL PRIMARY KEY, [ObjectCode] nvarchar(20), [SeriesName] nvarchar(50), [NextNumber] int)
+GO
+CREATE TABLE [dbo].[ORDR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[RDR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OINV] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[INV1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[ODLN] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[DLN1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OIGE] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[IGE1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OIGN] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[IGN1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWTQ] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [Comments] nvarchar(254), [DocDate] datetime, [DocStatus] nvarchar(1), [Filler] nvarchar(50), [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_ArmOrigem] nvarchar(50), [U_XX_ArmDestino] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WTQ1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWTR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [Comments] nvarchar(254), [DocDate] datetime, [DocStatus] nvarchar(1), [Filler] nvarchar(50), [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_ArmOrigem] nvarchar(50), [U_XX_ArmDestino] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WTR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWOR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [ItemCode] nvarchar(50), [PlannedQty] float, [CmpltQty] float, [DueDate] datetime, [Status] nvarchar(1), [Type] nvarchar(1), [Warehouse] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WOR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [BaseQty] float, [PlannedQty] float, [IssuedQty] float, [WhsCode] nvarchar(50), [IssueType] nvarchar(1), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OITT] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Qauntity] float)
+GO
+CREATE TABLE [dbo].[ITT1] ([Father] nvarchar(50) NOT NULL, [Code] nvarchar(50) NOT NULL, [Quantity] float, [Warehouse] nvarchar(50))
+GO
+CREATE TABLE [dbo].[IBT1] ([BatchNum] nvarchar(50), [ItemCode] nvarchar(50), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLinNum] int, [Quantity] float, [ExpDate] datetime)
+GO
+CREATE TABLE [dbo].[@XX_MOTIVODEVOLUCAO] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_MG_ClienteForn] nvarchar(1))
+GO
+CREATE TABLE [dbo].[@XX_ARMAZENSEXTERNOS] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_XX_CodPN] nvarchar(50), [U_XX_MoradaPN] nvarchar(50))
+GO

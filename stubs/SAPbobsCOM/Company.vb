@@ -18,6 +18,7 @@ Namespace SAPbobsCOM
         Public Function Connect() As Integer
             Try
                 Dim cs As New SqlConnectionStringBuilder
+                If Ligacao IsNot Nothing Then Ligacao.Close()
                 cs.DataSource = Server : cs.InitialCatalog = CompanyDB : cs.UserID = DbUserName : cs.Password = DbPassword
                 Ligacao = New SqlConnection(cs.ConnectionString)
                 Ligacao.Open()

@@ -49,6 +49,7 @@ Namespace SAPbobsCOM
 
         Public Function GetByKey(ByVal chaveValor As Object) As Boolean
             Empresa.Limpa()
+            If Chave = "DocEntry" Then chaveValor = CInt(Numero(chaveValor))
             Dim r As List(Of Registo) = Empresa.Le("SELECT * FROM " & Tabela & " WHERE " & Chave & " = @p0", chaveValor)
             If r.Count < 2 Then
                 Empresa.Falha(-2028, "No matching records found")
@@ -69,10 +70,12 @@ Namespace SAPbobsCOM
 
         Public Function Add() As Integer
             Empresa.Limpa()
+            Empresa.NovaChave = ""
             Dim propria As Boolean = Not Empresa.InTransaction
             If propria Then Empresa.StartTransaction()
             Try
                 For Each x As Registo In Lin
+                    DoDocumentoBase(x)
                     If Texto(x, "ItemCode") <> "" AndAlso CInt(Empresa.Escalar("SELECT COUNT(*) FROM OITM WHERE ItemCode = @p0", x("ItemCode"))) = 0 Then Throw New Exception("Invalid item code '" & Texto(x, "ItemCode") & "'")
                 Next
                 If Texto(Cab, "CardCode") <> "" AndAlso CInt(Empresa.Escalar("SELECT COUNT(*) FROM OCRD WHERE CardCode = @p0", Cab("CardCode"))) = 0 Then Throw New Exception("Invalid BP code '" & Texto(Cab, "CardCode") & "'")
@@ -89,6 +92,7 @@ Namespace SAPbobsCOM
                 If Cab("DocDate") Is Nothing AndAlso Empresa.ColunasDe(Tabela).Tem("DocDate") Then Cab("DocDate") = Date.Today
                 If Tipo = 202 Then
                     If Cab("Status") Is Nothing Then Cab("Status") = "P"
+                    Cab("CmpltQty") = 0
                 ElseIf Cab("DocStatus") Is Nothing Then
                     Cab("DocStatus") = "O"
                 End If
@@ -99,7 +103,7 @@ Namespace SAPbobsCOM
                     If Texto(x, "ItemCode") = "" Then Continue For
                     x("DocEntry") = entrada : x("LineNum") = n
                     If Tipo = 202 Then
-                        x("PlannedQty") = Numero(x("BaseQty")) * Numero(Cab("PlannedQty"))
+                        x("PlannedQty") = Numero(x("BaseQty")) * Numero(Cab("PlannedQty")) : x("IssuedQty") = 0
                     Else
                         x("OpenQty") = x("Quantity") : x("LineStatus") = "O"
                     End If
@@ -167,8 +171,8 @@ Namespace SAPbobsCOM
             If Numero(x("BaseEntry")) = 0 OrElse tipoBase <= 0 Then Exit Sub
             Dim b() As String = Tabelas(tipoBase)
             If tipoBase = 202 Then
-                If Tipo = 59 Then Empresa.Executa("UPDATE OWOR SET CmpltQty = CmpltQty + @p1 WHERE DocEntry = @p0", x("BaseEntry"), q)
-                If Tipo = 60 Then Empresa.Executa("UPDATE WOR1 SET IssuedQty = IssuedQty + @p2 WHERE DocEntry = @p0 AND LineNum = @p1", x("BaseEntry"), x("BaseLine"), q)
+                If Tipo = 59 Then Empresa.Executa("UPDATE OWOR SET CmpltQty = COALESCE(CmpltQty, 0) + @p1 WHERE DocEntry = @p0", x("BaseEntry"), q)
+                If Tipo = 60 Then Empresa.Executa("UPDATE WOR1 SET IssuedQty = COALESCE(IssuedQty, 0) + @p2 WHERE DocEntry = @p0 AND LineNum = @p1", x("BaseEntry"), x("BaseLine"), q)
                 Exit Sub
             End If
             Empresa.Executa("UPDATE " & b(1) & " SET OpenQty = OpenQty - @p2 WHERE DocEntry = @p0 AND LineNum = @p1", x("BaseEntry"), x("BaseLine"), q)
@@ -178,11 +182,26 @@ Namespace SAPbobsCOM
             End If
         End Sub
 
+        ' A line based on another document takes its item and warehouse from it when they are not set.
+        Private Sub DoDocumentoBase(ByVal x As Registo)
+            Dim tipoBase As Integer = Numero(x("BaseType"))
+            If Texto(x, "ItemCode") <> "" OrElse Numero(x("BaseEntry")) = 0 OrElse tipoBase <= 0 Then Exit Sub
+            Dim r As List(Of Registo)
+            If tipoBase = 202 AndAlso Tipo = 59 Then
+                r = Empresa.Le("SELECT ItemCode, Warehouse AS WhsCode FROM OWOR WHERE DocEntry = @p0", x("BaseEntry"))
+            Else
+                r = Empresa.Le("SELECT ItemCode, WhsCode FROM " & Tabelas(tipoBase)(1) & " WHERE DocEntry = @p0 AND LineNum = @p1", x("BaseEntry"), Numero(x("BaseLine")))
+            End If
+            If r.Count < 2 Then Throw New Exception("Base document line not found")
+            x("ItemCode") = r(1)("ItemCode")
+            If Texto(x, "WhsCode") = "" Then x("WhsCode") = r(1)("WhsCode")
+        End Sub
+
         Private Sub Stock(ByVal artigo As Object, ByVal armazem As Object, ByVal q As Double)
-            If Empresa.Executa("UPDATE OITW SET OnHand = OnHand + @p2 WHERE ItemCode = @p0 AND WhsCode = @p1", artigo, armazem, q) = 0 Then
+            If Empresa.Executa("UPDATE OITW SET OnHand = COALESCE(OnHand, 0) + @p2 WHERE ItemCode = @p0 AND WhsCode = @p1", artigo, armazem, q) = 0 Then
                 Empresa.Executa("INSERT INTO OITW (ItemCode, WhsCode, OnHand) VALUES (@p0, @p1, @p2)", artigo, armazem, q)
             End If
-            Empresa.Executa("UPDATE OITM SET OnHand = OnHand + @p1 WHERE ItemCode = @p0", artigo, q)
+            Empresa.Executa("UPDATE OITM SET OnHand = COALESCE(OnHand, 0) + @p1 WHERE ItemCode = @p0", artigo, q)
         End Sub
 
         Friend Shared Function Texto(ByVal r As Registo, ByVal n As String) As String
@@ -634,10 +653,10 @@ Namespace SAPbobsCOM
         End Property
         Public Property Warehouse As String
             Get
-                Return ObjetoNegocio.Texto(Pai.L, "wareHouse")
+                Return ObjetoNegocio.Texto(Pai.L, "WhsCode")
             End Get
             Set(ByVal v As String)
-                Pai.L("wareHouse") = v
+                Pai.L("WhsCode") = v
             End Set
         End Property
         Public Property BaseQuantity As Double
