@@ -54,15 +54,6 @@ Partial Class FormSolretor9Etiqueta1
         Me.BarcodeProfessional3 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
         Me.BarcodeProfessional2 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
         Me.BarcodeProfessional1 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
-        Me.Label1 = New System.Windows.Forms.Label()
-        Me.LabelSolretorAlergeneos = New System.Windows.Forms.Label()
-        Me.Label18 = New System.Windows.Forms.Label()
-        Me.LabelSolretorSSCCOld = New System.Windows.Forms.Label()
-        Me.LabelTituloFornecedor = New System.Windows.Forms.Label()
-        Me.LabelSolretorRequezição = New System.Windows.Forms.Label()
-        Me.LabelSolretorCodBarSSCC = New System.Windows.Forms.Label()
-        Me.LabelSolretorArmazem = New System.Windows.Forms.Label()
-        Me.LabelSolretorNumSSCCMisto = New System.Windows.Forms.Label()
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
         Me.GroupBox1.SuspendLayout()
@@ -336,7 +327,6 @@ Partial Class FormSolretor9Etiqueta1
         Me.GroupBox2.Controls.Add(Me.LabelSolretorEstadoSSCC)
         Me.GroupBox2.Controls.Add(Me.LabelSolretorRequisicao)
         Me.GroupBox2.Controls.Add(Me.Label11)
-        Me.GroupBox2.Controls.Add(Me.LabelSolretorArmazem)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 56)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(377, 163)
@@ -384,7 +374,6 @@ Partial Class FormSolretor9Etiqueta1
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.LabelSolretorNumSSCCMisto)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessionalChecSSCC)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessional3)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessional2)
@@ -518,79 +507,6 @@ Partial Class FormSolretor9Etiqueta1
         Me.BarcodeProfessional1.TextForeColor = System.Drawing.Color.Black
         Me.BarcodeProfessional1.TiffCompression = CType(1, Neodynamic.WinControls.BarcodeProfessional.TiffCompression)
         '
-        'Label1
-        '
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(14, 478)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(70, 13)
-        Me.Label1.Text = "Alergéneos:"
-        '
-        'LabelSolretorAlergeneos
-        '
-        Me.LabelSolretorAlergeneos.Location = New System.Drawing.Point(86, 478)
-        Me.LabelSolretorAlergeneos.Name = "LabelSolretorAlergeneos"
-        Me.LabelSolretorAlergeneos.Size = New System.Drawing.Size(303, 13)
-        Me.LabelSolretorAlergeneos.Text = ""
-        '
-        'Label18
-        '
-        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label18.Location = New System.Drawing.Point(14, 496)
-        Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(70, 13)
-        Me.Label18.Text = "SSCC Orig.:"
-        '
-        'LabelSolretorSSCCOld
-        '
-        Me.LabelSolretorSSCCOld.Location = New System.Drawing.Point(86, 496)
-        Me.LabelSolretorSSCCOld.Name = "LabelSolretorSSCCOld"
-        Me.LabelSolretorSSCCOld.Size = New System.Drawing.Size(303, 13)
-        Me.LabelSolretorSSCCOld.Text = ""
-        '
-        'LabelTituloFornecedor
-        '
-        Me.LabelTituloFornecedor.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTituloFornecedor.Location = New System.Drawing.Point(14, 514)
-        Me.LabelTituloFornecedor.Name = "LabelTituloFornecedor"
-        Me.LabelTituloFornecedor.Size = New System.Drawing.Size(70, 13)
-        Me.LabelTituloFornecedor.Text = "Fornecedor:"
-        Me.LabelTituloFornecedor.Visible = False
-        '
-        'LabelSolretorRequezição
-        '
-        Me.LabelSolretorRequezição.Location = New System.Drawing.Point(86, 514)
-        Me.LabelSolretorRequezição.Name = "LabelSolretorRequezição"
-        Me.LabelSolretorRequezição.Size = New System.Drawing.Size(303, 13)
-        Me.LabelSolretorRequezição.Text = ""
-        '
-        'LabelSolretorCodBarSSCC
-        '
-        Me.LabelSolretorCodBarSSCC.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSolretorCodBarSSCC.Location = New System.Drawing.Point(12, 450)
-        Me.LabelSolretorCodBarSSCC.Name = "LabelSolretorCodBarSSCC"
-        Me.LabelSolretorCodBarSSCC.Size = New System.Drawing.Size(377, 24)
-        Me.LabelSolretorCodBarSSCC.Text = ""
-        Me.LabelSolretorCodBarSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'LabelSolretorArmazem
-        '
-        Me.LabelSolretorArmazem.Location = New System.Drawing.Point(195, 14)
-        Me.LabelSolretorArmazem.Name = "LabelSolretorArmazem"
-        Me.LabelSolretorArmazem.Size = New System.Drawing.Size(110, 13)
-        Me.LabelSolretorArmazem.Text = ""
-        Me.LabelSolretorArmazem.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
-        'LabelSolretorNumSSCCMisto
-        '
-        Me.LabelSolretorNumSSCCMisto.Font = New System.Drawing.Font("Microsoft Sans Serif", 72.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSolretorNumSSCCMisto.Location = New System.Drawing.Point(6, 11)
-        Me.LabelSolretorNumSSCCMisto.Name = "LabelSolretorNumSSCCMisto"
-        Me.LabelSolretorNumSSCCMisto.Size = New System.Drawing.Size(365, 138)
-        Me.LabelSolretorNumSSCCMisto.Text = ""
-        Me.LabelSolretorNumSSCCMisto.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LabelSolretorNumSSCCMisto.Visible = False
-        '
         'PrintForm1
         '
         Me.PrintForm1.Form = Me
@@ -604,14 +520,7 @@ Partial Class FormSolretor9Etiqueta1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.Gainsboro
-        Me.ClientSize = New System.Drawing.Size(401, 532)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.LabelSolretorAlergeneos)
-        Me.Controls.Add(Me.Label18)
-        Me.Controls.Add(Me.LabelSolretorSSCCOld)
-        Me.Controls.Add(Me.LabelTituloFornecedor)
-        Me.Controls.Add(Me.LabelSolretorRequezição)
-        Me.Controls.Add(Me.LabelSolretorCodBarSSCC)
+        Me.ClientSize = New System.Drawing.Size(401, 458)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
@@ -662,13 +571,4 @@ Partial Class FormSolretor9Etiqueta1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents LabelSolretorNomeCliente As System.Windows.Forms.Label
     Friend WithEvents BarcodeProfessionalChecSSCC As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorAlergeneos As System.Windows.Forms.Label
-    Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorSSCCOld As System.Windows.Forms.Label
-    Friend WithEvents LabelTituloFornecedor As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorRequezição As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorCodBarSSCC As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorArmazem As System.Windows.Forms.Label
-    Friend WithEvents LabelSolretorNumSSCCMisto As System.Windows.Forms.Label
 End Class

@@ -25,8 +25,6 @@ Partial Class FormSolretor9Etiqueta2
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
-        Me.BarcodeProfessional1 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
-        Me.LabelSolretorCodBarSSCC = New System.Windows.Forms.Label()
         Me.BarcodeProfessional4 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.LabelEtiqCxCodInterno = New System.Windows.Forms.Label()
@@ -64,14 +62,12 @@ Partial Class FormSolretor9Etiqueta2
         'Panel2
         '
         Me.Panel2.BackColor = System.Drawing.Color.White
-        Me.Panel2.Controls.Add(Me.BarcodeProfessional1)
-        Me.Panel2.Controls.Add(Me.LabelSolretorCodBarSSCC)
         Me.Panel2.Controls.Add(Me.GroupBox5)
         Me.Panel2.Controls.Add(Me.GroupBox6)
         Me.Panel2.Controls.Add(Me.GroupBox8)
         Me.Panel2.Location = New System.Drawing.Point(4, 12)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(385, 520)
+        Me.Panel2.Size = New System.Drawing.Size(385, 434)
         Me.Panel2.TabIndex = 24
         '
         'GroupBox5
@@ -113,45 +109,6 @@ Partial Class FormSolretor9Etiqueta2
         Me.BarcodeProfessional4.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BarcodeProfessional4.TextForeColor = System.Drawing.Color.Black
         Me.BarcodeProfessional4.TiffCompression = Neodynamic.WinControls.BarcodeProfessional.TiffCompression.Rle
-        '
-        'BarcodeProfessional1
-        '
-        Me.BarcodeProfessional1.AutoSize = False
-        Me.BarcodeProfessional1.BackColor = System.Drawing.Color.White
-        Me.BarcodeProfessional1.BarcodePadding = New Neodynamic.WinControls.BarcodeProfessional.Margin(0.0R, 0.0R, 0.0R, 0.0R)
-        Me.BarcodeProfessional1.BarHeight = 0.5R
-        Me.BarcodeProfessional1.BarRatio = 2.0R
-        Me.BarcodeProfessional1.BarWidth = 0.010416666666666666R
-        Me.BarcodeProfessional1.BarWidthAdjustment = 0.0R
-        Me.BarcodeProfessional1.BorderStyle = System.Windows.Forms.Border3DStyle.Adjust
-        Me.BarcodeProfessional1.BorderWidth = 0.0R
-        Me.BarcodeProfessional1.Code = ""
-        Me.BarcodeProfessional1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BarcodeProfessional1.GuardBarHeight = 0.25R
-        Me.BarcodeProfessional1.IsbnSupplementCode = "0"
-        Me.BarcodeProfessional1.Location = New System.Drawing.Point(6, 436)
-        Me.BarcodeProfessional1.Name = "BarcodeProfessional1"
-        Me.BarcodeProfessional1.Pdf417AspectRatio = 0.0R
-        Me.BarcodeProfessional1.PlanetHeightShortBar = 0.1R
-        Me.BarcodeProfessional1.PlanetHeightTallBar = 0.2R
-        Me.BarcodeProfessional1.PostnetHeightShortBar = 0.1R
-        Me.BarcodeProfessional1.PostnetHeightTallBar = 0.2R
-        Me.BarcodeProfessional1.QuietZoneWidth = 0.1R
-        Me.BarcodeProfessional1.Size = New System.Drawing.Size(373, 60)
-        Me.BarcodeProfessional1.Symbology = Neodynamic.WinControls.BarcodeProfessional.Symbology.GS1128
-        Me.BarcodeProfessional1.TabIndex = 2
-        Me.BarcodeProfessional1.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BarcodeProfessional1.TextForeColor = System.Drawing.Color.Black
-        Me.BarcodeProfessional1.TiffCompression = Neodynamic.WinControls.BarcodeProfessional.TiffCompression.Rle
-        '
-        'LabelSolretorCodBarSSCC
-        '
-        Me.LabelSolretorCodBarSSCC.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSolretorCodBarSSCC.Location = New System.Drawing.Point(6, 498)
-        Me.LabelSolretorCodBarSSCC.Name = "LabelSolretorCodBarSSCC"
-        Me.LabelSolretorCodBarSSCC.Size = New System.Drawing.Size(373, 20)
-        Me.LabelSolretorCodBarSSCC.Text = ""
-        Me.LabelSolretorCodBarSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox6
         '
@@ -385,7 +342,7 @@ Partial Class FormSolretor9Etiqueta2
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(401, 536)
+        Me.ClientSize = New System.Drawing.Size(401, 458)
         Me.Controls.Add(Me.Panel2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "FormSolretor9Etiqueta2"
@@ -423,6 +380,4 @@ Partial Class FormSolretor9Etiqueta2
     Friend WithEvents LabelEtiqCXEstado As System.Windows.Forms.Label
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents BarcodeProfessional4 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
-    Friend WithEvents BarcodeProfessional1 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
-    Friend WithEvents LabelSolretorCodBarSSCC As System.Windows.Forms.Label
 End Class
