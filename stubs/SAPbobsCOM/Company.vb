@@ -19,6 +19,7 @@ Namespace SAPbobsCOM
             Try
                 Dim cs As New SqlConnectionStringBuilder
                 If Ligacao IsNot Nothing Then Ligacao.Close()
+                Transacao = Nothing
                 cs.DataSource = Server : cs.InitialCatalog = CompanyDB : cs.UserID = DbUserName : cs.Password = DbPassword
                 Ligacao = New SqlConnection(cs.ConnectionString)
                 Ligacao.Open()
