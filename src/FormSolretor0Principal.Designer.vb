@@ -467,7 +467,7 @@ Partial Class FormSolretor0Principal
         Me.Prod_Paletizacao.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.Prod_Paletizacao.Name = "Prod_Paletizacao"
         Me.Prod_Paletizacao.Size = New System.Drawing.Size(193, 32)
-        Me.Prod_Paletizacao.Tag = "Botao_Paletizacao"
+        Me.Prod_Paletizacao.Tag = "Botao_paletizacao"
         Me.Prod_Paletizacao.Text = "Paletização"
         '
         'Prod_Producao
