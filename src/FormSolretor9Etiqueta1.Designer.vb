@@ -56,6 +56,15 @@ Partial Class FormSolretor9Etiqueta1
         Me.BarcodeProfessional1 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
+        Me.LabelTituloFornecedor = New System.Windows.Forms.Label()
+        Me.LabelSolretorNumSSCCMisto = New System.Windows.Forms.Label()
+        Me.LabelSolretorRequezição = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.LabelSolretorSSCCOld = New System.Windows.Forms.Label()
+        Me.LabelSolretorArmazem = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.LabelSolretorAlergeneos = New System.Windows.Forms.Label()
+        Me.LabelSolretorCodBarSSCC = New System.Windows.Forms.Label()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
@@ -239,6 +248,7 @@ Partial Class FormSolretor9Etiqueta1
         '
         'GroupBox1
         '
+        Me.GroupBox1.Controls.Add(Me.LabelTituloFornecedor)
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.LabelSolretorNomeCliente)
         Me.GroupBox1.Controls.Add(Me.LabelSolretorNomeLicença)
@@ -249,6 +259,17 @@ Partial Class FormSolretor9Etiqueta1
         Me.GroupBox1.Size = New System.Drawing.Size(377, 57)
         Me.GroupBox1.TabIndex = 2
         Me.GroupBox1.TabStop = False
+        '
+        'LabelTituloFornecedor
+        '
+        Me.LabelTituloFornecedor.AutoSize = True
+        Me.LabelTituloFornecedor.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelTituloFornecedor.Location = New System.Drawing.Point(4, 37)
+        Me.LabelTituloFornecedor.Name = "LabelTituloFornecedor"
+        Me.LabelTituloFornecedor.Size = New System.Drawing.Size(77, 13)
+        Me.LabelTituloFornecedor.TabIndex = 8
+        Me.LabelTituloFornecedor.Text = "Fornecedor:"
+        Me.LabelTituloFornecedor.Visible = False
         '
         'Label2
         '
@@ -303,8 +324,84 @@ Partial Class FormSolretor9Etiqueta1
         Me.LabelSolretorDataSSCC.Text = "15-06-2007"
         Me.LabelSolretorDataSSCC.Visible = False
         '
+        'LabelSolretorNumSSCCMisto
+        '
+        Me.LabelSolretorNumSSCCMisto.BackColor = System.Drawing.Color.White
+        Me.LabelSolretorNumSSCCMisto.Font = New System.Drawing.Font("Microsoft Sans Serif", 72.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorNumSSCCMisto.Location = New System.Drawing.Point(6, 10)
+        Me.LabelSolretorNumSSCCMisto.Name = "LabelSolretorNumSSCCMisto"
+        Me.LabelSolretorNumSSCCMisto.Size = New System.Drawing.Size(365, 140)
+        Me.LabelSolretorNumSSCCMisto.TabIndex = 1
+        Me.LabelSolretorNumSSCCMisto.Text = "999999999"
+        Me.LabelSolretorNumSSCCMisto.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelSolretorNumSSCCMisto.Visible = False
+        '
+        'LabelSolretorRequezição
+        '
+        Me.LabelSolretorRequezição.BackColor = System.Drawing.Color.Transparent
+        Me.LabelSolretorRequezição.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorRequezição.Location = New System.Drawing.Point(86, 96)
+        Me.LabelSolretorRequezição.Name = "LabelSolretorRequezição"
+        Me.LabelSolretorRequezição.Size = New System.Drawing.Size(96, 13)
+        Me.LabelSolretorRequezição.TabIndex = 1
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.Location = New System.Drawing.Point(86, 33)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(72, 13)
+        Me.Label18.TabIndex = 1
+        Me.Label18.Text = "Descritivo:"
+        '
+        'LabelSolretorSSCCOld
+        '
+        Me.LabelSolretorSSCCOld.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorSSCCOld.Location = New System.Drawing.Point(200, 33)
+        Me.LabelSolretorSSCCOld.Name = "LabelSolretorSSCCOld"
+        Me.LabelSolretorSSCCOld.Size = New System.Drawing.Size(171, 13)
+        Me.LabelSolretorSSCCOld.TabIndex = 1
+        Me.LabelSolretorSSCCOld.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'LabelSolretorArmazem
+        '
+        Me.LabelSolretorArmazem.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorArmazem.Location = New System.Drawing.Point(250, 14)
+        Me.LabelSolretorArmazem.Name = "LabelSolretorArmazem"
+        Me.LabelSolretorArmazem.Size = New System.Drawing.Size(121, 13)
+        Me.LabelSolretorArmazem.TabIndex = 1
+        Me.LabelSolretorArmazem.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(4, 158)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(75, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Alergéneos:"
+        Me.Label1.Visible = False
+        '
+        'LabelSolretorAlergeneos
+        '
+        Me.LabelSolretorAlergeneos.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorAlergeneos.Location = New System.Drawing.Point(86, 158)
+        Me.LabelSolretorAlergeneos.Name = "LabelSolretorAlergeneos"
+        Me.LabelSolretorAlergeneos.Size = New System.Drawing.Size(285, 13)
+        Me.LabelSolretorAlergeneos.TabIndex = 1
+        Me.LabelSolretorAlergeneos.Visible = False
+        '
         'GroupBox2
         '
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorNumSSCCMisto)
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorRequezição)
+        Me.GroupBox2.Controls.Add(Me.Label18)
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorSSCCOld)
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorArmazem)
+        Me.GroupBox2.Controls.Add(Me.Label1)
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorAlergeneos)
         Me.GroupBox2.Controls.Add(Me.LabelSolretorEstado)
         Me.GroupBox2.Controls.Add(Me.LabelSolretorEtiqCodInterno)
         Me.GroupBox2.Controls.Add(Me.LabelSolretorDataSSCC)
@@ -329,7 +426,7 @@ Partial Class FormSolretor9Etiqueta1
         Me.GroupBox2.Controls.Add(Me.Label11)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 56)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(377, 163)
+        Me.GroupBox2.Size = New System.Drawing.Size(377, 180)
         Me.GroupBox2.TabIndex = 2
         Me.GroupBox2.TabStop = False
         '
@@ -355,9 +452,9 @@ Partial Class FormSolretor9Etiqueta1
         'LabelSolretorDescritivo
         '
         Me.LabelSolretorDescritivo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSolretorDescritivo.Location = New System.Drawing.Point(86, 34)
+        Me.LabelSolretorDescritivo.Location = New System.Drawing.Point(86, 46)
         Me.LabelSolretorDescritivo.Name = "LabelSolretorDescritivo"
-        Me.LabelSolretorDescritivo.Size = New System.Drawing.Size(285, 37)
+        Me.LabelSolretorDescritivo.Size = New System.Drawing.Size(285, 31)
         Me.LabelSolretorDescritivo.TabIndex = 1
         Me.LabelSolretorDescritivo.Text = "AAAAAA aaa aaa aaa a"
         '
@@ -374,11 +471,12 @@ Partial Class FormSolretor9Etiqueta1
         '
         'GroupBox4
         '
+        Me.GroupBox4.Controls.Add(Me.LabelSolretorCodBarSSCC)
+        Me.GroupBox4.Controls.Add(Me.BarcodeProfessional1)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessionalChecSSCC)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessional3)
         Me.GroupBox4.Controls.Add(Me.BarcodeProfessional2)
-        Me.GroupBox4.Controls.Add(Me.BarcodeProfessional1)
-        Me.GroupBox4.Location = New System.Drawing.Point(12, 218)
+        Me.GroupBox4.Location = New System.Drawing.Point(12, 235)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(377, 228)
         Me.GroupBox4.TabIndex = 2
@@ -406,7 +504,7 @@ Partial Class FormSolretor9Etiqueta1
         Me.BarcodeProfessionalChecSSCC.PostnetHeightShortBar = 0.1R
         Me.BarcodeProfessionalChecSSCC.PostnetHeightTallBar = 0.2R
         Me.BarcodeProfessionalChecSSCC.QuietZoneWidth = 0.1R
-        Me.BarcodeProfessionalChecSSCC.Size = New System.Drawing.Size(359, 67)
+        Me.BarcodeProfessionalChecSSCC.Size = New System.Drawing.Size(359, 52)
         Me.BarcodeProfessionalChecSSCC.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
         Me.BarcodeProfessionalChecSSCC.TabIndex = 3
         Me.BarcodeProfessionalChecSSCC.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -500,12 +598,21 @@ Partial Class FormSolretor9Etiqueta1
         Me.BarcodeProfessional1.PostnetHeightShortBar = 0.1R
         Me.BarcodeProfessional1.PostnetHeightTallBar = 0.2R
         Me.BarcodeProfessional1.QuietZoneWidth = 0.1R
-        Me.BarcodeProfessional1.Size = New System.Drawing.Size(365, 67)
+        Me.BarcodeProfessional1.Size = New System.Drawing.Size(365, 52)
         Me.BarcodeProfessional1.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
         Me.BarcodeProfessional1.TabIndex = 2
         Me.BarcodeProfessional1.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BarcodeProfessional1.TextForeColor = System.Drawing.Color.Black
         Me.BarcodeProfessional1.TiffCompression = CType(1, Neodynamic.WinControls.BarcodeProfessional.TiffCompression)
+        '
+        'LabelSolretorCodBarSSCC
+        '
+        Me.LabelSolretorCodBarSSCC.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorCodBarSSCC.Location = New System.Drawing.Point(6, 208)
+        Me.LabelSolretorCodBarSSCC.Name = "LabelSolretorCodBarSSCC"
+        Me.LabelSolretorCodBarSSCC.Size = New System.Drawing.Size(365, 16)
+        Me.LabelSolretorCodBarSSCC.TabIndex = 4
+        Me.LabelSolretorCodBarSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'PrintForm1
         '
@@ -520,7 +627,7 @@ Partial Class FormSolretor9Etiqueta1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.AutoSize = True
         Me.BackColor = System.Drawing.Color.Gainsboro
-        Me.ClientSize = New System.Drawing.Size(401, 458)
+        Me.ClientSize = New System.Drawing.Size(401, 475)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
@@ -571,4 +678,13 @@ Partial Class FormSolretor9Etiqueta1
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents LabelSolretorNomeCliente As System.Windows.Forms.Label
     Friend WithEvents BarcodeProfessionalChecSSCC As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents LabelTituloFornecedor As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorNumSSCCMisto As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorRequezição As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorSSCCOld As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorArmazem As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorAlergeneos As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorCodBarSSCC As System.Windows.Forms.Label
 End Class

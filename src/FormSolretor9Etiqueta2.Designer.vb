@@ -23,6 +23,9 @@ Partial Class FormSolretor9Etiqueta2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormSolretor9Etiqueta2))
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.BarcodeProfessional1 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
+        Me.LabelSolretorCodBarSSCC = New System.Windows.Forms.Label()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.BarcodeProfessional4 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
@@ -62,12 +65,13 @@ Partial Class FormSolretor9Etiqueta2
         'Panel2
         '
         Me.Panel2.BackColor = System.Drawing.Color.White
+        Me.Panel2.Controls.Add(Me.GroupBox1)
         Me.Panel2.Controls.Add(Me.GroupBox5)
         Me.Panel2.Controls.Add(Me.GroupBox6)
         Me.Panel2.Controls.Add(Me.GroupBox8)
         Me.Panel2.Location = New System.Drawing.Point(4, 12)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(385, 434)
+        Me.Panel2.Size = New System.Drawing.Size(385, 525)
         Me.Panel2.TabIndex = 24
         '
         'GroupBox5
@@ -109,6 +113,43 @@ Partial Class FormSolretor9Etiqueta2
         Me.BarcodeProfessional4.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BarcodeProfessional4.TextForeColor = System.Drawing.Color.Black
         Me.BarcodeProfessional4.TiffCompression = Neodynamic.WinControls.BarcodeProfessional.TiffCompression.Rle
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.LabelSolretorCodBarSSCC)
+        Me.GroupBox1.Controls.Add(Me.BarcodeProfessional1)
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 432)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(385, 91)
+        Me.GroupBox1.TabIndex = 8
+        Me.GroupBox1.TabStop = False
+        '
+        'BarcodeProfessional1
+        '
+        Me.BarcodeProfessional1.AutoSize = False
+        Me.BarcodeProfessional1.BackColor = System.Drawing.Color.White
+        Me.BarcodeProfessional1.BarcodePadding = New Neodynamic.WinControls.BarcodeProfessional.Margin(0R, 0R, 0R, 0R)
+        Me.BarcodeProfessional1.BarHeight = 0.5R
+        Me.BarcodeProfessional1.BarRatio = 4R
+        Me.BarcodeProfessional1.BarWidth = 0.020416666666666666R
+        Me.BarcodeProfessional1.Code = ""
+        Me.BarcodeProfessional1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarcodeProfessional1.Location = New System.Drawing.Point(6, 11)
+        Me.BarcodeProfessional1.Name = "BarcodeProfessional1"
+        Me.BarcodeProfessional1.QuietZoneWidth = 0.1R
+        Me.BarcodeProfessional1.Size = New System.Drawing.Size(373, 55)
+        Me.BarcodeProfessional1.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
+        Me.BarcodeProfessional1.TabIndex = 2
+        Me.BarcodeProfessional1.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'LabelSolretorCodBarSSCC
+        '
+        Me.LabelSolretorCodBarSSCC.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorCodBarSSCC.Location = New System.Drawing.Point(6, 68)
+        Me.LabelSolretorCodBarSSCC.Name = "LabelSolretorCodBarSSCC"
+        Me.LabelSolretorCodBarSSCC.Size = New System.Drawing.Size(373, 18)
+        Me.LabelSolretorCodBarSSCC.TabIndex = 1
+        Me.LabelSolretorCodBarSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox6
         '
@@ -342,7 +383,7 @@ Partial Class FormSolretor9Etiqueta2
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(401, 458)
+        Me.ClientSize = New System.Drawing.Size(401, 549)
         Me.Controls.Add(Me.Panel2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "FormSolretor9Etiqueta2"
@@ -380,4 +421,7 @@ Partial Class FormSolretor9Etiqueta2
     Friend WithEvents LabelEtiqCXEstado As System.Windows.Forms.Label
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents BarcodeProfessional4 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents BarcodeProfessional1 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents LabelSolretorCodBarSSCC As System.Windows.Forms.Label
 End Class

@@ -23,6 +23,28 @@ Partial Class FormSolretor9Etiqueta3
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormSolretor9Etiqueta3))
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.LabelDescricaoArtigo = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.LabelClasse = New System.Windows.Forms.Label()
+        Me.LabelCategoria = New System.Windows.Forms.Label()
+        Me.LabelTipo = New System.Windows.Forms.Label()
+        Me.LabelDataValidade = New System.Windows.Forms.Label()
+        Me.LabelSolretorGTIN = New System.Windows.Forms.Label()
+        Me.LabelSolretorLote = New System.Windows.Forms.Label()
+        Me.LabelQuantidadeOvos = New System.Windows.Forms.Label()
+        Me.LabelSolretorSSCC = New System.Windows.Forms.Label()
+        Me.BarcodeProfessional3 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
+        Me.BarcodeProfessional2 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
+        Me.BarcodeProfessional1 = New Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
         Me.LabelEtiqRotDescArtigo = New System.Windows.Forms.Label()
@@ -54,6 +76,250 @@ Partial Class FormSolretor9Etiqueta3
         Me.PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToPrinter
         Me.PrintForm1.PrinterSettings = CType(resources.GetObject("PrintForm1.PrinterSettings"), System.Drawing.Printing.PrinterSettings)
         Me.PrintForm1.PrintFileName = Nothing
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.Controls.Add(Me.GroupBox2)
+        Me.Panel1.Controls.Add(Me.GroupBox1)
+        Me.Panel1.Location = New System.Drawing.Point(4, 178)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(385, 290)
+        Me.Panel1.TabIndex = 25
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.LabelDescricaoArtigo)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.Label8)
+        Me.GroupBox1.Controls.Add(Me.Label9)
+        Me.GroupBox1.Controls.Add(Me.LabelClasse)
+        Me.GroupBox1.Controls.Add(Me.LabelCategoria)
+        Me.GroupBox1.Controls.Add(Me.LabelTipo)
+        Me.GroupBox1.Controls.Add(Me.LabelDataValidade)
+        Me.GroupBox1.Controls.Add(Me.LabelSolretorGTIN)
+        Me.GroupBox1.Controls.Add(Me.LabelSolretorLote)
+        Me.GroupBox1.Controls.Add(Me.LabelQuantidadeOvos)
+        Me.GroupBox1.Location = New System.Drawing.Point(5, 3)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(375, 120)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        '
+        'LabelDescricaoArtigo
+        '
+        Me.LabelDescricaoArtigo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelDescricaoArtigo.Location = New System.Drawing.Point(6, 12)
+        Me.LabelDescricaoArtigo.Name = "LabelDescricaoArtigo"
+        Me.LabelDescricaoArtigo.Size = New System.Drawing.Size(363, 18)
+        Me.LabelDescricaoArtigo.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(6, 34)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(70, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Classe:"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(6, 52)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(70, 13)
+        Me.Label4.TabIndex = 0
+        Me.Label4.Text = "Categoria:"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(6, 70)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(70, 13)
+        Me.Label5.TabIndex = 0
+        Me.Label5.Text = "Tipo:"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(190, 34)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(70, 13)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = "Validade:"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(190, 52)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(70, 13)
+        Me.Label7.TabIndex = 0
+        Me.Label7.Text = "GTIN:"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(190, 70)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(70, 13)
+        Me.Label8.TabIndex = 0
+        Me.Label8.Text = "Lote:"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(6, 94)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(70, 13)
+        Me.Label9.TabIndex = 0
+        Me.Label9.Text = "Qtd. Ovos:"
+        '
+        'LabelClasse
+        '
+        Me.LabelClasse.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelClasse.Location = New System.Drawing.Point(80, 34)
+        Me.LabelClasse.Name = "LabelClasse"
+        Me.LabelClasse.Size = New System.Drawing.Size(100, 13)
+        Me.LabelClasse.TabIndex = 0
+        '
+        'LabelCategoria
+        '
+        Me.LabelCategoria.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelCategoria.Location = New System.Drawing.Point(80, 52)
+        Me.LabelCategoria.Name = "LabelCategoria"
+        Me.LabelCategoria.Size = New System.Drawing.Size(100, 13)
+        Me.LabelCategoria.TabIndex = 0
+        '
+        'LabelTipo
+        '
+        Me.LabelTipo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelTipo.Location = New System.Drawing.Point(80, 70)
+        Me.LabelTipo.Name = "LabelTipo"
+        Me.LabelTipo.Size = New System.Drawing.Size(100, 13)
+        Me.LabelTipo.TabIndex = 0
+        '
+        'LabelDataValidade
+        '
+        Me.LabelDataValidade.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelDataValidade.Location = New System.Drawing.Point(255, 34)
+        Me.LabelDataValidade.Name = "LabelDataValidade"
+        Me.LabelDataValidade.Size = New System.Drawing.Size(114, 13)
+        Me.LabelDataValidade.TabIndex = 0
+        '
+        'LabelSolretorGTIN
+        '
+        Me.LabelSolretorGTIN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorGTIN.Location = New System.Drawing.Point(255, 52)
+        Me.LabelSolretorGTIN.Name = "LabelSolretorGTIN"
+        Me.LabelSolretorGTIN.Size = New System.Drawing.Size(114, 13)
+        Me.LabelSolretorGTIN.TabIndex = 0
+        '
+        'LabelSolretorLote
+        '
+        Me.LabelSolretorLote.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorLote.Location = New System.Drawing.Point(255, 70)
+        Me.LabelSolretorLote.Name = "LabelSolretorLote"
+        Me.LabelSolretorLote.Size = New System.Drawing.Size(114, 13)
+        Me.LabelSolretorLote.TabIndex = 0
+        '
+        'LabelQuantidadeOvos
+        '
+        Me.LabelQuantidadeOvos.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelQuantidadeOvos.Location = New System.Drawing.Point(80, 90)
+        Me.LabelQuantidadeOvos.Name = "LabelQuantidadeOvos"
+        Me.LabelQuantidadeOvos.Size = New System.Drawing.Size(150, 24)
+        Me.LabelQuantidadeOvos.TabIndex = 0
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.LabelSolretorSSCC)
+        Me.GroupBox2.Controls.Add(Me.BarcodeProfessional3)
+        Me.GroupBox2.Controls.Add(Me.BarcodeProfessional2)
+        Me.GroupBox2.Controls.Add(Me.BarcodeProfessional1)
+        Me.GroupBox2.Location = New System.Drawing.Point(5, 126)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(375, 160)
+        Me.GroupBox2.TabIndex = 1
+        Me.GroupBox2.TabStop = False
+        '
+        'LabelSolretorSSCC
+        '
+        Me.LabelSolretorSSCC.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSolretorSSCC.Location = New System.Drawing.Point(6, 140)
+        Me.LabelSolretorSSCC.Name = "LabelSolretorSSCC"
+        Me.LabelSolretorSSCC.Size = New System.Drawing.Size(363, 16)
+        Me.LabelSolretorSSCC.TabIndex = 0
+        Me.LabelSolretorSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'BarcodeProfessional3
+        '
+        Me.BarcodeProfessional3.AutoSize = False
+        Me.BarcodeProfessional3.BackColor = System.Drawing.Color.White
+        Me.BarcodeProfessional3.BarcodePadding = New Neodynamic.WinControls.BarcodeProfessional.Margin(0R, 0R, 0R, 0R)
+        Me.BarcodeProfessional3.BarHeight = 0.5R
+        Me.BarcodeProfessional3.BarRatio = 4R
+        Me.BarcodeProfessional3.BarWidth = 0.020416666666666666R
+        Me.BarcodeProfessional3.Code = ""
+        Me.BarcodeProfessional3.DisplayCode = True
+        Me.BarcodeProfessional3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarcodeProfessional3.Location = New System.Drawing.Point(6, 11)
+        Me.BarcodeProfessional3.Name = "BarcodeProfessional3"
+        Me.BarcodeProfessional3.QuietZoneWidth = 0.1R
+        Me.BarcodeProfessional3.Size = New System.Drawing.Size(363, 40)
+        Me.BarcodeProfessional3.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
+        Me.BarcodeProfessional3.TabIndex = 0
+        Me.BarcodeProfessional3.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'BarcodeProfessional2
+        '
+        Me.BarcodeProfessional2.AutoSize = False
+        Me.BarcodeProfessional2.BackColor = System.Drawing.Color.White
+        Me.BarcodeProfessional2.BarcodePadding = New Neodynamic.WinControls.BarcodeProfessional.Margin(0R, 0R, 0R, 0R)
+        Me.BarcodeProfessional2.BarHeight = 0.5R
+        Me.BarcodeProfessional2.BarRatio = 4R
+        Me.BarcodeProfessional2.BarWidth = 0.020416666666666666R
+        Me.BarcodeProfessional2.Code = ""
+        Me.BarcodeProfessional2.DisplayCode = True
+        Me.BarcodeProfessional2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarcodeProfessional2.Location = New System.Drawing.Point(6, 55)
+        Me.BarcodeProfessional2.Name = "BarcodeProfessional2"
+        Me.BarcodeProfessional2.QuietZoneWidth = 0.1R
+        Me.BarcodeProfessional2.Size = New System.Drawing.Size(363, 40)
+        Me.BarcodeProfessional2.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
+        Me.BarcodeProfessional2.TabIndex = 0
+        Me.BarcodeProfessional2.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        '
+        'BarcodeProfessional1
+        '
+        Me.BarcodeProfessional1.AutoSize = False
+        Me.BarcodeProfessional1.BackColor = System.Drawing.Color.White
+        Me.BarcodeProfessional1.BarcodePadding = New Neodynamic.WinControls.BarcodeProfessional.Margin(0R, 0R, 0R, 0R)
+        Me.BarcodeProfessional1.BarHeight = 0.5R
+        Me.BarcodeProfessional1.BarRatio = 4R
+        Me.BarcodeProfessional1.BarWidth = 0.020416666666666666R
+        Me.BarcodeProfessional1.Code = ""
+        Me.BarcodeProfessional1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarcodeProfessional1.Location = New System.Drawing.Point(6, 99)
+        Me.BarcodeProfessional1.Name = "BarcodeProfessional1"
+        Me.BarcodeProfessional1.QuietZoneWidth = 0.1R
+        Me.BarcodeProfessional1.Size = New System.Drawing.Size(363, 40)
+        Me.BarcodeProfessional1.Symbology = CType(85, Neodynamic.WinControls.BarcodeProfessional.Symbology)
+        Me.BarcodeProfessional1.TabIndex = 0
+        Me.BarcodeProfessional1.TextFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
         'Panel2
         '
@@ -314,7 +580,8 @@ Partial Class FormSolretor9Etiqueta3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(392, 180)
+        Me.ClientSize = New System.Drawing.Size(392, 472)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Panel2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "FormSolretor9Etiqueta3"
@@ -348,4 +615,26 @@ Partial Class FormSolretor9Etiqueta3
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents LabelEtiqRotNCxTotal As System.Windows.Forms.Label
     Friend WithEvents LabelEtiqRotDescArtigo As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelDescricaoArtigo As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents LabelClasse As System.Windows.Forms.Label
+    Friend WithEvents LabelCategoria As System.Windows.Forms.Label
+    Friend WithEvents LabelTipo As System.Windows.Forms.Label
+    Friend WithEvents LabelDataValidade As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorGTIN As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorLote As System.Windows.Forms.Label
+    Friend WithEvents LabelQuantidadeOvos As System.Windows.Forms.Label
+    Friend WithEvents LabelSolretorSSCC As System.Windows.Forms.Label
+    Friend WithEvents BarcodeProfessional3 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents BarcodeProfessional2 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
+    Friend WithEvents BarcodeProfessional1 As Neodynamic.WinControls.BarcodeProfessional.BarcodeProfessional
 End Class

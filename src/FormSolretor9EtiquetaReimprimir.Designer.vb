@@ -62,6 +62,7 @@ Partial Class FormSolretor9EtiquetaReimprimir
         Me.Timeretiquetapequena = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.lblForn = New System.Windows.Forms.Label()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -490,6 +491,15 @@ Partial Class FormSolretor9EtiquetaReimprimir
         Me.CheckBox1.Text = "Retirar nome empresa do rótulo"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
+        'lblForn
+        '
+        Me.lblForn.AutoSize = True
+        Me.lblForn.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblForn.Location = New System.Drawing.Point(12, 92)
+        Me.lblForn.Name = "lblForn"
+        Me.lblForn.Size = New System.Drawing.Size(0, 13)
+        Me.lblForn.TabIndex = 20
+        '
         'FormSolretor9EtiquetaReimprimir
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
@@ -497,6 +507,7 @@ Partial Class FormSolretor9EtiquetaReimprimir
         Me.BackColor = System.Drawing.Color.Silver
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(425, 598)
+        Me.Controls.Add(Me.lblForn)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.ButtonCancelar)
         Me.Controls.Add(Me.ButtonReimprime)
@@ -560,4 +571,5 @@ Partial Class FormSolretor9EtiquetaReimprimir
     Friend WithEvents LabelSolretorArtigoNaoConforme As System.Windows.Forms.Label
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents lblForn As System.Windows.Forms.Label
 End Class
