@@ -363,11 +363,11 @@ Public Class FormSolretorArtigos
             strGTIN(I) = DataGridViewGTIN.Item("GTIN", I).Value
             strQtdCX(I) = DataGridViewGTIN.Item("QtdCx", I).Value
             strQtdPal(I) = DataGridViewGTIN.Item("QtdPal", I).Value
-            intID(I) = DataGridViewGTIN.Item("ID", I).Value
+            intID(I) = DataGridViewGTIN.Item("Id", I).Value
             ' Rows loaded from the database carry their IntId in the hidden Id column. Rows typed
             ' in by the user have an empty Id, which does not compare greater than 0, so they are
             ' inserted.
-            If DataGridViewGTIN.Item("ID", I).Value > 0 Then
+            If DataGridViewGTIN.Item("Id", I).Value > 0 Then
                 'Esta na BD tem q fazer Update
 
                 Try

@@ -1,12 +1,56 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' Labels and printing (J7 printer choice, J9 articles, J10 palletising, J11 reprint).
+' J7 printer choice, J9 articles and GTINs, J10 palletising labels, J11 SSCC lookup and reprint.
 Public Class EtiquetasTests
 
     Private Shared Function Corre(alvo As Object, metodo As String, ParamArray args As Object()) As Object
         Return alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
     End Function
+
+    Private Shared Sub Clica(alvo As Object, metodo As String)
+        Corre(alvo, metodo, Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Valor(sql As String, ParamArray valores As Object()) As Object
+        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
+            conn.Open()
+            Dim cmd As New SqlCommand(sql, conn)
+            For i = 0 To valores.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, valores(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Digito(corpo As String) As Integer
+        Dim d As Integer
+        Call New obj_SolretorMovSSCC().calculaCheckDiditSSCC(corpo, d)
+        Return d
+    End Function
+
+    ' The number of the last job the PDF queue finished.
+    Private Shared Function Impressos() As Integer
+        Dim p = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return Text.RegularExpressions.Regex.Matches(p.StandardOutput.ReadToEnd(), "PDF-(\d+)").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value)).DefaultIfEmpty(0).Max()
+    End Function
+
+    Private Shared Sub EsperaImpressos(n As Integer)
+        For i = 1 To 100
+            If Impressos() >= n Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(Impressos() >= n)
+    End Sub
+
+    ' The article and GTIN the palletising tests label.
+    Private Shared Sub Artigo(codigo As String, gtin As String)
+        TestDb.Liga()
+        Valor("INSERT INTO USR_Solretor2_T2019_Artigos (StrCodigo, StrDescricao, StrCodInt, StrEAN13) VALUES (@p0, 'Ovos classe L', 'INT-7', '5601234000017')", codigo)
+        Valor("INSERT INTO USR_Solretor2_T2020_GTIN (StrCodArtigo, StrGTIN, FltQtdCX, FltQtdPalete) VALUES (@p0, @p1, 12, 40)", codigo, gtin)
+        Class_SolretorGlobais.CodPaisEAN = "560" : Class_SolretorGlobais.CodRegCodipor = "1234"
+    End Sub
 
     <Fact>
     Public Sub EscolhaDeImpressoraListaAsDoCupsEGuardaAEscolha()
@@ -19,12 +63,134 @@ Public Class EtiquetasTests
                                     nomes.AddRange(botoes.Select(Function(b) b.Text))
                                     botoes.First(Function(b) b.Text = "PDF").PerformClick()
                                 End Sub
-        Corre(New FormSolretor0Principal, "SelecionarImpressoraToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+        Clica(New FormSolretor0Principal, "SelecionarImpressoraToolStripMenuItem_Click")
 
         Assert.Contains("PDF", nomes)
         Dim guardada As String = ""
         reg.Consulta("PrintDefault", guardada)
         Assert.Equal("PDF", guardada)
         Assert.Contains("PDF", Process.Start(New ProcessStartInfo("lpstat", "-d") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd())
+    End Sub
+
+    <Fact>
+    Public Sub ArtigoNovoComGtinEditaNavegaRecusaEan13CurtoEEliminaSemApagar()
+        TestDb.Liga()
+        Dim f As New FormSolretorArtigos
+        f.TextBoxSolretorArtigoCodigo.Text = "OV-J9"
+        f.TextBoxSolretorArtigoDescricao.Text = "Ovos J9"
+        f.TextBoxSolretorArtigoEAN13.Text = "5601234000024"
+        f.LimpaGrelhaGTIN()
+        f.DataGridViewGTIN.Rows.Add(Nothing, "15601234000021", 6, 120)
+        Clica(f, "Button4_Click")
+        Dim id = CInt(Valor("SELECT MAX(IntId) FROM USR_Solretor2_T2019_Artigos WHERE StrCodigo = 'OV-J9'"))
+        Assert.Equal(120.0, CDbl(Valor("SELECT FltQtdPalete FROM USR_Solretor2_T2020_GTIN WHERE StrCodArtigo = 'OV-J9'")))
+
+        Clica(f, "Button7_Click")
+        Assert.Equal("OV-J9", f.TextBoxSolretorArtigoCodigo.Text)
+        Assert.Equal("15601234000021", f.DataGridViewGTIN.Item("GTIN", 0).Value)
+        f.TextBoxSolretorArtigoDescricao.Text = "Ovos J9 editado"
+        Clica(f, "Button4_Click")
+        Assert.Equal("Ovos J9 editado", Valor("SELECT StrDescricao FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
+        Clica(f, "Button6_Click")
+        Assert.Equal(CInt(Valor("SELECT MIN(IntId) FROM USR_Solretor2_T2019_Artigos WHERE BitEliminado IS NULL")), CInt(f.TextBoxSolretorArtigoID.Text))
+
+        Clica(f, "Button7_Click")
+        f.TextBoxSolretorArtigoEAN13.Text = "560123400002"
+        f.TextBoxSolretorArtigoDescricao.Text = "não gravar"
+        Using d As New Dialogos
+            Clica(f, "Button4_Click")
+            Assert.Single(d.Titulos)
+        End Using
+        Assert.Equal("5601234000024", Valor("SELECT StrEAN13 FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
+
+        Using d As New Dialogos
+            Clica(f, "ButtonSolretorEliminaArtigo_Click")
+        End Using
+        Assert.True(CBool(Valor("SELECT BitEliminado FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id)))
+        Clica(f, "Button7_Click")
+        Assert.NotEqual("OV-J9", f.TextBoxSolretorArtigoCodigo.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PaletizacaoImprimeDuasEtiquetasDePaleteCadaUmaComOSeuSscc()
+        Artigo("OV-J10", "05601234000014")
+        Class_SolretorGlobais.GlobalUtilizador = "paletes"
+        Dim f As New FormSolretor3CriaEtiquetas
+        f.ComboBoxSolretorEtiquetaCodArt.Text = "OV-J10"
+        Corre(f, "CarregaArtigo")
+        f.Controls.Find("ComboBoxSolretorEtiquetaGTIN", True)(0).Text = "05601234000014"
+        Corre(f, "CarregaGTIN")
+        f.ComboBoxSolretorEtiquetaLote.Text = "L2601"
+        f.DateTimePickerSolretorEtiqueta.Value = Now.AddDays(28)
+        f.TextBoxEtiq1QtdPal.Text = "40"
+        f.TextBoxSolretorRequisicao.Text = "R77"
+        f.TextBoxSolretorEtiqNomeCliente.Text = "Cliente J10"
+        f.TextBoxEtiq1QtdSSCC.Text = "2"
+        Clica(f, "ButtonPal_Click")
+        Dim antes = Impressos()
+        Dim codigos As New List(Of String)
+        Using d As New Dialogos
+            Clica(f, "ButtonSolretorEtiquetaPrint_Click")
+            For i = 1 To 10
+                If Not f.TimerEtiquetasMultiplas.Enabled Then Exit For
+                Clica(f, "TimerEtiquetasMultiplas_Tick")
+                If f.TimerPrintEtiq1.Enabled Then
+                    Dim etiqueta = Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta1
+                    Assert.Equal("L2601", etiqueta.LabelSolretorLote.Text)
+                    Assert.Equal("00" & f.LabelScrEtiq1SSCC.Text, etiqueta.BarcodeProfessional1.Code)
+                    codigos.Add(etiqueta.LabelSolretorSSCC.Text)
+                    Clica(f, "TimerPrint_Tick")
+                End If
+            Next
+            Assert.Empty(d.Titulos)
+        End Using
+
+        Assert.False(f.TimerEtiquetasMultiplas.Enabled)
+        Assert.Equal(2, codigos.Distinct().Count())
+        For Each sscc In codigos
+            Assert.Matches("^35601234\d{10}$", sscc)
+            Assert.Equal(Digito(sscc.Substring(0, 17)).ToString(), sscc.Substring(17))
+            Assert.Equal("OV-J10", Valor("SELECT strM2003ArtigoCodigo FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
+            Assert.Equal(40.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)))
+        Next
+        EsperaImpressos(antes + 2)
+    End Sub
+
+    <Fact>
+    Public Sub ReimpressaoEncontraOSsccGuardadoEImprimeAEtiquetaGrande()
+        Artigo("OV-J11", "05601234000038")
+        Dim sscc As String = ""
+        Call New obj_SolretorMovSSCC().NovoSSCC("OV-J11", "Ovos J11", 0, Format(Now, "MM-dd-yyyy HH:mm:ss"), sscc, "05601234000038", "", "", "", "L11", "", "", "", "261231", "", "12-31-2026 00:00:00", "", "", "00", "", "", 40, "", "", "", "", "", "", 480, "", "R11", "", "", "", "", "", 40, 0, 40, 480, 12, 1, 1, 0, Format(Now, "MM-dd-yyyy HH:mm:ss"), "reimpressao", False, "", "", "", "", False, "1", "")
+        Dim id = CInt(Valor("SELECT intM2003IdCabSSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
+        Dim corpo = "35601234" & id.ToString("000000000")
+        Assert.Equal(corpo & Digito(corpo), sscc)
+
+        Dim f As New FormSolretor9EtiquetaReimprimir
+        f.TextBoxSolretorSSCCConsulta.Text = sscc
+        Assert.Equal("OV-J11", f.LabelSolretorCodArtigo.Text)
+        Assert.Equal("L11", f.LabelSolretorLote.Text)
+        Assert.Equal("261231", f.LabelSolretorDataValidade.Text)
+        Assert.Equal("40", f.LabelSolretorQtd.Text)
+        Assert.Equal(sscc, f.LabelSolretorCodBarSSCC.Text)
+
+        Dim antes = Impressos()
+        Dim responde As New Timer With {.Interval = 100}
+        AddHandler responde.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(m) m.Modal).ToList().ForEach(Sub(m) m.DialogResult = DialogResult.No)
+        responde.Start()
+        Clica(f, "ButtonReimprime_Click")
+        responde.Stop()
+        Dim etiqueta = Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta1
+        Assert.Equal("Ê00" & sscc, etiqueta.BarcodeProfessional1.Code)
+        Assert.Equal("OV-J11", etiqueta.LabelSolretorCodArtigo.Text)
+        Assert.True(f.TimerPrint.Enabled)
+        Clica(f, "TimerPrint_Tick")
+        EsperaImpressos(antes + 1)
+    End Sub
+
+    <Fact>
+    Public Sub DigitoDeControloDoSsccSegueOGs1()
+        Assert.Equal(9, Digito("37610425002123456"))
+        Assert.Equal(7, Digito("35601234000000001"))
+        Assert.Equal(0, Digito("00000000000000000"))
     End Sub
 End Class
