@@ -84,7 +84,7 @@ Partial Class FormSolretor9Etiqueta1
         '
         Me.LabelSSCC.AutoSize = True
         Me.LabelSSCC.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSSCC.Location = New System.Drawing.Point(186, 137)
+        Me.LabelSSCC.Location = New System.Drawing.Point(176, 137)
         Me.LabelSSCC.Name = "LabelSSCC"
         Me.LabelSSCC.Size = New System.Drawing.Size(43, 13)
         Me.LabelSSCC.TabIndex = 1
@@ -95,9 +95,9 @@ Partial Class FormSolretor9Etiqueta1
         '
         Me.LabelSolretorSSCC.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelSolretorSSCC.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.LabelSolretorSSCC.Location = New System.Drawing.Point(235, 137)
+        Me.LabelSolretorSSCC.Location = New System.Drawing.Point(215, 137)
         Me.LabelSolretorSSCC.Name = "LabelSolretorSSCC"
-        Me.LabelSolretorSSCC.Size = New System.Drawing.Size(136, 14)
+        Me.LabelSolretorSSCC.Size = New System.Drawing.Size(156, 14)
         Me.LabelSolretorSSCC.TabIndex = 1
         Me.LabelSolretorSSCC.Text = " 560123456789123456789"
         Me.LabelSolretorSSCC.TextAlign = System.Drawing.ContentAlignment.MiddleRight

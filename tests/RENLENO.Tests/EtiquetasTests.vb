@@ -111,8 +111,28 @@ Public Class EtiquetasTests
         Assert.NotEqual("OV-J9", f.TextBoxSolretorArtigoCodigo.Text)
     End Sub
 
+    ' Runs one print order through the form's timer, tick by tick, printing each label the form shows; gives what each label read.
+    Private Shared Function Lote(f As FormSolretor3CriaEtiquetas, leitura As Func(Of String)) As List(Of String)
+        Dim lidos As New List(Of String)
+        Dim impressao As New Dictionary(Of Timer, String) From {{f.TimerPrintEtiq1, "TimerPrint_Tick"}, {f.TimerPrintEtiq2, "Timeretiquetapequena_Tick"}, {f.TimerPrintEtiq3, "TimerPrintEtiq3_Tick"}}
+        Using d As New Dialogos
+            Clica(f, "ButtonSolretorEtiquetaPrint_Click")
+            For i = 1 To 20
+                If Not f.TimerEtiquetasMultiplas.Enabled Then Exit For
+                Clica(f, "TimerEtiquetasMultiplas_Tick")
+                For Each t In impressao.Where(Function(k) k.Key.Enabled).ToList()
+                    lidos.Add(leitura())
+                    Clica(f, t.Value)
+                Next
+            Next
+            Assert.Empty(d.Titulos)
+        End Using
+        Assert.False(f.TimerEtiquetasMultiplas.Enabled)
+        Return lidos
+    End Function
+
     <Fact>
-    Public Sub PaletizacaoImprimeDuasEtiquetasDePaleteCadaUmaComOSeuSscc()
+    Public Sub PaletizacaoImprimePaletesComSsccCaixasERotulosEmLote()
         Artigo("OV-J10", "05601234000014")
         Class_SolretorGlobais.GlobalUtilizador = "paletes"
         Dim f As New FormSolretor3CriaEtiquetas
@@ -126,34 +146,33 @@ Public Class EtiquetasTests
         f.TextBoxSolretorRequisicao.Text = "R77"
         f.TextBoxSolretorEtiqNomeCliente.Text = "Cliente J10"
         f.TextBoxEtiq1QtdSSCC.Text = "2"
-        Clica(f, "ButtonPal_Click")
         Dim antes = Impressos()
-        Dim codigos As New List(Of String)
-        Using d As New Dialogos
-            Clica(f, "ButtonSolretorEtiquetaPrint_Click")
-            For i = 1 To 10
-                If Not f.TimerEtiquetasMultiplas.Enabled Then Exit For
-                Clica(f, "TimerEtiquetasMultiplas_Tick")
-                If f.TimerPrintEtiq1.Enabled Then
-                    Dim etiqueta = Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta1
-                    Assert.Equal("L2601", etiqueta.LabelSolretorLote.Text)
-                    Assert.Equal("00" & f.LabelScrEtiq1SSCC.Text, etiqueta.BarcodeProfessional1.Code)
-                    codigos.Add(etiqueta.LabelSolretorSSCC.Text)
-                    Clica(f, "TimerPrint_Tick")
-                End If
-            Next
-            Assert.Empty(d.Titulos)
-        End Using
+        Dim forms = Global.RENLENO.My.MyProject.Forms
 
-        Assert.False(f.TimerEtiquetasMultiplas.Enabled)
-        Assert.Equal(2, codigos.Distinct().Count())
-        For Each sscc In codigos
+        Clica(f, "ButtonPal_Click")
+        Dim paletes = Lote(f, Function() forms.FormSolretor9Etiqueta1.LabelSolretorSSCC.Text & " " & forms.FormSolretor9Etiqueta1.BarcodeProfessional1.Code & " " & forms.FormSolretor9Etiqueta1.LabelSolretorLote.Text)
+        Assert.Equal(2, paletes.Distinct().Count())
+        For Each lida In paletes
+            Dim sscc = lida.Split(" "c)(0)
+            Assert.Equal(sscc & " 00" & sscc & " L2601", lida)
             Assert.Matches("^35601234\d{10}$", sscc)
             Assert.Equal(Digito(sscc.Substring(0, 17)).ToString(), sscc.Substring(17))
             Assert.Equal("OV-J10", Valor("SELECT strM2003ArtigoCodigo FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
             Assert.Equal(40.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)))
         Next
-        EsperaImpressos(antes + 2)
+
+        Clica(f, "ButtonCx_Click")
+        f.TextBoxEtiq2QtdPorCX.Text = "12"
+        f.TextBoxEtiq2CXQtdCx.Text = "2"
+        Dim caixa = "Ê0105601234000014Ê2000Ê10L2601Ê15" & Format(f.DateTimePickerSolretorEtiqueta.Value, "yyMMdd")
+        Assert.Equal({caixa, caixa}, Lote(f, Function() forms.FormSolretor9Etiqueta2.BarcodeProfessional4.Code))
+
+        Clica(f, "ButtonEtiqPequena_Click")
+        f.TextBoxEtiq3Qtd.Text = "12"
+        f.TextBoxEtiq3NCx.Text = "1"
+        f.TextBoxEtiq3QtdCaixas.Text = "2"
+        Assert.Equal({"1 / 2", "2 / 2"}, Lote(f, Function() forms.FormSolretor9Etiqueta3.LabelEtiqRotNCx.Text & " / " & forms.FormSolretor9Etiqueta3.LabelEtiqRotNCxTotal.Text))
+        EsperaImpressos(antes + 6)
     End Sub
 
     <Fact>
