@@ -411,7 +411,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub StocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Consulta_Stocks.Click, Arm_ConsultaStocks.Click
-
+        FormSolretorConsultaStock.MdiParent = Me
+        FormSolretorConsultaStock.Show()
+        FormSolretorConsultaStock.BringToFront()
     End Sub
 
     Private Sub DataGridToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_DataGrid.Click
@@ -431,7 +433,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub TransferenciasArmazemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Arm_TransferenciasArmazem.Click, Botao_Tranf_Armazem.Click
-
+        FormSolretor2TranfArmazem.MdiParent = Me
+        FormSolretor2TranfArmazem.Show()
+        FormSolretor2TranfArmazem.BringToFront()
     End Sub
     Private Sub SelecionarImpressoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_SelectImpressora.Click, Botao_Print_Select.Click
 

@@ -446,6 +446,49 @@ Partial Public Class FormSolretor1AcertosStock
 
     End Sub
 
+    ''' <summary>
+    ''' True when the count is above the ERP stock, so the correction is an entry.
+    ''' </summary>
+    Private Function VerificaEntrada_OU_Saida(ByVal stockErp As Double, ByVal contagem As Double) As Boolean
+        Return contagem > stockErp
+    End Function
+
+    ''' <summary>
+    ''' Be-Trace stock of the lot in the warehouse: the pallets (sscc is one of them) that are not
+    ''' eliminated.
+    ''' </summary>
+    Private Sub QuantidaByLote(ByVal sscc As String, ByVal artigo As String, ByVal lote As String, ByRef qtd As Double, ByVal armazem As String)
+        Using ligacao As New SqlConnection(conecçao)
+            ligacao.Open()
+            Dim c As New SqlCommand("SELECT SUM(fltM2003QtdActual) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = @artigo AND strM2003IA_10_Lote = @lote AND strCodArmazem = @armazem AND bitM2003Eliminado IS NULL", ligacao)
+            c.Parameters.AddWithValue("@artigo", artigo)
+            c.Parameters.AddWithValue("@lote", lote)
+            c.Parameters.AddWithValue("@armazem", armazem)
+            Dim v As Object = c.ExecuteScalar()
+            qtd = If(v Is Nothing OrElse IsDBNull(v), 0, Math.Round(v, numCasasDecimais))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' ERP entry (goods receipt) of the surplus in tbQtdERP for the article, lot and warehouse on
+    ''' screen; numDocErp gets its number, ErrorGravaDocErp the reason it failed.
+    ''' </summary>
+    Private Sub EntradaProdutoAcabado(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByVal DescMov As String)
+        If Not objERP.MovimentoStockERP(True, lbArtigo.Text, lbLote.Text, lbArm.Text, Convert.ToDouble(tbQtdERP.Text), DescMov, "", numDocErp, ErrorGravaDocErp) Then
+            MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ERP exit (goods issue) of qtd for the article, lot and warehouse on screen, with the remarks
+    ''' obs, in the series named serie (the default one when empty).
+    ''' </summary>
+    Private Sub SaidaComponentesERP(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByVal qtd As String, ByVal obs As String, ByVal serie As String)
+        If Not objERP.MovimentoStockERP(False, lbArtigo.Text, lbLote.Text, lbArm.Text, Convert.ToDouble(qtd), obs, serie, numDocErp, ErrorGravaDocErp) Then
+            MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
+        End If
+    End Sub
+
 
     Private Sub btGuardar_Click(sender As System.Object, e As System.EventArgs) Handles btGuardar.Click
         ' Only a super user may post adjustments. A reason is required because it goes into the

@@ -85,7 +85,7 @@ Partial Public Class FormSolretor1Paletizacao1
         obj.NovoSSCCInsercaoStock(lbSolretorArtigo.Text, lbSolretorDescrArtigo.Text, 0, Format(Now, "MM-dd-yyyy HH:mm:ss"),
                                   lbSolretorGeral00SSCC.Text, lbSolretorGTIN.Text, lbSolretorEAM.Text, "", "", lbSolretorLote.Text, lbSolretorDataProducao.Text, lbSolretorDataProducao.Text, "", lbSolretorDataValidade.Text, "",
                                   lbSolretorDataValidade.Text, lbSolretorDataProducao.Text, "",
-                                  "", "", "", "", CDbl(qtd), "", "", "", "", "", "", "", "", "", "", "", "", Class_SolretorGlobais.CodPaisEAN, "1", qtd, 0, qtd, 0, 0, lbSolretorArmazem.Text, 0, 0, CDbl(peso), Format(Now, "MM-dd-yyyy HH:mm:ss"),
+                                  "", "", "", CDbl(qtd), "", "", "", "", "", "", "", "", "", "", "", "", Class_SolretorGlobais.CodPaisEAN, "1", qtd, 0, qtd, 0, 0, lbSolretorArmazem.Text, 0, 0, CDbl(peso), Format(Now, "MM-dd-yyyy HH:mm:ss"),
                                   Class_SolretorGlobais.GlobalUtilizador, False, "", "", "", "", False, "", "", ValidadeLote, lbSolretorCat.Text, lbSolretorCls.Text, 0, 0, 0, 0, 0, 0, DataPostura, 0,
                                   0, lbSolretorCx.Text, lbSolretorBase.Text, con, estadoTrans)
     End Sub

@@ -1178,9 +1178,9 @@ Public Class FormSolretorManuntencaoStock
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        FormSolretor1Paletizacao.MdiParent = FormSolretor0Principal
-        FormSolretor1Paletizacao.Show()
-        FormSolretor1Paletizacao.BringToFront()
+        FormSolretor1Paletizacao1.MdiParent = FormSolretor0Principal
+        FormSolretor1Paletizacao1.Show()
+        FormSolretor1Paletizacao1.BringToFront()
     End Sub
 
 

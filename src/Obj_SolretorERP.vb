@@ -84,6 +84,62 @@ Public Class Obj_SolretorERP
 
     End Sub
 
+    ''' <summary>
+    ''' Posts the ERP side of a pallet correction: QuantidadeAcerto of the article (Artigo) and lot
+    ''' (Lote) in the warehouse (Armazem) goes in with a goods receipt when tipoDoc is an entry
+    ''' document of a correction reason (USR_Solretor2_T2020_MotivosDeAcertoStock), out with a goods
+    ''' issue otherwise, in tipoDoc's series. FlagConcluido False means posted, numDocErp then
+    ''' holds the document number; True means it failed, with the reason in ErrorGravaDocErp.
+    ''' </summary>
+    Public Sub AcertosStockERP(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByRef FlagConcluido As Boolean, ByVal sscc As String, ByVal Artigo As String,
+                               ByVal QuantidadeAcerto As Double, ByVal Lote As String, ByVal Armazem As String, ByVal tipoDoc As String, ByVal modulo As String)
+        Dim entrada As Boolean
+        Using ligacao As New SqlConnection(conecçao)
+            ligacao.Open()
+            Dim c As New SqlCommand("SELECT COUNT(*) FROM USR_Solretor2_T2020_MotivosDeAcertoStock WHERE strT2020TipoDocEntrada = @tipo", ligacao)
+            c.Parameters.AddWithValue("@tipo", If(tipoDoc, ""))
+            entrada = CInt(c.ExecuteScalar()) > 0
+        End Using
+        FlagConcluido = Not MovimentoStockERP(entrada, Artigo, Lote, Armazem, QuantidadeAcerto, modulo & " - SSCC: " & sscc, tipoDoc, numDocErp, ErrorGravaDocErp)
+    End Sub
+
+    ''' <summary>
+    ''' One SAP goods receipt (entrada) or goods issue of qtd of an article, lot and warehouse, in the
+    ''' series named serie for this section, with the remarks obs and, when given, the reason code.
+    ''' Returns True when posted (numDoc = its DocNum), False with the reason in erro.
+    ''' </summary>
+    Public Function MovimentoStockERP(ByVal entrada As Boolean, ByVal artigo As String, ByVal lote As String, ByVal armazem As String, ByVal qtd As Double, ByVal obs As String,
+                                      ByVal serie As String, ByRef numDoc As String, ByRef erro As String, Optional ByVal motivo As String = "", Optional ByVal utilizador As String = "") As Boolean
+        Dim tipo As SAPbobsCOM.BoObjectTypes = If(entrada, SAPbobsCOM.BoObjectTypes.oInventoryGenEntry, SAPbobsCOM.BoObjectTypes.oInventoryGenExit)
+        Dim doc As SAPbobsCOM.Documents = oCompany.GetBusinessObject(tipo)
+        Dim numSerie As Integer
+        Dim objSAP As New Obj_SolretorSAP
+        objSAP.ProcuraSerie(secçao, serie, tipo, numSerie)
+        doc.Series = numSerie
+        doc.DocDate = Date.Today
+        doc.Comments = Left(obs, 254)
+        doc.UserFields.Fields.Item("U_MG_CodUser").Value = If(utilizador = "", GlobalUtilizador, utilizador)
+        doc.Lines.ItemCode = artigo
+        doc.Lines.WarehouseCode = armazem
+        doc.Lines.Quantity = Math.Round(qtd, 5)
+        If motivo <> "" Then doc.Lines.UserFields.Fields.Item("U_XX_Motivo").Value = motivo
+        doc.Lines.BatchNumbers.BatchNumber = UCase(lote)
+        doc.Lines.BatchNumbers.Quantity = Math.Round(qtd, 5)
+        If doc.Add() <> 0 Then
+            erro = oCompany.GetLastErrorDescription()
+            Return False
+        End If
+        Dim chave As String = String.Empty
+        oCompany.GetNewObjectCode(chave)
+        Using ligacao As New SqlConnection(conecçao)
+            ligacao.Open()
+            Dim c As New SqlCommand("SELECT DocNum FROM " & If(entrada, "OIGN", "OIGE") & " WHERE DocEntry = @doc", ligacao)
+            c.Parameters.AddWithValue("@doc", CInt(chave))
+            numDoc = CStr(c.ExecuteScalar())
+        End Using
+        Return True
+    End Function
+
 #End Region
 #End Region
 

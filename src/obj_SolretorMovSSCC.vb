@@ -635,9 +635,10 @@ Public Class obj_SolretorMovSSCC
 
     ''' <summary>
     ''' Same steps as eleminaSSCC, but using alteraQtdStockSSCCDesperdicio and with no Try, so
-    ''' database and e-mail errors reach the caller.
+    ''' database and e-mail errors reach the caller. Motivo goes into the alert e-mail; the user and
+    ''' module into the log.
     ''' </summary>
-    Public Sub eleminaSSCCDesperdicio(ByVal SSCC As String, ByVal GravaSAP As Boolean) 
+    Public Sub eleminaSSCCDesperdicio(ByVal SSCC As String, ByVal GravaSAP As Boolean, Optional ByVal Motivo As String = "", Optional ByVal Utilizador As String = "", Optional ByVal modulo As String = "")
 
         ' eliminas a quantidade do sscc
         ' No desperdicio nao guardamos no SAP mas qdo for efectuada uma elctrofusao é que tem que ir desfazer.
@@ -659,7 +660,7 @@ Public Class obj_SolretorMovSSCC
 
             Comand1.ExecuteNonQuery()
 
-            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
+            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, modulo & " " & Utilizador & ": " & Comand1.CommandText, False)
 
             Conn1.Close()
 
@@ -668,7 +669,7 @@ Public Class obj_SolretorMovSSCC
             Dim dadosmail As New Obj_EnviaEmails.ConfMail
             Obj_EnviaEmails.CarregaDadosEnvioMails()
             Obj_EnviaEmails.CarregaDestinatariosMail()
-            Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado por Desperdicio o SSCC: " & SSCC, "BE TRACE - ALERTA", Msg)
+            Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado por Desperdicio o SSCC: " & SSCC & vbNewLine & Motivo, "BE TRACE - ALERTA", Msg)
             If Msg = String.Empty Then
 
             Else
@@ -781,11 +782,20 @@ Public Class obj_SolretorMovSSCC
 
     End Sub
     ''' <summary>
-    ''' QtdValida is the new absolute quantity, not an amount to subtract. The header is updated
-    ''' only when QtdValida is strictly below the stored quantity: stored 50 with QtdValida 20 sets
-    ''' 20; QtdValida 50 or 60 writes nothing.
+    ''' The older four-argument form: the same change, never posted to SAP.
     ''' </summary>
     Public Sub alteraQtdStockSSCC(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
+        alteraQtdStockSSCC(SSCC, QtdValida, "", False, EtiDoc, "", modulo, GlobalUtilizador, GlobalUtilizadorNome)
+    End Sub
+
+    ''' <summary>
+    ''' QtdValida is the new absolute quantity, not an amount to subtract: stored 50 with QtdValida
+    ''' 20 sets 20. Nothing is written when the pallet is missing, QtdValida is negative or equal to
+    ''' the stored quantity. With GravaNoSAP the difference is first posted to SAP (goods issue when
+    ''' lowering, goods receipt when raising) with reason idMotivo, series EtiDoc and the remarks
+    ''' Motivo; if SAP refuses it, TemErro is set and the pallet is left as it was.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCC(ByVal SSCC As String, ByVal QtdValida As Double, ByVal idMotivo As String, GravaNoSAP As Boolean, ByVal EtiDoc As String, ByVal Motivo As String, ByVal modulo As String, ByVal Utilizador As String, ByVal UtilizadorNome As String)
 
         ' obtem a quntidade inicial da palete
         ' Calcula a nova quantidade na palete
@@ -817,8 +827,8 @@ Public Class obj_SolretorMovSSCC
 
             End Try
             Try
-                ' If the pallet is missing or the read fails, Qtd stays 0, so the check below
-                ' leaves without writing.
+                ' If the pallet is missing, Artigo stays empty and the check below leaves without
+                ' writing.
                 Qtd = Math.Round(reader1("fltM2003QtdActual"), 5)
             Catch ex As Exception
 
@@ -850,13 +860,20 @@ Public Class obj_SolretorMovSSCC
         ' Units follow the new quantity: 20 * 12 per box = 240, rounded to an Integer.
         QtdEmUnidades = QtdValida * EmUnidades
 
-        If NovaQtd > 0 Then ' Se não existir stock será negativo será necessário alertar
-        Else
+        If Artigo = "" Or QtdValida < 0 Or NovaQtd = 0 Then
             TemStock = False
             Exit Sub
         End If
 
         Dim ErroSAP As Boolean = False
+        If GravaNoSAP = True Then
+            Dim DocERP As String = String.Empty
+            ErroSAP = Not New Obj_SolretorERP().MovimentoStockERP(NovaQtd < 0, Artigo, strLote, Armazem, Math.Abs(NovaQtd), Motivo, UCase(EtiDoc), DocERP, StrErro, idMotivo, Utilizador)
+            If ErroSAP Then
+                TemErro = True
+                MsgBox("Erro ao gravar no SAP: " & StrErro, MsgBoxStyle.Critical, "SAP")
+            End If
+        End If
         If ErroSAP = False Then
 
             Dim Conn1 As New SqlConnection(conecçao)
@@ -876,7 +893,7 @@ Public Class obj_SolretorMovSSCC
 
             Comand1.ExecuteNonQuery()
 
-            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
+            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, modulo & ": " & Comand1.CommandText, False)
 
             Conn1.Close()
 
@@ -887,7 +904,153 @@ Public Class obj_SolretorMovSSCC
     End Sub
 
     ''' <summary>
-    ''' Same reads, rules and writes as alteraQtdStockSSCC.
+    ''' Quantity reserved on the pallets of the article and lot that are not eliminated (0 when
+    ''' there is none).
+    ''' </summary>
+    Public Sub ConsultaStockAExpedir(ByVal CodArtigo As String, ByVal Lote As String, ByRef StockAExpedir As Double)
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT SUM(fltM2003QtdReservada) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = @artigo AND strM2003IA_10_Lote = @lote AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@artigo", If(CodArtigo, ""))
+            cmd.Parameters.AddWithValue("@lote", If(Lote, ""))
+            Dim v As Object = cmd.ExecuteScalar()
+            StockAExpedir = If(v Is Nothing OrElse IsDBNull(v), 0, v)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Stock reconciliation on Be-Trace: the pallet takes the counted quantity Qtd, up or down.
+    ''' The ERP side is posted by the screen's own ERP adjustment, so nothing goes to SAP here.
+    ''' TemErro is set when the change is refused (see AcertaQtdSSCC).
+    ''' </summary>
+    Public Sub AcertosStockSSCC(ByVal SSCC As String, ByVal Qtd As Double, ByVal GravaSAP As Boolean, ByVal EtiDoc As String, ByVal DescMov As String)
+        TemErro = Not AcertaQtdSSCC(SSCC, Qtd, 0, DescMov, "", "", "")
+    End Sub
+
+    ''' <summary>
+    ''' Lowers the pallet to Qtd; FlagCorrecao comes back True, and nothing is written, when Qtd is
+    ''' above the pallet's quantity or negative, or the pallet is missing or eliminated. The
+    ''' pallet's article, lot and warehouse come back for the ERP document.
+    ''' </summary>
+    Public Sub AlteraQtdStockSSCCByAcertosNegativos(ByVal SSCC As String, ByVal Qtd As Double, ByRef Artigo As String, ByRef Lote As String, ByRef FlagCorrecao As Boolean, ByRef Armazem As String)
+        FlagCorrecao = Not AcertaQtdSSCC(SSCC, Qtd, -1, "Acerto negativo", Artigo, Lote, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Raises the pallet to Qtd; same results as AlteraQtdStockSSCCByAcertosNegativos, refused
+    ''' when Qtd is below the pallet's quantity.
+    ''' </summary>
+    Public Sub AlteraQtdStockSSCCByAcertosPositivos(ByVal SSCC As String, ByVal Qtd As Double, ByRef Artigo As String, ByRef Lote As String, ByRef FlagCorrecao As Boolean, ByRef Armazem As String)
+        FlagCorrecao = Not AcertaQtdSSCC(SSCC, Qtd, 1, "Acerto positivo", Artigo, Lote, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Sets both quantity columns, the GS1 quantity and the units of a pallet that is not
+    ''' eliminated to Qtd. Sentido -1 allows only lowering, 1 only raising, 0 both; a negative Qtd
+    ''' is never written. Returns False when nothing was written.
+    ''' </summary>
+    Private Function AcertaQtdSSCC(ByVal SSCC As String, ByVal Qtd As Double, ByVal Sentido As Integer, ByVal Descricao As String, ByRef Artigo As String, ByRef Lote As String, ByRef Armazem As String) As Boolean
+        Dim Actual As Double, UnCx As Integer
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT strM2003ArtigoCodigo, strM2003IA_10_Lote, strCodArmazem, fltM2003QtdActual, intM2003QtdUnCx FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@sscc", If(SSCC, ""))
+            Using rd As SqlDataReader = cmd.ExecuteReader()
+                If Not rd.Read() Then Return False
+                Artigo = rd("strM2003ArtigoCodigo").ToString : Lote = rd("strM2003IA_10_Lote").ToString : Armazem = rd("strCodArmazem").ToString
+                If Not IsDBNull(rd("fltM2003QtdActual")) Then Actual = rd("fltM2003QtdActual")
+                If Not IsDBNull(rd("intM2003QtdUnCx")) Then UnCx = rd("intM2003QtdUnCx")
+            End Using
+            If Qtd < 0 Or Sentido * (Qtd - Actual) < 0 Then Return False
+            cmd = New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = @qtd, fltM2003QuantidadeActual = @qtd, strM2003IA_30_Quantidade = @texto, intM2003QtdEmUnidades = @un, " &
+                                 "strM2003IA_37_QtdNumeroUnidades = @un, dtmM2003DataAlteracao = @data, strM2003UserAlteracao = @user WHERE strM2003IA_00_SSCC = @sscc", con)
+            cmd.Parameters.AddWithValue("@qtd", Math.Round(Qtd, 5))
+            cmd.Parameters.AddWithValue("@texto", CStr(Math.Round(Qtd, 5)))
+            cmd.Parameters.AddWithValue("@un", CInt(Qtd * UnCx))
+            cmd.Parameters.AddWithValue("@data", Now)
+            cmd.Parameters.AddWithValue("@user", GlobalUtilizador)
+            cmd.Parameters.AddWithValue("@sscc", SSCC)
+            cmd.ExecuteNonQuery()
+        End Using
+        Class_SolretorGlobais.InsereNoLog(True, Descricao & " - SSCC " & SSCC & ": " & Actual & " -> " & Qtd, False)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Creates a pallet from stock entered by hand, inside the caller's transaction: the header is
+    ''' inserted with the values given (NovoSSCC's, plus the warehouse, the lot's expiry and the
+    ''' production fields), then numbered as NovoSSCC does ("3", CodPaisEAN, CodRegCodipor, the id
+    ''' in 9 digits, check digit), the number coming back in strM2003IA_00_SSCC. Errors reach the
+    ''' caller, which rolls the transaction back.
+    ''' </summary>
+    Public Sub NovoSSCCInsercaoStock(ByVal strM2003ArtigoCodigo As String, ByVal strM2003ArtigoDescricao As String, ByVal intM2003ArtigoId As Integer,
+                        ByVal dtmM2003DataMovimento As String, ByRef strM2003IA_00_SSCC As String, ByVal strM2003IA_01_GTIN As String,
+                        ByVal strM2003IA_02_EAN As String, ByVal strM2003IA_03_ As String, ByVal strM2003IA_04_ As String,
+                        ByVal strM2003IA_10_Lote As String, ByVal strM2003IA_11_DataProducao As String, ByVal strM2003IA_13_DataEmbalagem As String,
+                        ByVal strM2003IA_14_ As String, ByVal strM2003IA_15_DataMinimaValidade As String, ByVal strM2003IA_16_ As String,
+                        ByVal strM2003IA_17_DataMaximaValidade As String, ByVal strM2003IA_18_ As String, ByVal strM2003IA_19_ As String,
+                        ByVal strM2003IA_20_VarianteDoProduto As String, ByVal strM2003IA_21_NumeroSerie As String, ByVal strM2003IA_22_HIBCC As String,
+                        ByVal strM2003IA_30_Quantidade As String, ByVal strM2003IA_31_ As String, ByVal strM2003IA_32_ As String,
+                        ByVal strM2003IA_33_ As String, ByVal strM2003IA_34_ As String, ByVal strM2003IA_35_ As String, ByVal strM2003IA_36_ As String,
+                        ByVal strM2003IA_37_QtdNumeroUnidades As String, ByVal strM2003IA_41_ As String, ByVal strM2003IA_400_NumRequesicao As String, ByVal strM2003IA_401_NumConsignacao As String,
+                        ByVal strM2003IA_402_NumEncomenda As String, ByVal strM2003IA_403_CodRota As String, ByVal strM2003IA_422_PaisOrigem As String,
+                        ByVal strM2003Modulo As String, ByVal fltM2003QuantidadeInicial As Double, ByVal fltM2003QtdReservada As Double, ByVal fltM2003QtdActual As Double,
+                        ByVal intM2003QtdEmUnidades As Integer, ByVal intM2003QtdUnCx As Integer, ByVal strCodArmazem As String, ByVal intM2003CodLocalizacaoArmazem As Integer,
+                        ByVal intM2003CodTipoMovimento As Integer, ByVal fltM2003Peso As Double, ByVal dtmM2003DataRegisto As String, ByVal strM2003User As String,
+                        ByVal ContemLinhasSSCC As Boolean, ByVal strM2003LinhaProducao As String, ByVal strM2003TipoSSCC As String, ByVal strM2003EstadoSSCC As String,
+                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, ByVal IntNumPalete As String, ByVal StrCodLocalizacao As String,
+                        ByVal dtmM2003ValidadeLote As String, ByVal Categoria As String, ByVal Classe As String, ByVal DestinoId As Integer, ByVal maquina As Integer,
+                        ByVal linhaProducao_Maquina As Integer, ByVal tipoProduto As Integer, ByVal intTipoOvo As Integer, ByVal intPavilhao As Integer,
+                        ByVal dtm_DataPostura As String, ByVal intProdutor As Integer, ByVal intLoteId As Integer, ByVal Caixa As String, ByVal Base As String,
+                        ByVal con As SqlConnection, ByVal trans As SqlTransaction)
+
+        Dim Colunas() As String = {"strM2003ArtigoCodigo", "strM2003ArtigoDescricao", "intM2003ArtigoId", "dtmM2003DataMovimento", "strM2003IA_00_SSCC", "strM2003IA_01_GTIN", "strM2003IA_02_EAN",
+            "strM2003IA_03_", "strM2003IA_04_", "strM2003IA_10_Lote", "strM2003IA_11_DataProducao", "strM2003IA_13_DataEmbalagem", "strM2003IA_14_", "strM2003IA_15_DataMinimaValidade",
+            "strM2003IA_16_", "strM2003IA_17_DataMaximaValidade", "strM2003IA_18_", "strM2003IA_19_", "strM2003IA_20_VarianteDoProduto", "strM2003IA_21_NumeroSerie", "strM2003IA_22_HIBCC",
+            "strM2003IA_30_Quantidade", "strM2003IA_31_", "strM2003IA_32_", "strM2003IA_33_", "strM2003IA_34_", "strM2003IA_35_", "strM2003IA_36_", "strM2003IA_37_QtdNumeroUnidades",
+            "strM2003IA_41_", "strM2003IA_400_NumRequesicao", "strM2003IA_401_NumConsignacao", "strM2003IA_402_NumEncomenda", "strM2003IA_403_CodRota", "strM2003IA_422_PaisOrigem",
+            "strM2003Modulo", "fltM2003QuantidadeInicial", "fltM2003QtdReservada", "fltM2003QtdActual", "fltM2003QuantidadeActual", "intM2003QtdEmUnidades", "intM2003QtdUnCx", "strCodArmazem",
+            "intM2003CodLocalizacaoArmazem", "intM2003CodTipoMovimento", "fltM2003Peso", "dtmM2003DataRegisto", "strM2003User", "strM2003LinhaProducao", "strM2003TipoPalete",
+            "strM2003EstadoPalete", "strM2003Natureza", "bitM2003SSCCMisto", "intM2003DocEntrySAP", "StrM2003Localizacao", "dtmM2003DataHoraEntArmazem", "dtmM2003ValidadeLote",
+            "Categoria", "Classe", "DestinoId", "maquina", "linhaProducao_Maquina", "tipoProduto", "intTipoOvo", "intPavilhao", "dtm_DataPostura", "intProdutor", "intLoteId", "Caixa", "Base"}
+        Dim Valores() As Object = {strM2003ArtigoCodigo, strM2003ArtigoDescricao, intM2003ArtigoId, DataSql(dtmM2003DataMovimento), strM2003IA_00_SSCC, strM2003IA_01_GTIN, strM2003IA_02_EAN,
+            strM2003IA_03_, strM2003IA_04_, UCase(strM2003IA_10_Lote), strM2003IA_11_DataProducao, strM2003IA_13_DataEmbalagem, strM2003IA_14_, strM2003IA_15_DataMinimaValidade,
+            strM2003IA_16_, strM2003IA_17_DataMaximaValidade, strM2003IA_18_, strM2003IA_19_, strM2003IA_20_VarianteDoProduto, strM2003IA_21_NumeroSerie, strM2003IA_22_HIBCC,
+            strM2003IA_30_Quantidade, strM2003IA_31_, strM2003IA_32_, strM2003IA_33_, strM2003IA_34_, strM2003IA_35_, strM2003IA_36_, strM2003IA_37_QtdNumeroUnidades,
+            strM2003IA_41_, strM2003IA_400_NumRequesicao, strM2003IA_401_NumConsignacao, strM2003IA_402_NumEncomenda, strM2003IA_403_CodRota, strM2003IA_422_PaisOrigem,
+            strM2003Modulo, Math.Round(fltM2003QuantidadeInicial, 5), Math.Round(fltM2003QtdReservada, 5), Math.Round(fltM2003QtdActual, 5), Math.Round(fltM2003QtdActual, 5), intM2003QtdEmUnidades, intM2003QtdUnCx, strCodArmazem,
+            intM2003CodLocalizacaoArmazem, intM2003CodTipoMovimento, fltM2003Peso, DataSql(dtmM2003DataRegisto), strM2003User, strM2003LinhaProducao, strM2003TipoSSCC,
+            strM2003EstadoSSCC, strM2003Natureza, bitM2003SSCCMisto, IntNumPalete, StrCodLocalizacao, Now, DataSql(dtmM2003ValidadeLote),
+            Categoria, Classe, DestinoId, maquina, linhaProducao_Maquina, tipoProduto, intTipoOvo, intPavilhao, DataSql(dtm_DataPostura), intProdutor, intLoteId, Caixa, Base}
+        Dim Cmd As New SqlCommand("", con, trans)
+        For i As Integer = 0 To Colunas.Length - 1
+            Cmd.Parameters.AddWithValue("@p" & i, If(Valores(i), ""))
+        Next
+        Cmd.CommandText = "INSERT INTO USR_Solretor2_M2003_SSCC_Cab (" & String.Join(",", Colunas) & ") VALUES (@p" & String.Join(",@p", Enumerable.Range(0, Colunas.Length)) & "); SELECT SCOPE_IDENTITY()"
+        Dim IdSSCC As Integer = CInt(Cmd.ExecuteScalar())
+
+        Dim TextCheckDiditSSCC As String = "3" & CodPaisEAN & CodRegCodipor & Format(IdSSCC, "000000000")
+        Dim Digito As Integer
+        calculaCheckDiditSSCC(TextCheckDiditSSCC, Digito)
+        strM2003IA_00_SSCC = TextCheckDiditSSCC & Digito
+
+        Cmd = New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET strM2003IA_00_SSCC = @sscc WHERE intM2003IdCabSSCC = @id", con, trans)
+        Cmd.Parameters.AddWithValue("@sscc", strM2003IA_00_SSCC)
+        Cmd.Parameters.AddWithValue("@id", IdSSCC)
+        Cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' A date written as text by the screens ("MM-dd-yyyy HH:mm:ss" or "yyyy-MM-dd") as a Date;
+    ''' NULL when empty or in another form.
+    ''' </summary>
+    Private Shared Function DataSql(ByVal Texto As String) As Object
+        Dim d As Date
+        If Date.TryParseExact(Texto, {"MM-dd-yyyy HH:mm:ss", "yyyy-MM-dd"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
+        Return DBNull.Value
+    End Function
+    ''' <summary>
+    ''' Same reads and writes as the older alteraQtdStockSSCC: only a lower quantity is written.
     ''' </summary>
     Public Sub alteraQtdStockSSCCDesperdicio(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
 
@@ -1157,10 +1320,30 @@ Public Class obj_SolretorMovSSCC
     ''' Splits a pallet: copies the origin header into a new one holding QtdRetirar, numbers it,
     ''' then records a line that moves QtdRetirar out of the origin. Example: origin 100 and
     ''' QtdRetirar 30 give a new pallet of 30 and leave the origin at 70. NovoSSCC returns the new
-    ''' number.
+    ''' number, NumItem the next item number of its lines. The origin must exist, not be eliminated
+    ''' and hold the quantity: taking more, nothing, or (unless Bonus) all of it is refused. Any
+    ''' refusal or failure comes back as erro True with the reason in msg.
     ''' </summary>
-    Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String)
+    Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String, Optional ByVal UtilizadorNome As String = "", Optional ByVal Bonus As Boolean = False,
+                          Optional ByVal modulo As String = "", Optional ByRef NumItem As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
 
+        erro = False : msg = ""
+        Dim QtdOrigem As Double = -1
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@sscc", If(SSCCOrigem, ""))
+            Dim v As Object = cmd.ExecuteScalar()
+            If v IsNot Nothing AndAlso Not IsDBNull(v) Then QtdOrigem = v
+        End Using
+        If QtdOrigem < 0 Then
+            erro = True : msg = "O SSCC " & SSCCOrigem & " não existe ou foi eliminado."
+            Exit Sub
+        End If
+        If QtdRetirar <= 0 Or QtdRetirar > QtdOrigem Or (QtdRetirar = QtdOrigem And Not Bonus) Then
+            erro = True : msg = "Não é possível retirar " & QtdRetirar & " do SSCC " & SSCCOrigem & " com " & QtdOrigem & "."
+            Exit Sub
+        End If
 
         ' Vai criar uma cabeçalho de um SSCC a partir de uma ja existente com a quantidade a retirar
 
@@ -1210,7 +1393,8 @@ Public Class obj_SolretorMovSSCC
         Catch ex As Exception
 
 
-            ' Failures in this method exit silently: no message box, SMS or e-mail.
+            ' Failures end the method with erro and msg set: no message box, SMS or e-mail.
+            erro = True : msg = ex.Message
             Exit Sub
 
         End Try
@@ -1272,6 +1456,7 @@ Public Class obj_SolretorMovSSCC
             Conn.Close()
 
         Catch ex As Exception
+            erro = True : msg = ex.Message
             Exit Sub
         End Try
 
@@ -1303,10 +1488,19 @@ Public Class obj_SolretorMovSSCC
 
         Dim IdLinha As Integer = 0
         Dim NumLinhasSSCC As Integer = 0
-        ' The literal 0 passed ByRef is copied to a temporary, so the item number starts at 0,
-        ' becomes 1, and the increment is discarded. NumLinhasSSCC ends up holding the origin
+        ' NumItem comes back as the next item number. NumLinhasSSCC ends up holding the origin
         ' header id. Article id and line number are recorded as 0.
-        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, 0, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, NumItem, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+
+        ' The copy above leaves out fltM2003QuantidadeActual, which the newer screens read; both
+        ' pallets get it equal to their quantity.
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QuantidadeActual = fltM2003QtdActual WHERE strM2003IA_00_SSCC = @origem OR strM2003IA_00_SSCC = @novo", con)
+            cmd.Parameters.AddWithValue("@origem", SSCCOrigem)
+            cmd.Parameters.AddWithValue("@novo", NovoSSCC)
+            cmd.ExecuteNonQuery()
+        End Using
 
     End Sub
 
