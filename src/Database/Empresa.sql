@@ -98,10 +98,6 @@ CREATE TABLE [dbo].[USR_SOLRETOR2PRI_View_Integracao_Artigos] ([Artigo] nvarchar
 GO
 CREATE TABLE [dbo].[USR_Solretor2PRI_View_ListaComponentesArtigo] ([ArtigoComposto] nvarchar(50), [Componente] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [Armazem] nvarchar(50), [Quantidade] float)
 GO
-CREATE TABLE [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] ([Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [LoteArtigo] nvarchar(50), [Armazem] nvarchar(50), [ArmERP] nvarchar(50), [StockBeTrace] float, [StockERP] float)
-GO
-CREATE TABLE [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] ([Artigo] nvarchar(50) NOT NULL PRIMARY KEY, [QuantidadeStock] float)
-GO
 CREATE TABLE [dbo].[View_USR_Solretor2PRi_StockByArtigo] ([Cod.Artigo] nvarchar(50), [Arm] nvarchar(255), [DataEntrArm] datetime, [DataVal] nvarchar(50), [Qtd.Actual] float)
 GO
 CREATE TABLE [dbo].[USR_Solretor2PRI_View_GetDadosCliente_By_Enco] ([Num Doc] int, [Serie] nvarchar(50), [Entidade] nvarchar(50), [Nome] nvarchar(255), [Morada] nvarchar(255), [Localidade] nvarchar(255), [CodPostal] nvarchar(50), [CodPostalLocalidade] nvarchar(255), [NumContribuinte] nvarchar(50), [ModoPag] nvarchar(50), [DataVencimento] nvarchar(50), [Observacoes] nvarchar(255))
@@ -303,4 +299,9 @@ GO
 CREATE TABLE [dbo].[@XX_MOTIVODEVOLUCAO] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_MG_ClienteForn] nvarchar(1))
 GO
 CREATE TABLE [dbo].[@XX_ARMAZENSEXTERNOS] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_XX_CodPN] nvarchar(50), [U_XX_MoradaPN] nvarchar(50))
+GO
+-- stock reconciliation: Be-Trace pallets against the ERP's stock and batch movements (receipts and transfers in, issues, deliveries and transfers out)
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] AS SELECT ItemCode AS Artigo, OnHand AS QuantidadeStock FROM OITM
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] AS SELECT S.Artigo, I.ItemName AS Descricao, I.CodeBars AS CodBarras, S.LoteArtigo, S.Armazem, S.Armazem AS ArmERP, SUM(S.BT) AS StockBeTrace, SUM(S.ERP) AS StockERP FROM (SELECT strM2003ArtigoCodigo AS Artigo, strM2003IA_10_Lote AS LoteArtigo, strCodArmazem AS Armazem, fltM2003QtdActual AS BT, 0 AS ERP FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL UNION ALL SELECT ItemCode, BatchNum, WhsCode, 0, CASE WHEN BaseType IN (59, 67) THEN Quantity ELSE -Quantity END FROM IBT1 WHERE BaseType IN (15, 59, 60, 67) UNION ALL SELECT B.ItemCode, B.BatchNum, T.Filler, 0, -B.Quantity FROM IBT1 B INNER JOIN OWTR T ON T.DocEntry = B.BaseEntry WHERE B.BaseType = 67) S LEFT JOIN OITM I ON I.ItemCode = S.Artigo GROUP BY S.Artigo, I.ItemName, I.CodeBars, S.LoteArtigo, S.Armazem
 GO
