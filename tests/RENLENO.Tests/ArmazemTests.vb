@@ -43,12 +43,21 @@ Public Class ArmazemTests
             "VALUES (@p0, @p1, 'Ovos', @p2, @p3, @p4, @p4, 12, 'armazem')", sscc, artigo, lote, armazem, q)
     End Sub
 
+    ' Picks the first match of the EAN list once it shows.
+    Private WithEvents Escolha As New Timer With {.Interval = 200}
+    Private Sub Escolhe(sender As Object, e As EventArgs) Handles Escolha.Tick
+        Dim lista = Global.RENLENO.My.MyProject.Forms.FormSolretor2ArtigosEAN.FlowLayoutPanelSolretorArtigosEAN
+        If lista.Visible AndAlso lista.Controls.Count > 0 Then Escolha.Stop() : CType(lista.Controls(0), Button).PerformClick()
+    End Sub
+
     <Fact>
-    Public Sub ConsultaStockAchaOSSCCPeloArtigoEDivideO()
+    Public Sub ConsultaStockAchaOSSCCPeloEANEDivideO()
         Palete("356012340000100011", "AC1", "LC", "C01", 100)
+        Sql("UPDATE OITM SET CodeBars = '5609990005013' WHERE ItemCode = 'AC1'")
         Using f As New FormSolretorConsultaStock
-            f.TextBoxSolretorCodArtigo.Text = "AC1"
-            Enter(f, "TextBoxSolretorCodArtigo_KeyDown")
+            f.TextBoxSolretorEAN.Text = "5609990005013"
+            Escolha.Start()
+            Enter(f, "TextBox1_KeyDown")
             Dim arm As Button = f.FlowLayoutPanelArmazens.Controls.Cast(Of Button).Single()
             Corre(f, "respondebotoesArmazens", arm, EventArgs.Empty)
             Corre(f, "respondebotoesSsccEmStock", f.FlowLayoutPanelSolretorSSCCEmStock.Controls(0), EventArgs.Empty)
