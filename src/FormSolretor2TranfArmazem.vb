@@ -348,40 +348,42 @@ Public Class FormSolretor2TranfArmazem
 
     ''' <summary>
     ''' "Grava Para SAP": each pallet of the list goes from its warehouse to its row's destination
-    ''' through one SAP stock transfer (article, lot and quantity of the row), then the pallet
-    ''' takes the destination warehouse and leaves the list. A row with no destination, or one
-    ''' that SAP refuses, stops the saving there with a message; the rows before it stay saved.
+    ''' through one SAP stock transfer of the row's article, lot and quantity (the pallet's stock
+    ''' when the row shows none), then the pallet takes the destination warehouse and leaves the
+    ''' list. A row with no destination, or one that SAP refuses, stops the saving there with a
+    ''' message; the rows before it stay saved.
     ''' </summary>
     Private Sub btGravar_Click(sender As Object, e As EventArgs)
         For Each row As DataGridViewRow In DataGridViewSSCCTransferir.Rows.Cast(Of DataGridViewRow).ToList()
             If row.IsNewRow Then Continue For
             Dim sscc As String = "" & row.Cells(0).Value, destino As String = "" & row.Cells(2).Value
-            Dim qtd As Double
-            Double.TryParse("" & row.Cells(6).Value, qtd)
             If destino = "" Then
                 MsgBox("Indique o Armazém de destino do SSCC " & sscc & ".", MsgBoxStyle.Exclamation, tituloMensagem)
                 Exit Sub
             End If
-            Dim transf As SAPbobsCOM.StockTransfer = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oStockTransfer)
-            transf.FromWarehouse = "" & row.Cells(1).Value
-            transf.Comments = "Transferência de Armazém Be-Trace - SSCC: " & sscc
-            transf.UserFields.Fields.Item("U_MG_CodUser").Value = GlobalUtilizador
-            transf.Lines.ItemCode = "" & row.Cells(3).Value
-            transf.Lines.WarehouseCode = destino
-            transf.Lines.Quantity = qtd
-            transf.Lines.BatchNumbers.BatchNumber = UCase("" & row.Cells(5).Value)
-            transf.Lines.BatchNumbers.Quantity = qtd
-            If transf.Add() <> 0 Then
-                MsgBox("Erro ao transferir o SSCC " & sscc & ":" & vbNewLine & oCompany.GetLastErrorDescription(), MsgBoxStyle.Critical, "SAP")
-                Exit Sub
-            End If
             Using con As New SqlConnection(conecçao)
                 con.Open()
-                Dim cmd As New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET strCodArmazem = @destino, dtmM2003DataAlteracao = @data, strM2003UserAlteracao = @user WHERE strM2003IA_00_SSCC = @sscc", con)
+                Dim cmd As New SqlCommand("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc", con)
+                cmd.Parameters.AddWithValue("@sscc", sscc)
+                Dim qtd As Double
+                If Not Double.TryParse("" & row.Cells(6).Value, qtd) OrElse qtd = 0 Then qtd = Val("" & cmd.ExecuteScalar())
+                Dim transf As SAPbobsCOM.StockTransfer = oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.oStockTransfer)
+                transf.FromWarehouse = "" & row.Cells(1).Value
+                transf.Comments = "Transferência de Armazém Be-Trace - SSCC: " & sscc
+                transf.UserFields.Fields.Item("U_MG_CodUser").Value = GlobalUtilizador
+                transf.Lines.ItemCode = "" & row.Cells(3).Value
+                transf.Lines.WarehouseCode = destino
+                transf.Lines.Quantity = qtd
+                transf.Lines.BatchNumbers.BatchNumber = UCase("" & row.Cells(5).Value)
+                transf.Lines.BatchNumbers.Quantity = qtd
+                If transf.Add() <> 0 Then
+                    MsgBox("Erro ao transferir o SSCC " & sscc & ":" & vbNewLine & oCompany.GetLastErrorDescription(), MsgBoxStyle.Critical, "SAP")
+                    Exit Sub
+                End If
+                cmd.CommandText = "UPDATE USR_Solretor2_M2003_SSCC_Cab SET strCodArmazem = @destino, dtmM2003DataAlteracao = @data, strM2003UserAlteracao = @user WHERE strM2003IA_00_SSCC = @sscc"
                 cmd.Parameters.AddWithValue("@destino", destino)
                 cmd.Parameters.AddWithValue("@data", Now)
                 cmd.Parameters.AddWithValue("@user", GlobalUtilizador)
-                cmd.Parameters.AddWithValue("@sscc", sscc)
                 cmd.ExecuteNonQuery()
             End Using
             DataGridViewSSCCTransferir.Rows.Remove(row)

@@ -39,8 +39,8 @@ Public Class ArmazemTests
     Private Shared Sub Palete(sscc As String, artigo As String, lote As String, armazem As String, q As Double)
         Liga()
         Sql("INSERT INTO OITM (ItemCode, ItemName, OnHand) VALUES (@p0, 'Ovos', 0)", artigo)
-        Sql("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, strCodArmazem, fltM2003QtdActual, fltM2003QuantidadeActual, intM2003QtdUnCx, strM2003User) " &
-            "VALUES (@p0, @p1, 'Ovos', @p2, @p3, @p4, @p4, 12, 'armazem')", sscc, artigo, lote, armazem, q)
+        Sql("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, strCodArmazem, fltM2003QtdActual, intM2003QtdUnCx, strM2003User) " &
+            "VALUES (@p0, @p1, 'Ovos', @p2, @p3, @p4, 12, 'armazem')", sscc, artigo, lote, armazem, q)
     End Sub
 
     ' Picks the first match of the EAN list once it shows.
