@@ -418,8 +418,10 @@ Public Class FormSolretor0Principal
 
     End Sub
 
-    Private Sub ExpedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Plan_ProducaoExpedicao.Click, Botao_Planeamento.Click
-
+    Private Sub ExpedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Plan_ProducaoExpedicao.Click, Botao_Planeamento.Click, VinagreiraToolStripMenuItem.Click, Botao_Vinagreira.Click
+        FormSolretor1Planeamento.MdiParent = Me
+        FormSolretor1Planeamento.Show()
+        FormSolretor1Planeamento.BringToFront()
     End Sub
 
     Private Sub ExpediçãoToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click, Botao_X64.Click
@@ -427,7 +429,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub ProduçãoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prod_Producao.Click, Botao_Producao.Click
-
+        FormSolretor1ProducaoPesagens.MdiParent = Me
+        FormSolretor1ProducaoPesagens.Show()
+        FormSolretor1ProducaoPesagens.BringToFront()
     End Sub
 
     Private Sub TransferenciasArmazemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Arm_TransferenciasArmazem.Click, Botao_Tranf_Armazem.Click

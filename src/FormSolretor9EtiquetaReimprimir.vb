@@ -67,9 +67,10 @@ Public Class FormSolretor9EtiquetaReimprimir
     End Sub
     ''' <summary>
     ''' Blanks the shown fields first so nothing from the previous pallet survives a failed or empty
-    ''' lookup. Any error inside is swallowed and leaves the form partly filled.
+    ''' lookup. Any error inside is swallowed and leaves the form partly filled. Without SSCC the
+    ''' code typed in TextBoxSolretorSSCCConsulta is looked up.
     ''' </summary>
-    Private Sub CarregaSSCC()
+    Public Sub CarregaSSCC(Optional ByVal SSCC As String = Nothing)
         Dim ex As Exception
         LabelSolretorNomeLicença.Text = Class_SolretorGlobais.NomeEmpresa
         LabelSolretorCodArtigo.Text = ""
@@ -96,7 +97,7 @@ Public Class FormSolretor9EtiquetaReimprimir
                     "strM2003IA_402_NumEncomenda,strM2003IA_400_NumRequesicao,strM2003IA_10_Lote,strM2003IA_01_GTIN,strM2003EstadoPalete,strCodArmazem,bitM2003Eliminado " & _
                     " from USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = @sscc", ConsultaEtiquetaSOLRETOR9)
             ' The code is sent as a parameter, never joined into the SQL text.
-            L9M2003SSCC.Parameters.AddWithValue("@sscc", TextBoxSolretorSSCCConsulta.Text)
+            L9M2003SSCC.Parameters.AddWithValue("@sscc", If(SSCC, TextBoxSolretorSSCCConsulta.Text))
             Dim L9M2003LErtor As SqlDataReader = L9M2003SSCC.ExecuteReader
 
             'verifica se SSCC existe

@@ -17,9 +17,11 @@ Public Class Obj_SolretorMovFornecedorCab
     ''' <summary>
     ''' Creates a receipt header only when intM2001NumDocumentoInterno is 0. It returns the new
     ''' number and, through procuraEntrada, the new id in the ByRef arguments. If the last number
-    ''' for the internal type is 41, the new header gets 42.
+    ''' for the internal type is 41, the new header gets 42. With the caller's connection and
+    ''' transaction every step runs inside them, and an error goes back to the caller.
     ''' </summary>
-    Public Sub NovoBDMovCab(ByRef intM2001Id As Integer, intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, strM2001TipoDocumentoExterno As String, intM2001NumDocumentoExterno As String, StrM2001CodFornecedor As String, dtmM2001DataMovimento As String, strM2001Utilizador As String, strM2001Matricula As String, intM2001TipoDepartamento As Integer, dtmM2001DataRegisto As String)
+    Public Sub NovoBDMovCab(ByRef intM2001Id As Integer, intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, strM2001TipoDocumentoExterno As String, intM2001NumDocumentoExterno As String, StrM2001CodFornecedor As String, dtmM2001DataMovimento As String, strM2001Utilizador As String, strM2001Matricula As String, intM2001TipoDepartamento As Integer, dtmM2001DataRegisto As String,
+                            Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing)
         Dim cn As SqlConnection
         Dim cmd As SqlCommand
         Dim sql As String
@@ -29,14 +31,15 @@ Public Class Obj_SolretorMovFornecedorCab
         If intM2001NumDocumentoInterno = 0 Then
             ' If the type has no headers yet, the lookup fails before assigning, so the number
             ' stays 0 and the first document becomes 1.
-            ProcuraNumDocInterno(intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, intM2001Id)
+            ProcuraNumDocInterno(intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, intM2001Id, Ligacao, Transacao)
             intM2001NumDocumentoInterno += 1
 
             Try
-                cn = New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao)
-                cn.Open()
+                cn = If(Ligacao, New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao))
+                If Ligacao Is Nothing Then cn.Open()
                 cmd = New SqlCommand()
                 cmd.Connection = cn
+                cmd.Transaction = Transacao
                 sql = "insert into USR_Solretor2_M2001_MovimentosEntrada_Cab (intM2001NumDocumentoInterno,intM2001IdTipoDocumentoInterno, strM2001TipoDocumentoExterno,intM2001NumDocumentoExterno,StrM2001CodFornecedor,dtmM2001DataMovimento,strM2001Utilizador,strM2001Matricula, dtmM2001DataRegisto)"
                 sql = sql + " values(" & CStr(intM2001NumDocumentoInterno) & "," & CStr(intM2001TipoDocumentointerno) & ",@TipoDocExterno,@NumDocExterno,@CodFornecedor,@DataMovimento,@Utilizador,@Matricula,@DataRegisto)"
                 cmd.CommandText = sql
@@ -52,11 +55,12 @@ Public Class Obj_SolretorMovFornecedorCab
                 ' The logged text holds the parameter names, not their values. Flag 0 marks a
                 ' normal entry.
                 lastid = RENLENO.Class_SolretorGlobais.InsereNoLog(1, cmd.CommandText, 0)
-                cn.Close()
+                If Ligacao Is Nothing Then cn.Close()
                 ' Reads back the id of the row just inserted, matched by type and number. The
                 ' zeros fill ByRef slots whose returned values are discarded.
-                procuraEntrada(intM2001Id, intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, 0, 0, 0, 0, 0, 0)
+                procuraEntrada(intM2001Id, intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, 0, 0, 0, 0, 0, 0, Ligacao, Transacao)
             Catch exp As Exception
+                If Transacao IsNot Nothing Then Throw
                 ' The message box blocks until it is dismissed, so the SMS, email and log entry
                 ' follow only after that.
                 MsgBox("Erro: " & exp.Message & Chr(10) + "Fonte:" + exp.Source & Chr(10) + "Detalhe:" + exp.StackTrace)
@@ -80,25 +84,25 @@ Public Class Obj_SolretorMovFornecedorCab
     ''' separate MAX, so the id need not belong to the row with that number. When no row exists or
     ''' an error occurs, both ByRef values keep what the caller passed.
     ''' </summary>
-    Public Sub ProcuraNumDocInterno(intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByRef idCab As Integer)
+    Public Sub ProcuraNumDocInterno(intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByRef idCab As Integer, Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing)
         Dim cn As SqlConnection
         Dim cmd As SqlCommand
         Dim dr As SqlDataReader
         Try
-            cn = New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao)
-            cn.Open()
+            cn = If(Ligacao, New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao))
+            If Ligacao Is Nothing Then cn.Open()
 
 
-            cmd = New SqlCommand("SELECT intM2001IdTipoDocumentoInterno AS TipoDocumento, MAX(intM2001NumDocumentoInterno) AS UltimoNumDocInterno, MAX(intM2001Id) AS Id FROM dbo.USR_Solretor2_M2001_MovimentosEntrada_Cab GROUP BY intM2001IdTipoDocumentoInterno having intM2001IdTipoDocumentoInterno = " & CStr(intM2001TipoDocumentointerno) & "", cn)
+            cmd = New SqlCommand("SELECT intM2001IdTipoDocumentoInterno AS TipoDocumento, MAX(intM2001NumDocumentoInterno) AS UltimoNumDocInterno, MAX(intM2001Id) AS Id FROM dbo.USR_Solretor2_M2001_MovimentosEntrada_Cab GROUP BY intM2001IdTipoDocumentoInterno having intM2001IdTipoDocumentoInterno = " & CStr(intM2001TipoDocumentointerno) & "", cn, Transacao)
             dr = cmd.ExecuteReader()
-            dr.Read()
-
-            intM2001TipoDocumentointerno = dr.Item("TipoDocumento")
-            intM2001NumDocumentoInterno = dr.Item("UltimoNumDocInterno")
-            idCab = dr.Item("Id")
+            If dr.Read() Then
+                intM2001TipoDocumentointerno = dr.Item("TipoDocumento")
+                intM2001NumDocumentoInterno = dr.Item("UltimoNumDocInterno")
+                idCab = dr.Item("Id")
+            End If
 
             dr.Close()
-            cn.Close()
+            If Ligacao Is Nothing Then cn.Close()
         Catch ex As Exception
             MsgBox("Erro: " & ex.Message & Chr(10) + "Fonte:" + ex.Source & Chr(10) + "Detalhe:" + ex.StackTrace)
         End Try
@@ -109,16 +113,18 @@ Public Class Obj_SolretorMovFornecedorCab
     ''' Loads a header by internal type and number, matching only rows whose bitM2001IntegradoEti is
     ''' null. StrM2001CodFornecedor and intM2001TipoDepartamento are never assigned.
     ''' </summary>
-    Public Sub procuraEntrada(ByRef intM2001Id As Integer, ByRef intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As String, ByRef strM2001TipoDocumentoExterno As String, ByRef intM2001NumDocumentoExterno As String, ByRef StrM2001CodFornecedor As String, ByRef dtmM2001DataMovimento As String, ByRef strM2001Matricula As String, ByRef intM2001TipoDepartamento As Integer)
+    Public Sub procuraEntrada(ByRef intM2001Id As Integer, ByRef intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As String, ByRef strM2001TipoDocumentoExterno As String, ByRef intM2001NumDocumentoExterno As String, ByRef StrM2001CodFornecedor As String, ByRef dtmM2001DataMovimento As String, ByRef strM2001Matricula As String, ByRef intM2001TipoDepartamento As Integer,
+                              Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing)
         Dim cn As SqlConnection
         Dim cmd As SqlCommand
         Dim dr As SqlDataReader
         Try
-            cn = New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao)
-            cn.Open()
+            cn = If(Ligacao, New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao))
+            If Ligacao Is Nothing Then cn.Open()
 
             cmd = New SqlCommand("SELECT intM2001Id, intM2001NumDocumentoInterno, intM2001IdTipoDocumentoInterno, strM2001TipoDocumentoExterno, intM2001NumDocumentoExterno, strM2001Matricula, bitM2001IntegradoEti, intM2001TipoDepartamento, dtmM2001DataMovimento FROM dbo.USR_Solretor2_M2001_MovimentosEntrada_Cab WHERE bitM2001IntegradoEti is null and intM2001IdTipoDocumentoInterno = " & CStr(intM2001TipoDocumentointerno) & " and intM2001NumDocumentoInterno = @NumDocInterno", cn)
             cmd.Parameters.AddWithValue("@NumDocInterno", If(intM2001NumDocumentoInterno, String.Empty))
+            cmd.Transaction = Transacao
             dr = cmd.ExecuteReader()
             ' When no row matches, reading the item throws and the empty handler swallows it,
             ' leaving every ByRef argument as passed.
@@ -132,8 +138,9 @@ Public Class Obj_SolretorMovFornecedorCab
             dtmM2001DataMovimento = dr.Item("dtmM2001DataMovimento")
             strM2001Matricula = dr.Item("strM2001Matricula")
             dr.Close()
-            cn.Close()
+            If Ligacao Is Nothing Then cn.Close()
         Catch ex As Exception
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
         Exit Sub
     End Sub

@@ -26,8 +26,11 @@ Public Class Obj_SolretorMovLin
     ''' <summary>
     ''' Inserts one receipt line. A line number of 0 is saved as 1. After a successful insert the
     ''' caller's number is one past the saved line, so passing 0 returns 2 and passing 5 returns 6.
+    ''' With the caller's connection and transaction the insert runs inside them, and an error goes
+    ''' back to the caller.
     ''' </summary>
-    Public Sub GravaBDMovLin(ByRef intM2002IdMovimentoLin As Integer, intM2002IdMovimentoCab As Integer, ByRef intM2002NumLinha As Integer, intM2002IdEncLin As Integer, intM2002NumEncomenda As Integer, strM2002SSCC As String, strM2002LoteFornecedor As String, strM2002LoteInterno As String, intM2002IdLoteInterno As Integer, fltM2002Quantidade As Double, bitM2002Integrado As Boolean, strM2002User As String, dtmM2002DataRegisto As String, strM2002CodArtigo As String, strM2002CodArmazem As String)
+    Public Sub GravaBDMovLin(ByRef intM2002IdMovimentoLin As Integer, intM2002IdMovimentoCab As Integer, ByRef intM2002NumLinha As Integer, intM2002IdEncLin As Integer, intM2002NumEncomenda As Integer, strM2002SSCC As String, strM2002LoteFornecedor As String, strM2002LoteInterno As String, intM2002IdLoteInterno As Integer, fltM2002Quantidade As Double, bitM2002Integrado As Boolean, strM2002User As String, dtmM2002DataRegisto As String, strM2002CodArtigo As String, strM2002CodArmazem As String,
+                             Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing)
         Dim cn As SqlConnection
         Dim cmd As SqlCommand
         Dim sql As String
@@ -41,7 +44,7 @@ Public Class Obj_SolretorMovLin
             intM2002NumLinha += 1
         End If
         Try
-            cn = New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao)
+            cn = If(Ligacao, New SqlConnection(RENLENO.Class_SolretorGlobais.conecçao))
 
             cmd = New SqlCommand()
             ' Ids go into the text as integers and the quantity through DoubleToQuery. The string
@@ -55,12 +58,14 @@ Public Class Obj_SolretorMovLin
             cmd.Parameters.AddWithValue("@User", If(strM2002User, String.Empty))
             cmd.Parameters.AddWithValue("@CodArtigo", If(strM2002CodArtigo, String.Empty))
             cmd.Connection = cn
-            cn.Open()
+            cmd.Transaction = Transacao
+            If Ligacao Is Nothing Then cn.Open()
             intM2002NumLinha += 1
             cmd.ExecuteNonQuery()
             lastid = RENLENO.Class_SolretorGlobais.InsereNoLog(1, cmd.CommandText, 0)
-            cn.Close()
+            If Ligacao Is Nothing Then cn.Close()
         Catch ex As Exception
+            If Transacao IsNot Nothing Then intM2002NumLinha -= 1 : Throw
             MsgBox("Erro: " & ex.Message & Chr(10) + "Fonte:" + ex.Source & Chr(10) + "Detalhe:" + ex.StackTrace)
             ' Undoes the increment made before the insert when the insert itself fails.
             intM2002NumLinha -= 1

@@ -8,9 +8,9 @@ Public Class obj_SolretorMovLotes
     ''' <summary>
     ''' Returns the batch id through intM2005IdLote. An existing product and batch pair is reused.
     ''' Otherwise it is inserted and then read back. If neither step finds a row, the caller's value
-    ''' is left unchanged.
+    ''' is left unchanged. A caller that gives SqlErr gets the error there instead of a message box.
     ''' </summary>
-    Sub GravaLote(ByRef intM2005IdLote As Integer, ByVal strM2005Lote As String, ByVal strM2005CodArtigo As String, ByVal dtmM2005DataValidadeMin As String, ByVal dtmM2005DataValidadeMax As String)
+    Sub GravaLote(ByRef intM2005IdLote As Integer, ByVal strM2005Lote As String, ByVal strM2005CodArtigo As String, ByVal dtmM2005DataValidadeMin As String, ByVal dtmM2005DataValidadeMax As String, Optional ByRef SqlErr As String = Nothing)
 
         Dim strUCLote As String = UCase(strM2005Lote)
         ' The registration date is today at midnight, with the month before the day. The 5th of
@@ -64,7 +64,7 @@ Public Class obj_SolretorMovLotes
                 SQLGravaProduçao.Close()
 
             Catch ex As Exception
-                MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                If SqlErr IsNot Nothing Then SqlErr = ex.Message Else MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
                 Dim AlertaErros = New obj_SolretorAlertaErros
                 Dim strErroText = "Erro : " & ex.Message & " no modulo Lotes - GravaLote User: " & GlobalUtilizador & "."
                 Dim strMensagem As String = "Erro : " & ex.Message & " no modulo Lotes - GravaLote User: " & GlobalUtilizador & "." & vbNewLine & "------------------------------------------------" & vbNewLine & _
@@ -98,7 +98,7 @@ Public Class obj_SolretorMovLotes
                 SQLLoteVerifica.Close()
 
             Catch ex As Exception
-                MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
+                If SqlErr IsNot Nothing Then SqlErr = ex.Message Else MsgBox("Erro: " & ex.Message & vbLf & "Fonte:" & ex.Source & vbLf & "Detalhe:" & ex.StackTrace)
 
 
             End Try

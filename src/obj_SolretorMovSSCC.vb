@@ -87,7 +87,8 @@ Public Class obj_SolretorMovSSCC
                         ByVal intM2003QtdEmUnidades As Integer, ByVal intM2003QtdUnCx As Integer, ByVal intM2003CodLocalizacaoArmazem As Integer,
                         ByVal intM2003CodTipoMovimento As Integer, ByVal fltM2003Peso As Double, ByVal dtmM2003DataRegisto As String, ByVal strM2003User As String,
                         ByVal ContemLinhasSSCC As Boolean, ByVal strM2003LinhaProducao As String, ByVal strM2003TipoSSCC As String, ByVal strM2003EstadoSSCC As String,
-                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, IntNumPalete As String, StrCodLocalizacao As String)
+                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, IntNumPalete As String, StrCodLocalizacao As String,
+                        Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing, Optional ByVal StrCodArmazem As String = Nothing, Optional ByRef IdSSCCNovo As Integer = 0)
 
         Dim IdSSCC As Integer
         Dim SqlStr As String = String.Empty
@@ -97,10 +98,7 @@ Public Class obj_SolretorMovSSCC
         'Inseri o Cabeçalho do Sscc
         Try
             ' Abre ligaçao a BD e insere Artigo
-            Dim Conn1 As New SqlConnection(conecçao)
-            Conn1.Open()
-            Dim Comand1 As New SqlCommand
-            Comand1.Connection = Conn1
+            Dim Comand1 As SqlCommand = Comando("", Ligacao, Transacao)
 
             Dim valueStart1 As String = "INSERT INTO dbo.USR_Solretor2_M2003_SSCC_Cab "
             Dim value1 As String = "(strM2003ArtigoCodigo,strM2003ArtigoDescricao,intM2003ArtigoId,dtmM2003DataMovimento," &
@@ -141,9 +139,11 @@ Public Class obj_SolretorMovSSCC
 
             Dim logmail As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
 
-            Conn1.Close()
+            If Ligacao Is Nothing Then Comand1.Connection.Close()
 
         Catch ex As Exception
+            ' Inside the caller's transaction the error goes back to the caller, which rolls back.
+            If Transacao IsNot Nothing Then Throw
             ' The message box is modal, so the SMS and e-mail wait until the user closes it.
             MsgBox("Erro: " & ex.Message & Chr(10) & "Fonte:" & ex.Source & Chr(10) & "Detalhe:" & ex.StackTrace)
             Dim MensagemErros As New obj_SolretorAlertaErros
@@ -162,19 +162,18 @@ Public Class obj_SolretorMovSSCC
 
         'Vai Buscar o numero do Sscc
         Try
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
             ' The id is the highest header id recorded for strM2003User, so this relies on the
             ' insert above being that user's latest header. When no row comes back, reading idSSCC
             ' throws and the Catch builds a fallback number.
-            Dim Comand As New SqlCommand("SELECT MAX(intM2003IdCabSSCC) AS idSSCC, strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab GROUP BY strM2003User HAVING (strM2003User = '" & SqlTexto(strM2003User) & "')", Conn)
+            Dim Comand As SqlCommand = Comando("SELECT MAX(intM2003IdCabSSCC) AS idSSCC, strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab GROUP BY strM2003User HAVING (strM2003User = '" & SqlTexto(strM2003User) & "')", Ligacao, Transacao)
            
             Dim reader As SqlDataReader = Comand.ExecuteReader()
 
             reader.Read()
             IdSSCC = reader("idSSCC")
             reader.Close()
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
+            IdSSCCNovo = IdSSCC
             strM2003IA_00_SSCC = IdSSCC
             Dim num, numZeros As Integer
 
@@ -217,20 +216,25 @@ Public Class obj_SolretorMovSSCC
         Try
             ' Unlike the insert, a failure here sends alerts without a message box and does not
             ' stop the method, so the caller still receives the built number.
-            Dim Conn As New SqlConnection(conecçao)
-
-            Dim Comand As New SqlCommand("update dbo.USR_Solretor2_M2003_SSCC_Cab set strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "' where intM2003IdCabSSCC = " & IdSSCC & "", Conn)
+            Dim Comand As SqlCommand = Comando("update dbo.USR_Solretor2_M2003_SSCC_Cab set strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "' where intM2003IdCabSSCC = " & IdSSCC & "", Ligacao, Transacao)
             SqlStr = Comand.CommandText
-            Conn.Open()
-            Comand.Connection = Conn
 
             Comand.ExecuteNonQuery()
 
             Dim logmail As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
 
-            Conn.Close()
+            ' The pallet's warehouse, when the caller gives one.
+            If StrCodArmazem IsNot Nothing Then
+                Comand.CommandText = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET strCodArmazem = @Armazem WHERE intM2003IdCabSSCC = @Id"
+                Comand.Parameters.AddWithValue("@Armazem", StrCodArmazem)
+                Comand.Parameters.AddWithValue("@Id", IdSSCC)
+                Comand.ExecuteNonQuery()
+            End If
+
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
         Catch ex As Exception
+            If Transacao IsNot Nothing Then Throw
 
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo " & strM2003Modulo & ", CodArtigo: " & strM2003ArtigoCodigo & " User: " & strM2003User & "."
@@ -343,7 +347,8 @@ Public Class obj_SolretorMovSSCC
     ''' </summary>
     Public Sub NovoSSCCLin(ByRef intM2004IdLinSSCC As Integer, ByRef intM2003IdCabSSCC As Integer, ByVal strM2003IA_00_SSCC As String, ByRef intM2004NumItem As Integer,
                            ByVal strM2004SSCCOrigem As String, ByVal strM2004CodArtigo As String, ByVal intM2004ArtigoId As Integer,
-                           ByVal strM2004Lote As String, ByVal fltM2004Quantidade As Double, ByVal dtmM2004DataRegisto As String, ByVal strM2004User As String, IntNumLinha As Integer)
+                           ByVal strM2004Lote As String, ByVal fltM2004Quantidade As Double, ByVal dtmM2004DataRegisto As String, ByVal strM2004User As String, IntNumLinha As Integer,
+                           Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing, Optional ByRef bitError As Boolean = False)
 
         Dim StrLote As String = UCase(strM2004Lote)
 
@@ -362,12 +367,9 @@ Public Class obj_SolretorMovSSCC
         Dim NumUnidades As Integer
         Try
 
-            Dim Conn11 As New SqlConnection(conecçao)
-            Conn11.Open()
-
             ' If the target SSCC is not found, intM2003IdCabSSCC keeps the value passed in and the
             ' line is inserted with it.
-            Dim Comand11 As New SqlCommand("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "'", Conn11)
+            Dim Comand11 As SqlCommand = Comando("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "'", Ligacao, Transacao)
             Dim reader11 As SqlDataReader = Comand11.ExecuteReader()
             reader11.Read()
 
@@ -376,6 +378,8 @@ Public Class obj_SolretorMovSSCC
             Catch ex As Exception
 
             End Try
+            reader11.Close()
+            If Ligacao Is Nothing Then Comand11.Connection.Close()
 
         Catch ex As Exception
 
@@ -384,10 +388,7 @@ Public Class obj_SolretorMovSSCC
         Try
 
 
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
-
-            Dim Comand As New SqlCommand("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC,strM2003IA_30_Quantidade,fltM2003QuantidadeInicial,fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2004SSCCOrigem) & "'", Conn)
+            Dim Comand As SqlCommand = Comando("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC,strM2003IA_30_Quantidade,fltM2003QuantidadeInicial,fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2004SSCCOrigem) & "'", Ligacao, Transacao)
             Dim reader As SqlDataReader = Comand.ExecuteReader()
 
             reader.Read()
@@ -432,17 +433,22 @@ Public Class obj_SolretorMovSSCC
             End Try
 
             reader.Close()
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
         Catch ex As Exception
 
         End Try
 
+        ' A line cannot take more than its origin pallet holds: nothing is written and bitError
+        ' tells the caller.
+        If Math.Round(QtdActual, 5) < Math.Round(fltM2004Quantidade, 5) Then
+            bitError = True
+            Exit Sub
+        End If
+
         Dim SqlstrLogNovoSSccLin As String = String.Empty
         Try
-            Dim Conn_ As New SqlConnection(conecçao)
-            Conn_.Open()
-            Dim Comand_ As New SqlCommand
+            Dim Comand_ As SqlCommand = Comando("", Ligacao, Transacao)
 
 
             ' Insere a linha do SSCC
@@ -456,7 +462,6 @@ Public Class obj_SolretorMovSSCC
 
             SqlstrLogNovoSSccLin = Comand_.CommandText
 
-            Comand_.Connection = Conn_
             Comand_.ExecuteNonQuery()
 
             ' incrementa numero d linha
@@ -465,8 +470,10 @@ Public Class obj_SolretorMovSSCC
             Dim logenviaEtiqueta As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand_.CommandText, False)
 
 
-            Conn_.Close()
+            If Ligacao Is Nothing Then Comand_.Connection.Close()
         Catch ex As Exception
+            bitError = True
+            If Transacao IsNot Nothing Then Throw
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo  Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "."
             Dim bodyStr As String = "Erro : " & ex.Message & " no modulo Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "." & Chr(13) & Chr(10) & "------------------------------------------------" & Chr(13) & Chr(10) &
@@ -484,12 +491,9 @@ Public Class obj_SolretorMovSSCC
 
         ' Opened outside any Try, so a failure here reaches the caller after the line is already
         ' inserted.
-        Dim Conn1 As New SqlConnection(conecçao)
-        Conn1.Open()
-
         ' Returns the highest line id for the target header; with no row in the view,
         ' intM2004IdLinSSCC keeps the caller's value.
-        Dim Comand1 As New SqlCommand("SELECT idcabsscc, idlinsscc FROM dbo.USR_Solretor2SAP_View_UltimoIDLinSSCC where idcabsscc = " & intM2003IdCabSSCC & "", Conn1)
+        Dim Comand1 As SqlCommand = Comando("SELECT idcabsscc, idlinsscc FROM dbo.USR_Solretor2SAP_View_UltimoIDLinSSCC where idcabsscc = " & intM2003IdCabSSCC & "", Ligacao, Transacao)
         Dim reader1 As SqlDataReader = Comand1.ExecuteReader()
         reader1.Read()
 
@@ -499,8 +503,8 @@ Public Class obj_SolretorMovSSCC
 
         End Try
 
-        Conn1.Close()
         reader1.Close()
+        If Ligacao Is Nothing Then Comand1.Connection.Close()
 
         ' vai buscar o numero do novo id das linhas e actuliza a Qtd Actual
         QtdActual = QtdActual - fltM2004Quantidade
@@ -512,10 +516,7 @@ Public Class obj_SolretorMovSSCC
         ' altera na cabeçalho a quantidade da palete.
         Try
 
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
-            Dim Comand As New SqlCommand
-            Comand.Connection = Conn
+            Dim Comand As SqlCommand = Comando("", Ligacao, Transacao)
 
             ' Targets the origin header by id; when the origin was not found that id is 0.
             Dim SqlstrLOg As String = "update dbo.USR_Solretor2_M2003_SSCC_Cab set  " &
@@ -531,7 +532,7 @@ Public Class obj_SolretorMovSSCC
 
             Dim logSSCCCab As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
 
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
 
 
@@ -540,6 +541,7 @@ Public Class obj_SolretorMovSSCC
             intM2003IdCabSSCC = SSCCOrigem
             strM2004SSCCOrigem = SsccOrigemStr
         Catch ex As Exception
+            If Transacao IsNot Nothing Then Throw
 
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo  Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "."
@@ -558,9 +560,13 @@ Public Class obj_SolretorMovSSCC
     ''' <summary>
     ''' Soft delete: sets bitM2003Eliminado to TRUE and keeps the row. With GravaSAP the quantity is
     ''' first set to 0 through alteraQtdStockSSCC, which writes nothing when the stored quantity is
-    ''' already 0 or the pallet is missing.
+    ''' already 0 or the pallet is missing. The alert e-mail goes only with EnviaAlerta; its error
+    ''' comes back in Retorno when the caller gives one, otherwise in a message box. Utilizador
+    ''' (default the logged user) is recorded as the one who changed it; AlteradoSAP says the ERP
+    ''' was already changed by the caller.
     ''' </summary>
-    Public Sub eleminaSSCC(ByVal SSCC As String, ByVal GravaSAP As Boolean)
+    Public Sub eleminaSSCC(ByVal SSCC As String, ByVal GravaSAP As Boolean, Optional ByRef Retorno As String = Nothing, Optional ByVal EnviaAlerta As Boolean = True,
+                           Optional ByVal Modulo As String = "", Optional ByVal Utilizador As String = Nothing, Optional ByVal UtilizadorNome As String = "", Optional ByVal AlteradoSAP As Boolean = False)
 
         ' eliminas a quantidade do sscc
         If GravaSAP = True Then alteraQtdStockSSCC(SSCC, 0, True, "") ' Eliminando o SSCC QtdSCCC = 0
@@ -578,7 +584,7 @@ Public Class obj_SolretorMovSSCC
                 Comand1.Connection = Conn1
 
                 Dim Sql1 As String = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET bitM2003Eliminado = 'TRUE',dtmM2003DataAlteracao = '" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "', " &
-                "strM2003UserAlteracao = '" & SqlTexto(GlobalUtilizador) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
+                "strM2003UserAlteracao = '" & SqlTexto(If(Utilizador, GlobalUtilizador)) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
 
                 Comand1.CommandText = Sql1
 
@@ -588,13 +594,16 @@ Public Class obj_SolretorMovSSCC
 
                 Conn1.Close()
 
+                If Not EnviaAlerta Then Exit Sub
                 Dim Msg As String = String.Empty
 
                 Dim dadosmail As New Obj_EnviaEmails.ConfMail
                 Obj_EnviaEmails.CarregaDadosEnvioMails()
                 Obj_EnviaEmails.CarregaDestinatariosMail()
-                Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado o SSCC: " & SSCC & " - Alterou no SAP:" & GravaSAP, "BE TRACE - ALERTA", Msg)
-                If Msg = String.Empty Then
+                Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado o SSCC: " & SSCC & " - Alterou no SAP:" & (GravaSAP Or AlteradoSAP) & If(Modulo = "", "", " - Módulo: " & Modulo & " - " & UtilizadorNome), "BE TRACE - ALERTA", Msg)
+                If Retorno IsNot Nothing Then
+                    Retorno = Msg
+                ElseIf Msg = String.Empty Then
 
                 Else
                     MsgBox(Msg)
@@ -704,9 +713,10 @@ Public Class obj_SolretorMovSSCC
     ''' <summary>
     ''' Undoes a pallet's lines: adds each line's quantity back to its origin pallet, then flags
     ''' every line of SsccCab as eliminated. Only the origin's fltM2003QtdActual rises; its unit
-    ''' counts and strM2003IA_30_Quantidade stay as they are.
+    ''' counts and strM2003IA_30_Quantidade stay as they are. Modulo (the caller's form) goes to
+    ''' the log.
     ''' </summary>
-    Public Sub eliminaLinhasSSCC(ByVal SsccCab As String, ByVal GravaSAP As Boolean)
+    Public Sub eliminaLinhasSSCC(ByVal SsccCab As String, ByVal GravaSAP As Boolean, Optional ByVal Modulo As String = "")
 
         Dim ConnStock As New SqlConnection(Class_SolretorGlobais.conecçao)
         ConnStock.Open()
@@ -773,7 +783,7 @@ Public Class obj_SolretorMovSSCC
 
         Comand_.ExecuteNonQuery()
 
-        Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand_.CommandText, False)
+        Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Modulo & " " & Comand_.CommandText, False)
 
 
         Conn_.Close()
@@ -1016,6 +1026,168 @@ Public Class obj_SolretorMovSSCC
 
         End Try
 
+    End Sub
+
+    ' A command on the caller's connection and transaction, or on a new open connection of its own.
+    Private Function Comando(ByVal Sql As String, ByVal Ligacao As SqlConnection, ByVal Transacao As SqlTransaction) As SqlCommand
+        If Ligacao Is Nothing Then
+            Ligacao = New SqlConnection(conecçao)
+            Ligacao.Open()
+        End If
+        Return New SqlCommand(Sql, Ligacao, Transacao)
+    End Function
+
+    ''' <summary>
+    ''' Production weighing's form of NovoSSCC: the new header's id comes back first, and the
+    ''' pallet's warehouse comes where the pallet number was.
+    ''' </summary>
+    Public Sub NovoSSCC(ByRef IdSSCC As Integer, ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
+                        GTIN As String, EAN As String, Ia03 As String, Ia04 As String, Lote As String, Ia11 As String, Ia13 As String, Ia14 As String, Ia15 As String, Ia16 As String,
+                        Ia17 As String, Ia18 As String, Ia19 As String, Ia20 As String, Ia21 As String, Ia22 As String, Ia30 As String, Ia31 As String, Ia32 As String, Ia33 As String,
+                        Ia34 As String, Ia35 As String, Ia36 As String, Ia37 As String, Ia41 As String, Ia400 As String, Ia401 As String, Ia402 As String, Ia403 As String, Ia422 As String,
+                        Modulo As String, QtdInicial As Double, QtdReservada As Double, QtdActual As Double, QtdEmUnidades As Integer, QtdUnCx As Integer, CodLocalArm As Integer,
+                        CodTipoMovimento As Integer, Peso As Double, DataRegisto As String, User As String, ContemLinhas As Boolean, LinhaProducao As String, TipoSSCC As String,
+                        EstadoSSCC As String, Natureza As String, SSCCMisto As Boolean, Armazem As String, Localizacao As String)
+        NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
+                 Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
+                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, "0", Localizacao, Nothing, Nothing, Armazem, IdSSCC)
+    End Sub
+
+    ''' <summary>
+    ''' Receipt's form of NovoSSCC (the sorting screen's NovoSSCC1 shape): the warehouse after the
+    ''' current quantity and the caller's connection and transaction at the end. The sorting fields
+    ''' (category to base) are NovoSSCC1's and are not kept here; the pallet number column is a
+    ''' number, so text that is not one counts as 0.
+    ''' </summary>
+    Public Sub NovoSSCC(ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
+                        GTIN As String, EAN As String, Ia03 As String, Ia04 As String, Lote As String, Ia11 As String, Ia13 As String, Ia14 As String, Ia15 As String, Ia16 As String,
+                        Ia17 As String, Ia18 As String, Ia19 As String, Ia20 As String, Ia21 As String, Ia22 As String, Ia30 As String, Ia31 As String, Ia32 As String, Ia33 As String,
+                        Ia34 As String, Ia35 As String, Ia36 As String, Ia37 As String, Ia41 As String, Ia400 As String, Ia401 As String, Ia402 As String, Ia403 As String, Ia422 As String,
+                        Modulo As String, QtdInicial As Double, QtdReservada As Double, QtdActual As Double, Armazem As String, QtdEmUnidades As Integer, QtdUnCx As Integer,
+                        CodLocalArm As Integer, CodTipoMovimento As Integer, Peso As Double, DataRegisto As String, User As String, ContemLinhas As Boolean, LinhaProducao As String,
+                        TipoSSCC As String, EstadoSSCC As String, Natureza As String, SSCCMisto As Boolean, NumPalete As String, Localizacao As String,
+                        Categoria As String, Classe As String, Destino As Integer, Maquina As Integer, LinhaMaquina As Integer, TipoProducao As Integer, TipoOvo As Integer,
+                        Pavilhao As Integer, DataCriacao As String, Produtor As Integer, LoteId As Integer, Caixa As String, Base As String, Ligacao As SqlConnection, Transacao As SqlTransaction)
+        NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
+                 Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
+                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, CStr(Val(NumPalete)), Localizacao, Ligacao, Transacao, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Production weighing's form of NovoSSCCLin: the user's name and the module come with the line
+    ''' (the line keeps only the user's code); bitError comes back True when the line was not
+    ''' written, as when the origin pallet holds less than the quantity.
+    ''' </summary>
+    Public Sub NovoSSCCLin(ByRef IdLin As Integer, ByRef IdCab As Integer, ByVal SSCC As String, ByRef NumItem As Integer, ByVal Origem As String, ByVal CodArtigo As String,
+                           ByVal ArtigoId As Integer, ByVal Lote As String, ByVal Qtd As Double, ByVal Data As String, ByVal User As String, ByVal UserNome As String,
+                           ByVal NumLinha As Integer, ByVal Modulo As String, ByRef bitError As Boolean)
+        bitError = False
+        NovoSSCCLin(IdLin, IdCab, SSCC, NumItem, Origem, CodArtigo, ArtigoId, Lote, Qtd, Data, User, NumLinha, Nothing, Nothing, bitError)
+    End Sub
+
+    ''' <summary>
+    ''' Numbers again header IdSSCC when NovoSSCC could not: the number is built from the id as
+    ''' NovoSSCC builds it and comes back in SSCC. SqlErr says why when it cannot be done.
+    ''' </summary>
+    Public Sub RecriaSSCC(ByRef IdSSCC As Integer, ByRef SSCC As String, ByRef SqlErr As String)
+        If IdSSCC = 0 Then
+            SqlErr = "Não foi possível criar o SSCC."
+            Exit Sub
+        End If
+        Dim Numero As String = "3" & CodPaisEAN & CodRegCodipor & Format(IdSSCC, "000000000")
+        Dim Digito As Integer
+        calculaCheckDiditSSCC(Numero, Digito)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET strM2003IA_00_SSCC = @SSCC WHERE intM2003IdCabSSCC = @Id", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", Numero & Digito)
+                Comand.Parameters.AddWithValue("@Id", IdSSCC)
+                If Comand.ExecuteNonQuery() = 0 Then
+                    SqlErr = "Não existe o SSCC com o id " & IdSSCC & "."
+                    Exit Sub
+                End If
+                Class_SolretorGlobais.InsereNoLog(True, "RecriaSSCC " & IdSSCC & ": " & Numero & Digito, False)
+            End Using
+            SSCC = Numero & Digito
+        Catch ex As Exception
+            SqlErr = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The module (form Tag) that made the SSCC, its description with the date (ModData) and its
+    ''' user; they stay as passed when the SSCC is not found.
+    ''' </summary>
+    Public Sub ValidaModulo(ByVal SSCC As String, ByRef Modulo As String, ByRef ModData As String, ByRef ModUser As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT C.strM2003Modulo, M.[strT2010Descrição] AS Descricao, C.dtmM2003DataRegisto, C.strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab C " &
+                    "LEFT JOIN dbo.USR_Solretor2_T2010_ModulosRastreio M ON M.strT2010Codigo = C.strM2003Modulo WHERE C.strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Using reader As SqlDataReader = Comand.ExecuteReader()
+                    If Not reader.Read() Then Exit Sub
+                    Modulo = reader("strM2003Modulo") & ""
+                    ModData = Trim(Modulo & " " & reader("Descricao") & " " & reader("dtmM2003DataRegisto"))
+                    ModUser = reader("strM2003User") & ""
+                End Using
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "ValidaModulo " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' True when the SSCC is already flagged eliminated; Erro is True when it could not be read.
+    ''' </summary>
+    Public Function ValidaSSCCProdEliminado(ByVal SSCC As String, ByRef Erro As Boolean) As Boolean
+        Erro = False
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT COUNT(*) FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC AND bitM2003Eliminado = 1", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Return CInt(Comand.ExecuteScalar()) > 0
+            End Using
+        Catch ex As Exception
+            Erro = True
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' True when the SSCC has moved since it was made: taken into another pallet or shipped (lines
+    ''' not eliminated).
+    ''' </summary>
+    Public Function VerificaMovimentos(ByVal SSCC As String) As Boolean
+        Using Conn As New SqlConnection(conecçao)
+            Conn.Open()
+            Dim Comand As New SqlCommand("SELECT (SELECT COUNT(*) FROM dbo.USR_Solretor2_M2004_SSCC_Lin WHERE strM2004SSCCOrigem = @SSCC AND bitM2004Eliminado IS NULL) + " &
+                "(SELECT COUNT(*) FROM dbo.USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE strM2011SSCC = @SSCC AND bitM2011Eliminado IS NULL)", Conn)
+            Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+            Return CInt(Comand.ExecuteScalar()) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Records why a production SSCC is undone (USR_Solretor2_M2022_SSCCProdEliminados): the reason
+    ''' id, the user and now.
+    ''' </summary>
+    Public Sub AdicionaMotivoEliminacaoSSCCProd(ByVal SSCC As String, ByVal IdMotivo As Integer, ByVal Utilizador As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2022_SSCCProdEliminados (strM2022SSCC, intM2022IdMotivo, strM2022User, dtmM2022DataRegisto) VALUES (@SSCC, @Motivo, @User, @Data)", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.Parameters.AddWithValue("@Motivo", IdMotivo)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "AdicionaMotivoEliminacaoSSCCProd " & SSCC & ": " & ex.Message, True)
+        End Try
     End Sub
     ''' <summary>
     ''' Sums fltM2003QtdActual over USR_Solretor2_View_SSCCEmStock for one article. When the article has

@@ -29,6 +29,9 @@ CREATE TABLE [dbo].[USR_Solretor2_M2018_MovimentosDevolucaoFornecedor] ([intM201
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2021_Historico] ([intM2021Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2021IdSSCC] int, [intM2021IdAcao] int, [strM2021Modulo] nvarchar(50), [strM2021Posto] nvarchar(50), [strM2021Versao] nvarchar(50), [dtmM2021Registo] datetime, [strM2021User] nvarchar(50))
 GO
+-- reasons production SSCCs were undone (obj_SolretorMovSSCC.AdicionaMotivoEliminacaoSSCCProd)
+CREATE TABLE [dbo].[USR_Solretor2_M2022_SSCCProdEliminados] ([intM2022Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2022SSCC] nvarchar(50), [intM2022IdMotivo] int, [strM2022User] nvarchar(50), [dtmM2022DataRegisto] datetime)
+GO
 CREATE TABLE [dbo].[USR_Solretor2_T2006_Departamentos] ([intT2006IdDepartamento] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2006Descricao] nvarchar(255))
 GO
 CREATE TABLE [dbo].[USR_Solretor2_T2007_TiposDocumento] ([intT2007IdDocumento] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2007Abreviatura] nvarchar(50), [strT2007Descricao] nvarchar(255))
