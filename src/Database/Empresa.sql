@@ -301,6 +301,47 @@ CREATE TABLE [dbo].[OITT] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Qauntity] 
 GO
 CREATE TABLE [dbo].[ITT1] ([Father] nvarchar(50) NOT NULL, [Code] nvarchar(50) NOT NULL, [Quantity] float, [Warehouse] nvarchar(50))
 GO
+-- seed for receiving and production: a purchase order, a production order with its components in stock, a bill of materials
+INSERT INTO [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorCab] (NumDoc, Serie, Entidade, Nome, Morada, DataDoc, DataVencimento, Observacoes, StatusCab) VALUES ('1001', '2027', 'F001', N'Moagem do Norte, Lda', N'Rua da Fábrica 1, Porto', '01-12-2026', '31-12-2027', '', 0)
+GO
+INSERT INTO [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorLin] (IdLin, NumDoc, Serie, Artigo, Descricao, Armazem, Quantidade, PrecUnit, QtdPendenteEncLin, DataDoc, DataVencimento, Nome, Observacoes, StatusCab) VALUES (1001, '1001', '2027', 'MP001', N'Farinha de trigo T65', 'A01', 500, 0.45, 500, '01-12-2026', '31-12-2027', N'Moagem do Norte, Lda', '', 0)
+GO
+INSERT INTO [dbo].[USR_Solretor2PRI_View_Qtds_Encomenda_por_Linha] (Id, NumDoc, Artigo, Descricao, Armazem, DescArm, [Qtd.Dz], [Qtd.Satisfeita]) VALUES (1001, '1001', 'MP001', N'Farinha de trigo T65', 'A01', N'Armazém de matérias-primas', 500, 0)
+GO
+INSERT INTO [dbo].[USR_Solretor2PRI_View_DocumentosCompra] (Documento, Descricao) VALUES ('GR', 'Guia de Remessa')
+GO
+INSERT INTO [dbo].[View_USR_Solretor2PRI_Armazens] (Armazem, Descricao) VALUES ('A01', N'Armazém de matérias-primas')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2019_Localizacoes] (strT2019Codigo, strT2019Descricao) VALUES ('REC', N'Cais de receção')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2019_Localizacoes] (strT2019Codigo, strT2019Descricao) VALUES ('PRD', N'Linha de produção')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2008_LinhasDeProducao] (strT2008CodBotao, strT2008Abreviatura, strT2008Descricao) VALUES ('E1', 'L1', 'Linha 1')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2010_ModulosRastreio] ([strT2010Codigo], [strT2010Descrição]) VALUES ('2.01', N'Recepção - Entradas')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2010_ModulosRastreio] ([strT2010Codigo], [strT2010Descrição]) VALUES ('5.03', N'Produção Pesagens')
+GO
+INSERT INTO [dbo].[OWHS] (WhsCode, WhsName) VALUES ('01', N'Armazém geral')
+GO
+INSERT INTO [dbo].[OITM] (ItemCode, ItemName, CodeBars, DfltWH, ManBtchNum, OnHand, U_XX_ITF14) VALUES ('PA001', N'Pão de forma 500g', '5601234000123', '01', 'Y', 0, '15601234000120')
+GO
+INSERT INTO [dbo].[OITM] (ItemCode, ItemName, DfltWH, ManBtchNum, OnHand) VALUES ('MP001', N'Farinha de trigo T65', '01', 'Y', 100)
+GO
+INSERT INTO [dbo].[OITW] (ItemCode, WhsCode, OnHand) VALUES ('MP001', '01', 100)
+GO
+INSERT INTO [dbo].[OITT] (Code, Qauntity) VALUES ('PA001', 1)
+GO
+INSERT INTO [dbo].[ITT1] (Father, Code, Quantity, Warehouse) VALUES ('PA001', 'MP001', 0.3, '01')
+GO
+INSERT INTO [dbo].[NNM1] (Series, ObjectCode, SeriesName, NextNumber) VALUES (27202, '202', '27-PROD', 1)
+GO
+INSERT INTO [dbo].[OWOR] (DocEntry, DocNum, ItemCode, PlannedQty, CmpltQty, Status, Type, Warehouse) VALUES (1, 1, 'PA001', 100, 0, 'R', 'S', '01')
+GO
+INSERT INTO [dbo].[WOR1] (DocEntry, LineNum, ItemCode, BaseQty, PlannedQty, IssuedQty, WhsCode, IssueType) VALUES (1, 0, 'MP001', 0.3, 30, 0, '01', 'M')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] (strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_00_SSCC, strM2003IA_10_Lote, strM2003IA_15_DataMinimaValidade, fltM2003QuantidadeInicial, fltM2003QtdActual, strCodArmazem, strM2003Modulo, dtmM2003DataHoraEntArmazem) VALUES ('MP001', N'Farinha de trigo T65', '356099990000000017', 'LF-001', '271231', 100, 100, '01', '2.01', '20261201 08:00:00')
+GO
 CREATE TABLE [dbo].[IBT1] ([BatchNum] nvarchar(50), [ItemCode] nvarchar(50), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLinNum] int, [Quantity] float, [ExpDate] datetime)
 GO
 CREATE TABLE [dbo].[@XX_MOTIVODEVOLUCAO] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_MG_ClienteForn] nvarchar(1))
