@@ -33,15 +33,13 @@ Partial Public Class FormSolretor1ProducaoPesagens
         DataGridView1.Columns.Add("QtdPend", "Qtd Pendente")
         DataGridView1.Columns.Add("IdLin", "Lin")
         DataGridView1.Columns.Add("NumOrdLote", "Num Ordem")
-        ' Column lookup by name ignores case, so "idLin" finds the IdLin column. IdLin and
-        ' NumOrdLote stay hidden but carry the order line number and pallet sequence.
-        DataGridView1.Columns("idLin").Width = 0
-        DataGridView1.Columns("idLin").Visible = False
-        DataGridView1.Columns("NumOrdLote").Width = 0
+        ' Columns are looked up by name as created (Mono matches names by case). IdLin and
+        ' NumOrdLote stay hidden but carry the order line number and pallet sequence. Hidden
+        ' columns get no width of 0: Mono refuses one below MinimumWidth.
+        DataGridView1.Columns("IdLin").Visible = False
         DataGridView1.Columns("NumOrdLote").Visible = False
         DataGridView1.Columns("Lote").Width = 70
         DataGridView1.Columns("SSCC").Width = 120
-        DataGridView1.Columns("Validade").Width = 0
         DataGridView1.Columns("Validade").Visible = False
         DataGridView1.Columns("codigo").Width = 70
         DataGridView1.Columns("Desc").Width = 200
@@ -294,7 +292,7 @@ Partial Public Class FormSolretor1ProducaoPesagens
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         FlowLayoutPanelSolretor2Lotes.Controls.Clear()
 
-        CarregaLotesSSCCDisponiveis(Me.DataGridView1.CurrentRow.Cells("codigo").Value, Me.DataGridView1.CurrentRow.Cells("arm").Value)
+        CarregaLotesSSCCDisponiveis(Me.DataGridView1.CurrentRow.Cells("codigo").Value, Me.DataGridView1.CurrentRow.Cells("Arm").Value)
 
     End Sub
 
