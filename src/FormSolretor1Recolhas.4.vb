@@ -344,6 +344,17 @@ Partial Public Class FormSolretor1Recolhas
         End If
     End Sub
     ''' <summary>
+    ''' ERP entry (goods receipt) of the weighed dozens of the article and lot into the chosen
+    ''' warehouse. docstock comes back with the document number; when it cannot be posted the reason
+    ''' goes to _doc and is thrown, so the caller's transaction rolls the weighing back.
+    ''' </summary>
+    Private Sub CriarDocEntradaStockErp(ByRef docstock As String, ByRef _doc As String, ByVal idsscc As String)
+        If Not objERP.MovimentoStockERP(True, tbCodArtigo.Text, tbLote.Text, cbArmazem.Tag, Convert.ToDouble(tbQtdDz.Text), modulo & " " & tbRecolha.Text & " - SSCC: " & idsscc, "", docstock, _doc) Then
+            Throw New Exception("Erro ao gravar no ERP: " & _doc)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Looks up the producer named after NomeEmpresa. If it is missing, one is inserted and read
     ''' again.
     ''' </summary>

@@ -186,6 +186,33 @@ Partial Public Class FormSolretor1Triagens
     End Sub
 
     ''' <summary>
+    ''' ERP exit (goods issue) of each component pallet's used quantity in the grid, by its article,
+    ''' lot and warehouse. swErroAdo comes back True at the first that fails, with the reason in
+    ''' ErrorGravaDocErp1 (also shown); numDocErp1 holds the last document.
+    ''' </summary>
+    Private Sub SaidaComponentesERP(ByRef numDocErp1 As String, ByRef ErrorGravaDocErp1 As String, ByRef swErroAdo As Boolean)
+        For i As Integer = 0 To DataGridView1.Rows.Count - 2
+            Dim r As DataGridViewRow = DataGridView1.Rows(i)
+            If Val(r.Cells("QtdUtilizada").Value) <= 0 Then Continue For
+            If Not objERP.MovimentoStockERP(False, r.Cells("codigo").Value, r.Cells("Lote").Value, r.Cells("Arm").Value, r.Cells("QtdUtilizada").Value, modulo & " - " & tbArtigo.Text & " " & tbLote.Text, "", numDocErp1, ErrorGravaDocErp1) Then
+                swErroAdo = True
+                MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp1, MsgBoxStyle.Exclamation, tituloMensagem)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' ERP entry (goods receipt) of the sorted dozens of the article and lot into the destination
+    ''' warehouse; numDocErp comes back with the document, ErrorGravaDocErp with the reason when not.
+    ''' </summary>
+    Private Sub EntradaProdutoAcabado(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String)
+        If Not objERP.MovimentoStockERP(True, tbArtigo.Text, tbLote.Text, armazemDestino, Convert.ToDouble(tbQuantidade.Text), modulo & " - SSCC: " & LabelSolretorGeral00SSCC.Text, "", numDocErp, ErrorGravaDocErp) Then
+            MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Runs after commit and outside the transaction. Any failure is silently dropped, leaving the
     ''' header without its ERP document number.
     ''' </summary>

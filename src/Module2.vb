@@ -5,6 +5,9 @@ Public Module Module2
 
     Public oCompany As New SAPbobsCOM.Company
 
+    ' The other ERP's engine, which the collection screen closes; nothing opens a company on it.
+    Public objMotorErp As Interop.ErpBS800.ErpBS
+
     ''' <summary>
     ''' Connects oCompany to the business database (BDados on Server, with the SQL user). Returns 0
     ''' when connected, otherwise the error code; GetLastErrorDescription gives the reason.

@@ -104,6 +104,45 @@ Public Class Obj_SolretorERP
     End Sub
 
     ''' <summary>
+    ''' Takes a pallet's stock out of the ERP before the pallet is deleted: a goods issue of Qtd of the
+    ''' article and lot in its warehouse. Erro comes back True when it could not be posted (the
+    ''' reason in ErrorGravaDocErp, also shown); numDocErp holds the document.
+    ''' </summary>
+    Public Sub RetirarProdutoAcabadoERP(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByRef Erro As Boolean, ByVal sscc As String, ByVal Artigo As String,
+                                        ByVal Lote As String, ByVal Qtd As String, ByVal Armazem As String, ByVal modulo As String)
+        Erro = Not MovimentoStockERP(False, Artigo, Lote, Armazem, Val(Qtd), modulo & " - SSCC: " & sscc, "", numDocErp, ErrorGravaDocErp)
+        If Erro Then MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
+    End Sub
+
+    ''' <summary>
+    ''' Puts back into the ERP the components a pallet was made of (its lines, by article, lot and
+    ''' origin warehouse), one goods receipt each, before the pallet is deleted. Erro comes back True
+    ''' at the first that fails, with the reason in ErrorGravaDocErp (also shown).
+    ''' </summary>
+    Public Sub EntradaStockERP(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByRef Erro As Boolean, ByVal sscc As String, ByVal modulo As String)
+        Dim linhas As New List(Of Object())
+        Using ligacao As New SqlConnection(conecçao)
+            ligacao.Open()
+            Dim c As New SqlCommand("SELECT strM2004CodArtigo, strM2004Lote, strCodArmazem, Qtd FROM USR_Solretor2SAP_View_ConsultaSSCCLinAgrupado_Lotes WHERE StrM2003SSCCCab = @sscc", ligacao)
+            c.Parameters.AddWithValue("@sscc", If(sscc, ""))
+            Using rd As SqlDataReader = c.ExecuteReader()
+                While rd.Read()
+                    Dim v(3) As Object
+                    rd.GetValues(v)
+                    linhas.Add(v)
+                End While
+            End Using
+        End Using
+        For Each v As Object() In linhas
+            If Not MovimentoStockERP(True, v(0).ToString, v(1).ToString, v(2).ToString, CDbl(v(3)), modulo & " - SSCC: " & sscc, "", numDocErp, ErrorGravaDocErp) Then
+                Erro = True
+                MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' One SAP goods receipt (entrada) or goods issue of qtd of an article, lot and warehouse, in the
     ''' series named serie for this section, with the remarks obs and, when given, the reason code.
     ''' Returns True when posted (numDoc = its DocNum), False with the reason in erro.

@@ -1734,6 +1734,61 @@ Public Class obj_SolretorMovSSCC
     End Sub
 
     ''' <summary>
+    ''' Sorting's form of NovoSSCC: the pallet's warehouse after the unit counts, then the sorting
+    ''' fields (category, class, box and base by description, their ids looked up from the tables of
+    ''' the same names), destination, machine and its line, production and egg type, poultry house,
+    ''' laying date, producer and lot id, all in the caller's transaction. The current quantity also
+    ''' goes to fltM2003QuantidadeActual, which sorting reads to pick and withdraw pallets.
+    ''' IdSSCCNovo comes back with the new header's id.
+    ''' </summary>
+    Public Sub NovoSSCC1(ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
+                         GTIN As String, EAN As String, Ia03 As String, Ia04 As String, Lote As String, Ia11 As String, Ia13 As String, Ia14 As String, Ia15 As String, Ia16 As String,
+                         Ia17 As String, Ia18 As String, Ia19 As String, Ia20 As String, Ia21 As String, Ia22 As String, Ia30 As String, Ia31 As String, Ia32 As String, Ia33 As String,
+                         Ia34 As String, Ia35 As String, Ia36 As String, Ia37 As String, Ia41 As String, Ia400 As String, Ia401 As String, Ia402 As String, Ia403 As String, Ia422 As String,
+                         Modulo As String, QtdInicial As Double, QtdReservada As Double, QtdActual As Double, QtdEmUnidades As Integer, QtdUnCx As Integer, Armazem As String,
+                         CodLocalArm As Integer, CodTipoMovimento As Integer, Peso As Double, DataRegisto As String, User As String, ContemLinhas As Boolean, LinhaProducao As String,
+                         TipoSSCC As String, EstadoSSCC As String, Natureza As String, SSCCMisto As Boolean, NumPalete As String, Localizacao As String,
+                         Categoria As String, Classe As String, Destino As Integer, Maquina As Integer, LinhaMaquina As Integer, TipoProducao As Integer, TipoOvo As Integer,
+                         Pavilhao As Integer, DataCriacao As String, Produtor As Integer, LoteId As Integer, Caixa As String, Base As String, Ligacao As SqlConnection, Transacao As SqlTransaction,
+                         Optional ByRef IdSSCCNovo As Integer = 0)
+        NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
+                 Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
+                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, CStr(Val(NumPalete)), Localizacao, Ligacao, Transacao, Armazem, IdSSCCNovo)
+        Dim cmd As SqlCommand = Comando("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QuantidadeActual = @Qtd, Categoria = @Cat, Classe = @Classe, Caixa = @Caixa, Base = @Base, " &
+            "intCategoria = (SELECT MAX(CategoriaId) FROM Categoria WHERE Descricao = @Cat), intClasse = (SELECT MAX(ClasseId) FROM Classe WHERE Descricao = @Classe), " &
+            "intCaixa = (SELECT MAX(CaixaId) FROM Caixa WHERE Descricao = @Caixa), intBase = (SELECT MAX(BaseId) FROM Base WHERE Descricao = @Base), DestinoId = @Destino, " &
+            "maquina = @Maquina, linhaProducao_Maquina = @Linha, tipoProduto = @TipoProducao, intTipoOvo = @TipoOvo, intPavilhao = @Pavilhao, dtm_DataPostura = @Postura, " &
+            "intProdutor = @Produtor, intLoteId = @LoteId WHERE intM2003IdCabSSCC = @Id", Ligacao, Transacao)
+        Dim valores As Object() = {"@Qtd", Math.Round(QtdActual, 5), "@Cat", Categoria, "@Classe", Classe, "@Caixa", Caixa, "@Base", Base, "@Destino", Destino, "@Maquina", Maquina,
+            "@Linha", LinhaMaquina, "@TipoProducao", TipoProducao, "@TipoOvo", TipoOvo, "@Pavilhao", Pavilhao, "@Postura", If(DataCriacao = "", CObj(DBNull.Value), DataCriacao),
+            "@Produtor", Produtor, "@LoteId", LoteId, "@Id", IdSSCCNovo}
+        For i As Integer = 0 To valores.Length - 1 Step 2
+            cmd.Parameters.AddWithValue(valores(i), If(valores(i + 1), String.Empty))
+        Next
+        cmd.ExecuteNonQuery()
+        If Ligacao Is Nothing Then cmd.Connection.Close()
+    End Sub
+
+    ''' <summary>
+    ''' One egg collection weighing as a pallet, in the caller's transaction: Qtd30 dozens (the
+    ''' pallet's quantity, QtdDz) and Qtd37 eggs, its expiry (yyMMdd) as both validity dates, today
+    ''' (yyMMdd) as production and laying date, DataPostura (yyyy-MM-dd) as the laying day, with the
+    ''' destination, production and egg type, warehouse, producer and poultry house sorting reads
+    ''' back. SSCC comes back with the pallet's number; the result is the header's id.
+    ''' </summary>
+    Public Function SSCC_Recolha(ByVal Lote As String, ByVal Descricao As String, ByVal Codigo As String, ByRef SSCC As String, ByVal GTIN As String, ByVal EAN As String,
+                                 ByVal Qtd30 As String, ByVal Qtd37 As String, ByVal QtdInicial As Double, ByVal QtdDz As Double, ByVal QtdUnCx As Integer, ByVal Peso As Double,
+                                 ByVal PaisOrigem As String, ByVal User As String, ByVal Modulo As String, ByVal Destino As Integer, ByVal TipoProducao As Integer, ByVal TipoOvo As Integer,
+                                 ByVal DataRegisto As String, ByVal Validade As String, ByVal DataProducao As String, ByVal DataPostura As String, ByVal Armazem As String,
+                                 ByVal Produtor As Integer, ByVal Pavilhao As Integer, ByVal Localizacao As String, ByVal Ligacao As SqlConnection, ByVal Transacao As SqlTransaction) As String
+        Dim Id As Integer
+        NovoSSCC1(Codigo, Descricao, 0, DataRegisto, SSCC, GTIN, EAN, "", "", Lote, DataProducao, "", "", Validade, "", Validade, DataProducao, "", "", "", "", Qtd30,
+                  "", "", "", "", "", "", Qtd37, "", "", "", "", "", PaisOrigem, Modulo, QtdInicial, 0, QtdDz, CInt(Val(Qtd37)), QtdUnCx, Armazem, 0, 0, Peso, DataRegisto, User,
+                  False, "", "", "", "", False, "", Localizacao, "", "", Destino, 0, 0, TipoProducao, TipoOvo, Pavilhao, DataPostura, Produtor, 0, "", "", Ligacao, Transacao, Id)
+        Return CStr(Id)
+    End Function
+
+    ''' <summary>
     ''' Doubles every single quote so a value can sit inside a '...' SQL literal: it's becomes
     ''' it''s. Only for quoted values; numbers are concatenated without it.
     ''' </summary>
