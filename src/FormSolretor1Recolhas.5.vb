@@ -150,7 +150,6 @@ Partial Public Class FormSolretor1Recolhas
             ' separators.
             Dim datavali As String = Format(DateTimePicker1.Value, "yy-MM-dd")
             Dim datavali1 As String = Format(DateTimePicker1.Value, "yyMMdd")
-            Dim dtHoje As Date = Format(Now, "yy-MM")
             FormSolretor9Etiqueta3.LabelClasse.Text = "S/"
             FormSolretor9Etiqueta3.LabelCategoria.Text = "S/"
             FormSolretor9Etiqueta3.LabelTipo.Text = "S/"

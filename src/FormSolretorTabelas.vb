@@ -158,7 +158,11 @@ Public Class FormSolretorTabelas
     End Sub
 
     Private Sub ButtonTabLinhasProd_Click(sender As Object, e As EventArgs) Handles ButtonTabLinhasProd.Click
-
+        CarregaListagemLinhasProd()
+        ButtonTabLinhasProd.BackColor = Color.Navy
+        ButtonTabLinhasProd.ForeColor = Color.White
+        ButtonTabArtigos.BackColor = Color.LightGray
+        ButtonTabArtigos.ForeColor = Color.Black
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -174,7 +178,12 @@ Public Class FormSolretorTabelas
             FormSolretorArtigos.TextBoxSolretorArtigoID.Text = CStr(DataGridViewTabelas.CurrentRow.Cells("id").Value)
             FormSolretorArtigos.Show()
         Else
-
+            ' The production lines tab: the line's form shows the row.
+            FormSolretorLinhasProd.MdiParent = FormSolretor0Principal
+            FormSolretorLinhasProd.LabelSolretorArtigoID.Text = CStr(DataGridViewTabelas.CurrentRow.Cells("Id").Value)
+            FormSolretorLinhasProd.TextBoxSolretorLPCodigo.Text = CStr(DataGridViewTabelas.CurrentRow.Cells("Codigo").Value)
+            FormSolretorLinhasProd.TextBoxSolretorLPDescricao.Text = CStr(DataGridViewTabelas.CurrentRow.Cells("Descrição").Value)
+            FormSolretorLinhasProd.Show()
         End If
     End Sub
 
