@@ -61,7 +61,7 @@ Public Class FormSolretor2AtividadesPavilhoes
 
     Private Sub MpK_Calendar1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MpK_Calendar1.Load
         ' Opens on today's date.
-        Me.MpK_Calendar1.SelectedDate = Format$(Now, "dd-MM-yyyy")
+        Me.MpK_Calendar1.SelectedDate = Today
     End Sub
 
     Private Sub MpK_Calendar1_SelectedDateChanged(ByVal sender As System.Object, ByVal e As MPK_Calendar.SelectedDateChangedEventArgs) Handles MpK_Calendar1.SelectedDateChanged

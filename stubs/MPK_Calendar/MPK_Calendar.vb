@@ -14,7 +14,7 @@ Namespace MPK_Calendar
 
     Public Class MPK_Calendar
         Inherits UserControl
-        Private WithEvents Cal As New MonthCalendar With {.MaxSelectionCount = 1, .Dock = DockStyle.Fill}
+        Private WithEvents Cal As New MonthCalendar With {.MaxSelectionCount = 1}
         Public Event SelectedDateChanged(ByVal sender As Object, ByVal e As SelectedDateChangedEventArgs)
 
         Public Property AbbreviateWeekDayHeader As Boolean
@@ -30,6 +30,7 @@ Namespace MPK_Calendar
         Public Property SelectedDayFontColor As Color
         Public Property ApptFont As Font
         Public Property NoApptFont As Font
+        Public Property HeaderFont As Font
 
         Public Sub New()
             Controls.Add(Cal)
@@ -59,15 +60,6 @@ Namespace MPK_Calendar
             End Get
             Set(ByVal v As Color)
                 Cal.TrailingForeColor = v
-            End Set
-        End Property
-
-        Public Property HeaderFont As Font
-            Get
-                Return Cal.Font
-            End Get
-            Set(ByVal v As Font)
-                Cal.Font = v
             End Set
         End Property
 
