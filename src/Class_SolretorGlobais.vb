@@ -18,6 +18,7 @@ Public Class Class_SolretorGlobais
     ' The log database; the setup panel always writes "ScreenSistema".
     Public Shared BDLog As String = "ScreenSistema"
     Public Shared secçao As String = String.Empty
+    Public Shared Serie As String = String.Empty
     Public Shared Sistema As String = String.Empty
     Public Shared usersql As String = String.Empty
     Public Shared Pass As String = String.Empty

@@ -421,7 +421,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub ExpediçãoToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click, Botao_X64.Click
-
+        FormSolretor1X64Comunications.MdiParent = Me
+        FormSolretor1X64Comunications.Show()
+        FormSolretor1X64Comunications.BringToFront()
     End Sub
 
     Private Sub ProduçãoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prod_Producao.Click, Botao_Producao.Click

@@ -887,6 +887,24 @@ Public Class obj_SolretorMovSSCC
     End Sub
 
     ''' <summary>
+    ''' alteraQtdStockSSCC for the handheld terminals; flag tells whether the quantity was written.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCC_X64(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String, ByRef flag As Boolean)
+        Dim Qtd As Double
+        Dim Conn1 As New SqlConnection(conecçao)
+        Conn1.Open()
+        Dim Comand1 As New SqlCommand("SELECT fltM2003QtdActual FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = @sscc", Conn1)
+        Comand1.Parameters.AddWithValue("@sscc", If(SSCC, ""))
+        Try
+            Qtd = Math.Round(CDbl(Comand1.ExecuteScalar()), 5)
+        Catch ex As Exception
+        End Try
+        Conn1.Close()
+        flag = Qtd - QtdValida > 0
+        If flag Then alteraQtdStockSSCC(SSCC, QtdValida, GravaNoSAP, EtiDoc)
+    End Sub
+
+    ''' <summary>
     ''' Same reads, rules and writes as alteraQtdStockSSCC.
     ''' </summary>
     Public Sub alteraQtdStockSSCCDesperdicio(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
