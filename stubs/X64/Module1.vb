@@ -94,13 +94,13 @@ Public Module Module1
                     w.WriteLine()
                 Case "read"
                     For Each f In campos
-                        w.Write(vbCrLf & f(0) & "> ")
+                        w.Write(vbLf & f(0) & "> ")
                         Dim v = Linha(r)
                         If teclas.ContainsKey(v) Then Return teclas(v)
                         If v <> "" AndAlso f(2) > 0 Then f(1) = Left(v, f(2))
                     Next
                     If campos.Count = 0 Then
-                        w.Write(vbCrLf & "> ")
+                        w.Write(vbLf & "> ")
                         Dim v = Linha(r)
                         If teclas.ContainsKey(v) Then Return teclas(v)
                     End If
