@@ -30,12 +30,6 @@ Namespace SAPbobsCOM
             End Try
         End Function
 
-        Public ReadOnly Property Connected As Boolean
-            Get
-                Return Ligacao IsNot Nothing
-            End Get
-        End Property
-
         Public Sub StartTransaction()
             Transacao = Ligacao.BeginTransaction()
         End Sub
@@ -176,11 +170,6 @@ Namespace SAPbobsCOM
         Friend Sub New(ByVal r As Registo, Optional ByVal colunasValidas As Registo = Nothing)
             Linha = r : Colunas = colunasValidas
         End Sub
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Linha.Nomes.Count
-            End Get
-        End Property
         Public ReadOnly Property Item(ByVal indice As Object) As Field
             Get
                 If TypeOf indice Is String Then

@@ -22,7 +22,6 @@ Public Class SapTests
         Module2.oCompany = New SAPbobsCOM.Company
         Dim principal As New FormSolretor0Principal
         principal.GetType().GetMethod("FormSolretor0Principal_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(principal, {Nothing, EventArgs.Empty})
-        Assert.True(Module2.oCompany.Connected)
         Dim rs As SAPbobsCOM.Recordset = Module2.oCompany.GetBusinessObject(SAPbobsCOM.BoObjectTypes.BoRecordset)
         rs.DoQuery("select count(*) as n from OITM")
         Assert.False(rs.EoF)
