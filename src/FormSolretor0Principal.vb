@@ -270,6 +270,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub Menu21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rec_Entradas.Click, Botao_Entradas.Click
+        FormSolretor1Entradas.MdiParent = Me
+        FormSolretor1Entradas.Show()
+        FormSolretor1Entradas.BringToFront()
     End Sub
 
 #End Region
