@@ -270,6 +270,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub Menu21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rec_Entradas.Click, Botao_Entradas.Click
+        FormSolretor1Entradas.MdiParent = Me
+        FormSolretor1Entradas.Show()
+        FormSolretor1Entradas.BringToFront()
     End Sub
 
 #End Region
@@ -411,15 +414,19 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub StocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Consulta_Stocks.Click, Arm_ConsultaStocks.Click
-
+        FormSolretorConsultaStock.MdiParent = Me
+        FormSolretorConsultaStock.Show()
+        FormSolretorConsultaStock.BringToFront()
     End Sub
 
     Private Sub DataGridToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_DataGrid.Click
 
     End Sub
 
-    Private Sub ExpedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Plan_ProducaoExpedicao.Click, Botao_Planeamento.Click
-
+    Private Sub ExpedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Plan_ProducaoExpedicao.Click, Botao_Planeamento.Click, VinagreiraToolStripMenuItem.Click, Botao_Vinagreira.Click
+        FormSolretor1Planeamento.MdiParent = Me
+        FormSolretor1Planeamento.Show()
+        FormSolretor1Planeamento.BringToFront()
     End Sub
 
     Private Sub ExpediçãoToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click, Botao_X64.Click
@@ -429,11 +436,15 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub ProduçãoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prod_Producao.Click, Botao_Producao.Click
-
+        FormSolretor1ProducaoPesagens.MdiParent = Me
+        FormSolretor1ProducaoPesagens.Show()
+        FormSolretor1ProducaoPesagens.BringToFront()
     End Sub
 
     Private Sub TransferenciasArmazemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Arm_TransferenciasArmazem.Click, Botao_Tranf_Armazem.Click
-
+        FormSolretor2TranfArmazem.MdiParent = Me
+        FormSolretor2TranfArmazem.Show()
+        FormSolretor2TranfArmazem.BringToFront()
     End Sub
     Private Sub SelecionarImpressoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_SelectImpressora.Click, Botao_Print_Select.Click
 
