@@ -407,7 +407,9 @@ Public Class FormSolretor0Principal
 
 
     Private Sub PreparaçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Picking_Expedicao.Click, Exp_Expedicao.Click
-
+        FormSolretor1ArmazemExpedicao.MdiParent = Me
+        FormSolretor1ArmazemExpedicao.Show()
+        FormSolretor1ArmazemExpedicao.BringToFront()
     End Sub
 
     Private Sub StocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Consulta_Stocks.Click, Arm_ConsultaStocks.Click

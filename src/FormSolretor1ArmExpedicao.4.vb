@@ -561,6 +561,50 @@ Partial Public Class FormSolretor1ArmExpedicao
 
 
 
+   ''' <summary>
+   ''' Loads the chosen SSCC (typed in TextBox1, else the clicked button's Tag) into the active panel
+   ''' and proposes the smaller of the quantity missing and its stock, as the SAP twin does.
+   ''' </summary>
+   Private Sub respondebotoessscc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+      TextBoxSolretorQtdRetirada.Text = 0
+      LabelSolretorSSCCActivo.Text = ""
+      LabelSSCCActivoLote.Text = ""
+      LabelSSCCActivoValidade.Text = ""
+      Dim StockSSCC As Double
+      Dim codeSSCC As String = TextBox1.Text
+      If codeSSCC = "" Then
+         codeSSCC = CType(sender, Button).Tag
+      Else
+         TextBox1.Text = ""
+      End If
+      Dim conn As New SqlConnection(conecçao)
+      conn.Open()
+      Try
+         Dim cmdSSCC As New SqlCommand("select strM2003IA_00_SSCC, fltM2003QtdActual, strM2003IA_15_DataMinimaValidade,strM2003IA_10_Lote from USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = @SSCC ", conn)
+         cmdSSCC.Parameters.AddWithValue("@SSCC", If(codeSSCC, String.Empty))
+         Dim readerr As SqlDataReader = cmdSSCC.ExecuteReader
+         If readerr.Read() Then
+            LabelSolretorSSCCActivo.Text = readerr("strM2003IA_00_SSCC")
+            LabelSSCCActivoLote.Text = readerr("strM2003IA_10_Lote").ToString
+            LabelSSCCActivoValidade.Text = readerr("strM2003IA_15_DataMinimaValidade").ToString
+            If Not IsDBNull(readerr("fltM2003QtdActual")) Then StockSSCC = readerr("fltM2003QtdActual")
+         End If
+         readerr.Close()
+      Catch ex As Exception
+      End Try
+      conn.Close()
+      PanelSSCCActivo.Visible = True
+      TextBox1.Visible = False
+      Button10.Visible = False
+      lerAcomulado()
+      LabelSolretorSSCCActivoStock.Text = StockSSCC
+      If CInt(LabelSolretorQtdEmFalta.Text) > CInt(LabelSolretorSSCCActivoStock.Text) Then
+         TextBoxSolretorQtdRetirada.Text = LabelSolretorSSCCActivoStock.Text
+      Else
+         TextBoxSolretorQtdRetirada.Text = CInt(LabelSolretorQtdEmFalta.Text)
+      End If
+   End Sub
+
 #End Region
  
 

@@ -585,4 +585,22 @@ Partial Public Class FormSolretor1ArmExpedicao
 
     End Sub
 
+    ''' <summary>
+    ''' Shows in TextBoxSolretorQtdPalete how many distinct SSCCs the shipment (header id in
+    ''' LabelSolretorNumExpedicao.Tag) holds, as the SAP twin does; with no lines it is left as it was.
+    ''' </summary>
+    Private Sub QtdPaletes()
+        Dim sqlconnection1 As New SqlConnection(Class_SolretorGlobais.conecçao)
+        sqlconnection1.Open()
+        Try
+            Dim cmd111 As New SqlCommand("SELECT intM2011IdMovimentoCab, COUNT(DISTINCT strM2011SSCC) AS QtdPaletes FROM dbo.USR_Solretor2_M2011_MovimentosExpedicao_Lin GROUP BY intM2011IdMovimentoCab HAVING(intM2011IdMovimentoCab = @IdMovimentoCab)", sqlconnection1)
+            cmd111.Parameters.AddWithValue("@IdMovimentoCab", LabelSolretorNumExpedicao.Tag)
+            Dim reader111 As SqlDataReader = cmd111.ExecuteReader
+            If reader111.Read() Then TextBoxSolretorQtdPalete.Text = reader111("QtdPaletes")
+            reader111.Close()
+        Catch ex As Exception
+        End Try
+        sqlconnection1.Close()
+    End Sub
+
 End Class

@@ -58,6 +58,7 @@ Partial Public Class FormSolretor1ArmazemExpedicao
         Impressao.ImprimeEtiquetaExp(LabelSolretorGeral00SSCC.Text, LabelSolretorGeral402NumEncomenda.Text, GlobalUtilizador)
 
         FormSolretor9Etiqueta1.Show()
+        FormSolretor9Etiqueta1.PrintForm1.Print()
 
         'limpar o label SSCC
         LabelSolretorSSCCCab.Text = 0

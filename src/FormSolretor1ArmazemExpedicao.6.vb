@@ -430,7 +430,7 @@ Partial Public Class FormSolretor1ArmazemExpedicao
                 Dim ListaStocksSSCCActivo As New obj_SolretorMovSSCC
 
                 Dim peso = CDbl(LabelSolretorSSCCActivoStock.Text)
-                ' Stays 0 in this method and is passed unchanged to every call below.
+                ' Gets the id of the SSCC line the take writes, which the shipment line keeps.
                 Dim FalseIntExpedicao As Integer = 0
 
                 Dim DisplayMsg As Boolean

@@ -7,9 +7,10 @@ Public Class Obj_SolretorMovExpedicao
 
     ''' <summary>
     ''' Acts only when intM2001NumDocumentoInterno is 0; otherwise nothing is inserted and the ByRef
-    ''' arguments are left as they were. On success intM2001Id holds the id of the new header.
+    ''' arguments are left as they were. On success intM2001Id holds the id of the new header, which
+    ''' keeps the order number intNumEncomenda when one is given.
     ''' </summary>
-    Public Sub NovoBDMovCab(ByRef intM2001Id As Integer, ByVal intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByVal strM2001TipoDocumentoExterno As String, ByVal intM2001NumDocumentoExterno As Integer, ByVal StrM2001CodCliente As String, ByVal intM2010IdDirecao As Integer, ByVal dtmM2001DataMovimento As String, ByVal strM2001Utilizador As String, ByVal strM2001Matricula As String, ByVal intM2001TipoDepartamento As Integer, ByVal dtmM2001DataRegisto As String)
+    Public Sub NovoBDMovCab(ByRef intM2001Id As Integer, ByVal intM2001TipoDocumentointerno As Integer, ByRef intM2001NumDocumentoInterno As Integer, ByVal strM2001TipoDocumentoExterno As String, ByVal intM2001NumDocumentoExterno As Integer, ByVal StrM2001CodCliente As String, ByVal intM2010IdDirecao As Integer, ByVal dtmM2001DataMovimento As String, ByVal strM2001Utilizador As String, ByVal strM2001Matricula As String, ByVal intM2001TipoDepartamento As Integer, ByVal dtmM2001DataRegisto As String, Optional ByVal intNumEncomenda As Integer = 0)
 
         If intM2001NumDocumentoInterno = 0 Then
 
@@ -55,6 +56,7 @@ Public Class Obj_SolretorMovExpedicao
                 ' zeros fill ByRef slots, so whatever procuraExpedicao writes to them is
                 ' discarded.
                 Call procuraExpedicao(intM2001Id, intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, 0, 0, 0, 0, 0, 0)
+                If intNumEncomenda <> 0 Then Corre(False, "UPDATE USR_Solretor2_M2010_MovimentosExpedicao_Cab SET intM2010NumEncomenda = @NumEncomenda WHERE intM2010Id = @Id", "@NumEncomenda", intNumEncomenda, "@Id", intM2001Id)
             Catch ex As Exception
 
 
@@ -115,9 +117,9 @@ Public Class Obj_SolretorMovExpedicao
     ''' <summary>
     ''' Finds a shipment for the order that is not yet integrated (bitM2010IntegradoEti is null).
     ''' Only the first row is read. No match, or any other error, sets blnTemExpedicao to False and
-    ''' leaves intIdCab unchanged.
+    ''' leaves intIdCab unchanged. intNumDocInterno gets the shipment's own number.
     ''' </summary>
-    Public Sub ProcuraExpedicaoEncomenda(ByVal intNumEncomenda As Integer, ByRef intIdCab As Integer, ByRef blnTemExpedicao As Boolean)
+    Public Sub ProcuraExpedicaoEncomenda(ByVal intNumEncomenda As Integer, ByRef intIdCab As Integer, ByRef blnTemExpedicao As Boolean, Optional ByRef intNumDocInterno As Integer = 0)
 
         Try
             Dim Mycon As SqlConnection
@@ -135,6 +137,7 @@ Public Class Obj_SolretorMovExpedicao
             intNumEncomenda = CInt(MyReader("intM2011NumEncomenda"))
             MyReader.Close()
             Mycon.Close()
+            intNumDocInterno = Corre(True, "SELECT intM2010NumDocumentoInterno FROM USR_Solretor2_M2010_MovimentosExpedicao_Cab WHERE intM2010Id = @Id", "@Id", intIdCab)
 
             blnTemExpedicao = True
         Catch ex As Exception
@@ -185,7 +188,7 @@ Public Class Obj_SolretorMovExpedicao
 
     End Sub
 
-    Public Sub NovoBDMovLin(ByRef intM2011IdMovimentoCab As Integer, ByRef intM2011NumLinha As Integer, ByVal intM2011IdEncLin As Integer, ByVal intM2011SSCCLinID As Integer, ByVal intM2011NumEncomenda As Integer, ByVal strM2011SSCC As String, ByVal strM2011LoteInterno As String, ByVal fltM2011Quantidade As Integer, ByVal dtmM2011DataRegisto As String, ByVal strM2011User As String, ByVal bitM2011Bonus As Boolean)
+    Public Sub NovoBDMovLin(ByRef intM2011IdMovimentoCab As Integer, ByRef intM2011NumLinha As Integer, ByVal intM2011IdEncLin As Integer, ByVal intM2011SSCCLinID As Integer, ByVal intM2011NumEncomenda As Integer, ByVal strM2011SSCC As String, ByVal strM2011LoteInterno As String, ByVal fltM2011Quantidade As Integer, ByVal dtmM2011DataRegisto As String, ByVal strM2011User As String, ByVal bitM2011Bonus As Boolean, Optional ByVal modulo As String = "")
 
         Dim strM2011LoteInternoMaiusculas As String = UCase(strM2011LoteInterno)
 
@@ -227,8 +230,8 @@ Public Class Obj_SolretorMovExpedicao
         Catch ex As Exception
 
             Dim alertaerros As obj_SolretorAlertaErros = New obj_SolretorAlertaErros
-            Dim mensagemSMS As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovLin User: " + GlobalUtilizador + "."
-            Dim mensagemEmailLog As String = "Erro : " + ex.Message + " no modulo Expedicao - NovoBDMovLin User: " + GlobalUtilizador + "." + vbNewLine + "------------------------------------------------" + vbNewLine + _
+            Dim mensagemSMS As String = "Erro : " + ex.Message + " no modulo Expedicao " + modulo + " - NovoBDMovLin User: " + GlobalUtilizador + "."
+            Dim mensagemEmailLog As String = "Erro : " + ex.Message + " no modulo Expedicao " + modulo + " - NovoBDMovLin User: " + GlobalUtilizador + "." + vbNewLine + "------------------------------------------------" + vbNewLine + _
             ex.Message + _
              vbLf & "Fonte:" & ex.Source + _
              vbLf & "Detalhe:" & ex.StackTrace
@@ -363,6 +366,142 @@ Public Class Obj_SolretorMovExpedicao
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Consignment twin of ProcuraExpedicaoEncomenda: the open (not integrated, not deleted)
+    ''' consignment shipment of the transfer request, looked up by the request number its header keeps.
+    ''' </summary>
+    Public Sub ProcuraExpedicaoEncomendaConsig(ByVal intNumEncomenda As Integer, ByRef intIdCab As Integer, ByRef blnTemExpedicao As Boolean)
+        Try
+            Dim id As Object = Corre(True, "SELECT MAX(intM2010Id) FROM USR_Solretor2_M2010_MovExpConsignacao_Cab WHERE bitM2010IntegradoEti IS NULL AND bitM2010Eliminado IS NULL AND intM2010NumEncomenda = @NumEncomenda", "@NumEncomenda", intNumEncomenda)
+            blnTemExpedicao = Not IsDBNull(id) AndAlso id IsNot Nothing
+            If blnTemExpedicao Then intIdCab = CInt(id)
+        Catch ex As Exception
+            blnTemExpedicao = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Consignment twin of NovoBDMovCab (same arguments and rule: acts only when the number is 0),
+    ''' writing USR_Solretor2_M2010_MovExpConsignacao_Cab with the transfer request's number.
+    ''' </summary>
+    Public Sub NovoBDMovCabExpConsig(ByRef intM2010Id As Integer, ByVal intTipoDocumentoInterno As Integer, ByRef intNumDocumentoInterno As Integer, ByVal strTipoDocumentoExterno As String, ByVal intNumDocumentoExterno As Integer, ByVal strCodCliente As String, ByVal intIdDirecao As Integer, ByVal dtmDataMovimento As String, ByVal strUtilizador As String, ByVal strMatricula As String, ByVal intTipoDepartamento As Integer, ByVal dtmDataRegisto As String, ByVal intNumEncomenda As Integer)
+        If intNumDocumentoInterno <> 0 Then Exit Sub
+        Try
+            Dim ultimo As Object = Corre(True, "SELECT MAX(intM2010NumDocumentoInterno) FROM USR_Solretor2_M2010_MovExpConsignacao_Cab WHERE intM2010IdTipoDocumentoInterno = @Tipo", "@Tipo", intTipoDocumentoInterno)
+            Dim numero As Integer = If(IsDBNull(ultimo), 0, CInt(ultimo)) + 1
+            Corre(False, "INSERT INTO USR_Solretor2_M2010_MovExpConsignacao_Cab (intM2010NumDocumentoInterno,intM2010IdTipoDocumentoInterno,strM2010TipoDocumentoExterno,intM2010NumDocumentoExterno,strM2010CodCliente,intM2010IdDirecao,dtmM2010DataMovimento,strM2010Utilizador,strM2010Matricula,dtmM2010DataRegisto,intM2010NumEncomenda) " &
+                  "VALUES (@Num,@Tipo,@TipoExterno,@NumExterno,@CodCliente,@Direcao,@DataMovimento,@Utilizador,@Matricula,@DataRegisto,@NumEncomenda)",
+                  "@Num", numero, "@Tipo", intTipoDocumentoInterno, "@TipoExterno", strTipoDocumentoExterno, "@NumExterno", intNumDocumentoExterno, "@CodCliente", strCodCliente, "@Direcao", intIdDirecao,
+                  "@DataMovimento", dtmDataMovimento, "@Utilizador", strUtilizador, "@Matricula", strMatricula, "@DataRegisto", dtmDataRegisto, "@NumEncomenda", intNumEncomenda)
+            intM2010Id = Corre(True, "SELECT MAX(intM2010Id) FROM USR_Solretor2_M2010_MovExpConsignacao_Cab WHERE intM2010IdTipoDocumentoInterno = @Tipo AND intM2010NumDocumentoInterno = @Num", "@Tipo", intTipoDocumentoInterno, "@Num", numero)
+            intNumDocumentoInterno = numero
+        Catch ex As Exception
+            AlertaErro("NovoBDMovCabExpConsig", "", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Consignment twin of NovoBDMovLin: bitDividido records that the SSCC was split off for the
+    ''' transfer. The SSCC then stands in the destination warehouse, where saving expects it.
+    ''' </summary>
+    Public Sub NovoBDMovLinExpCons(ByRef intIdMovimentoCab As Integer, ByRef intNumLinha As Integer, ByVal intIdEncLin As Integer, ByVal intSSCCLinID As Integer, ByVal intNumEncomenda As Integer, ByVal strSSCC As String, ByVal strLoteInterno As String, ByVal fltQuantidade As Double, ByVal dtmDataRegisto As String, ByVal strUser As String, ByVal bitDividido As Boolean, ByVal strArmDestino As String, ByVal modulo As String)
+        If intNumLinha = 0 Then intNumLinha = 1
+        Try
+            Corre(False, "INSERT INTO USR_Solretor2_M2010_MovExpConsignacao_Lin (intM2011IdMovimentoCab,intM2011IdEncLin,intM2011SSCCLinID,intM2011NumLinha,intM2011NumEncomenda,strM2011SSCC,strM2011LoteInterno,fltM2011Quantidade,dtmM2011DataRegisto,strM2011User,bitM2011SSCCDividido) " &
+                  "VALUES (@Cab,@EncLin,@SSCCLin,@NumLinha,@NumEncomenda,@SSCC,@Lote,@Qtd,@DataRegisto,@User,@Dividido)",
+                  "@Cab", intIdMovimentoCab, "@EncLin", intIdEncLin, "@SSCCLin", intSSCCLinID, "@NumLinha", intNumLinha, "@NumEncomenda", intNumEncomenda, "@SSCC", strSSCC,
+                  "@Lote", UCase(strLoteInterno), "@Qtd", fltQuantidade, "@DataRegisto", dtmDataRegisto, "@User", strUser, "@Dividido", bitDividido)
+            MudaArmazemSSCC(strSSCC, strArmDestino)
+            intNumLinha = intNumLinha + 1
+        Catch ex As Exception
+            AlertaErro("NovoBDMovLinExpCons", modulo, ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes the SSCC out of the consignment shipment (its lines not yet transferred are flagged
+    ''' eliminated) and puts it back in its origin warehouse.
+    ''' </summary>
+    Public Sub RemoveSSCCExpConsignacao(ByVal intIdMovimentoCab As Integer, ByVal strSSCC As String, ByVal strArmOrigem As String, ByVal modulo As String)
+        Try
+            If Corre(False, "UPDATE USR_Solretor2_M2010_MovExpConsignacao_Lin SET bitM2011Eliminado = 1 WHERE intM2011IdMovimentoCab = @Cab AND strM2011SSCC = @SSCC AND bitM2011Eliminado IS NULL AND bitM2011Integrado IS NULL",
+                     "@Cab", intIdMovimentoCab, "@SSCC", strSSCC) > 0 Then MudaArmazemSSCC(strSSCC, strArmOrigem)
+        Catch ex As Exception
+            AlertaErro("RemoveSSCCExpConsignacao", modulo, ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes an SSCC split from a parent out of the order's shipment: the quantity shipped goes back
+    ''' to the parent (the origin of SSCC line intIdLinSSCC), the emptied SSCC and that line are
+    ''' flagged eliminated, and so are its shipment lines not yet integrated.
+    ''' </summary>
+    Public Sub EliminaMovExpLinSSCC(ByVal intNumEncomenda As Integer, ByVal intIdLinSSCC As Integer, ByVal fltQtdExpedida As Double, ByVal strSSCC As String)
+        Try
+            Dim mae As String = Corre(True, "SELECT strM2004SSCCOrigem FROM USR_Solretor2_M2004_SSCC_Lin WHERE intM2004IdLinSSCC = @Lin", "@Lin", intIdLinSSCC).ToString
+            Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = fltM2003QtdActual + @Qtd, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",
+                  "@Qtd", fltQtdExpedida, "@Data", Now, "@User", GlobalUtilizador, "@SSCC", mae)
+            If mae <> strSSCC Then Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET bitM2003Eliminado = 1, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",
+                                        "@Data", Now, "@User", GlobalUtilizador, "@SSCC", strSSCC)
+            Corre(False, "UPDATE USR_Solretor2_M2004_SSCC_Lin SET bitM2004Eliminado = 1, dtmM2004DataAlteracao = @Data, strM2004UserAlteracao = @User WHERE intM2004IdLinSSCC = @Lin", "@Data", Now, "@User", GlobalUtilizador, "@Lin", intIdLinSSCC)
+            EliminaLinhasExpedicao(intNumEncomenda, strSSCC)
+        Catch ex As Exception
+            AlertaErro("EliminaMovExpLinSSCC", "", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes an SSCC out of the order's shipment and back into stock with the quantity shipped; the
+    ''' line that recorded it shipped whole (AdicionaLinEnc) and its shipment lines not yet
+    ''' integrated are flagged eliminated. A line recording a split is kept.
+    ''' </summary>
+    Public Sub EliminaMovExpSSCC(ByVal intNumEncomenda As Integer, ByVal strSSCC As String, ByVal fltQtdExpedida As Double, ByVal intIdLinSSCC As Integer)
+        Try
+            Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = fltM2003QtdActual + @Qtd, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",
+                  "@Qtd", fltQtdExpedida, "@Data", Now, "@User", GlobalUtilizador, "@SSCC", strSSCC)
+            Corre(False, "UPDATE USR_Solretor2_M2004_SSCC_Lin SET bitM2004Eliminado = 1, dtmM2004DataAlteracao = @Data, strM2004UserAlteracao = @User WHERE intM2004IdLinSSCC = @Lin AND strM2004SSCCOrigem = strM2003SSCCCab",
+                  "@Data", Now, "@User", GlobalUtilizador, "@Lin", intIdLinSSCC)
+            EliminaLinhasExpedicao(intNumEncomenda, strSSCC)
+        Catch ex As Exception
+            AlertaErro("EliminaMovExpSSCC", "", ex)
+        End Try
+    End Sub
+
+    Private Sub EliminaLinhasExpedicao(ByVal intNumEncomenda As Integer, ByVal strSSCC As String)
+        Corre(False, "UPDATE USR_Solretor2_M2011_MovimentosExpedicao_Lin SET bitM2011Eliminado = 1 WHERE intM2011NumEncomenda = @NumEncomenda AND strM2011SSCC = @SSCC AND bitM2011Eliminado IS NULL AND bitM2011Integrado IS NULL",
+              "@NumEncomenda", intNumEncomenda, "@SSCC", strSSCC)
+    End Sub
+
+    Private Sub MudaArmazemSSCC(ByVal strSSCC As String, ByVal strArmazem As String)
+        Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET strCodArmazem = @Armazem, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",
+              "@Armazem", strArmazem, "@Data", Now, "@User", GlobalUtilizador, "@SSCC", strSSCC)
+    End Sub
+
+    ' Runs one statement with its parameters given as name, value, name, value...: the first
+    ' value when Escalar, else the rows it changed (the change is logged).
+    Private Function Corre(ByVal Escalar As Boolean, ByVal Sql As String, ByVal ParamArray Valores() As Object) As Object
+        Using Mycon As New SqlConnection(conecçao)
+            Mycon.Open()
+            Dim cmd As New SqlCommand(Sql, Mycon)
+            For i As Integer = 0 To Valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(Valores(i), If(Valores(i + 1), String.Empty))
+            Next
+            If Escalar Then Return cmd.ExecuteScalar()
+            Corre = cmd.ExecuteNonQuery()
+            InsereNoLog(True, Sql, False)
+        End Using
+    End Function
+
+    ' Reports an error of the methods above as the ones before them do: SMS, e-mail and log.
+    Private Sub AlertaErro(ByVal metodo As String, ByVal modulo As String, ByVal ex As Exception)
+        Dim alertaerros As New obj_SolretorAlertaErros
+        Dim mensagem As String = "Erro : " + ex.Message + " no modulo Expedicao " + modulo + " - " + metodo + " User: " + GlobalUtilizador + "."
+        Dim mensagemEmailLog As String = mensagem + vbNewLine + "------------------------------------------------" + vbNewLine + ex.Message + vbLf + "Fonte:" + ex.Source + vbLf + "Detalhe:" + ex.StackTrace
+        alertaerros.EnviaSMS(mensagem)
+        alertaerros.Enviaemail("Sir- " & BDados & " # " & Now & " # Erro no módulo: Expedicao - " & metodo, mensagemEmailLog)
+        InsereNoLog(True, mensagemEmailLog, True)
     End Sub
 
 End Class

@@ -275,6 +275,88 @@ Public Class obj_SolretorMovSSCC
         If QtdStockSscc < QtdRetirada Then TemStock = False Else TemStock = True
 
     End Sub
+
+    ''' <summary>
+    ''' An SSCC shipped whole gets a line of its own (it is its own origin) recording the quantity
+    ''' taken; IdLinSSCC gives its id, which the shipment line keeps. The quantity is left alone.
+    ''' </summary>
+    Public Sub AdicionaLinEnc(ByVal SSCC As String, ByVal CodArtigo As String, ByVal Lote As String, ByVal Qtd As Double, ByVal Utilizador As String, ByRef IdLinSSCC As Integer)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2004_SSCC_Lin (intM2003IdCabSSCC,intM2004LineNum,strM2003SSCCCab,intM2004NumItem,strM2004SSCCOrigem,strM2004CodArtigo,intM2004ArtigoId,strM2004Lote,fltM2004Quantidade,dtmM2004DataRegisto,strM2004User) " &
+                    "SELECT intM2003IdCabSSCC,0,@SSCC,1,@SSCC,@Artigo,intM2003ArtigoId,@Lote,@Qtd,@Data,@User FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC; SELECT SCOPE_IDENTITY()", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.Parameters.AddWithValue("@Artigo", If(CodArtigo, ""))
+                Comand.Parameters.AddWithValue("@Lote", UCase(Lote))
+                Comand.Parameters.AddWithValue("@Qtd", Math.Round(Qtd, 5))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                IdLinSSCC = CInt(Comand.ExecuteScalar())
+                Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "AdicionaLinEnc " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes Qtd out of the SSCC's current quantity, units in step (an SSCC shipped whole ends at
+    ''' 0). Nothing is written when the SSCC holds less than Qtd. Obs goes to the log.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCCAtual(ByVal SSCC As String, ByVal Qtd As Double, ByVal EtiDoc As String, ByVal Obs As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Dim NovaQtd As Double = -1
+                Dim UnCx As Integer = 0
+                Using reader As SqlDataReader = Comand.ExecuteReader()
+                    If reader.Read() Then
+                        NovaQtd = Math.Round(CDbl(reader("fltM2003QtdActual")) - Qtd, 5)
+                        If Not IsDBNull(reader("intM2003QtdUnCx")) Then UnCx = reader("intM2003QtdUnCx")
+                    End If
+                End Using
+                If NovaQtd < 0 Then Exit Sub
+                Comand.CommandText = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = @Qtd, strM2003IA_30_Quantidade = @QtdTexto, intM2003QtdEmUnidades = @Unidades, strM2003IA_37_QtdNumeroUnidades = @Unidades, " &
+                    "dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC"
+                Comand.Parameters.AddWithValue("@Qtd", NovaQtd)
+                Comand.Parameters.AddWithValue("@QtdTexto", CStr(NovaQtd))
+                Comand.Parameters.AddWithValue("@Unidades", CInt(NovaQtd * UnCx))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(GlobalUtilizador, ""))
+                Comand.ExecuteNonQuery()
+                Class_SolretorGlobais.InsereNoLog(True, Obs & vbNewLine & Comand.CommandText, False)
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "alteraQtdStockSSCCAtual " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes an event of the SSCC's history (USR_Solretor2_M2021_Historico): the action, the
+    ''' module (form Tag), this machine, the program's version, now and the user.
+    ''' </summary>
+    Public Sub CriaHistorico(ByVal SSCC As String, ByVal IdAcao As Integer, ByVal Modulo As String, ByVal Utilizador As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2021_Historico (intM2021IdSSCC,intM2021IdAcao,strM2021Modulo,strM2021Posto,strM2021Versao,dtmM2021Registo,strM2021User) " &
+                    "SELECT intM2003IdCabSSCC,@Acao,@Modulo,@Posto,@Versao,@Data,@User FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@Acao", IdAcao)
+                Comand.Parameters.AddWithValue("@Modulo", If(Modulo, ""))
+                Comand.Parameters.AddWithValue("@Posto", Environment.MachineName)
+                Comand.Parameters.AddWithValue("@Versao", My.Application.Info.Version.ToString)
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "CriaHistorico " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
     ''' <summary>
     ''' Computes the mod-10 check digit of a digit string. Weights 3 and 1 alternate from the
     ''' leftmost digit, and the digit is whatever brings the weighted sum up to a multiple of ten.
