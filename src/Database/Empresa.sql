@@ -304,3 +304,26 @@ CREATE TABLE [dbo].[@XX_MOTIVODEVOLUCAO] ([Code] nvarchar(50) NOT NULL PRIMARY K
 GO
 CREATE TABLE [dbo].[@XX_ARMAZENSEXTERNOS] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_XX_CodPN] nvarchar(50), [U_XX_MoradaPN] nvarchar(50))
 GO
+-- demonstration data for Expedição › Picking de Expedição: sales order 100900 of 80 dozen, two open SSCCs of 40 and their lots
+INSERT INTO [dbo].[OCRD] ([CardCode], [CardName], [Country]) VALUES ('CLI900', 'Cliente de demonstração', 'PT')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('OVO-L12', 'Ovos classe L (dúzia)', '01', 'Y', 80, 'N')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('PAL-EUR', 'Palete europeia', '01', 'N', 20, 'Y')
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('OVO-L12', '01', 80)
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('PAL-EUR', '01', 20)
+GO
+INSERT INTO [dbo].[ORDR] ([DocEntry], [DocNum], [CardCode], [CardName], [Address], [DocDueDate], [DocStatus]) VALUES (900, 100900, 'CLI900', 'Cliente de demonstração', 'Rua da Demonstração 1', '2026-12-31', 'O')
+GO
+INSERT INTO [dbo].[RDR1] ([DocEntry], [LineNum], [ItemCode], [Dscription], [Quantity], [OpenQty], [LineStatus], [WhsCode], [LineTotal]) VALUES (900, 0, 'OVO-L12', 'Ovos classe L (dúzia)', 80, 80, 'O', '01', 96)
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900018', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2601', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2601', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900025', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2602', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2602', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
+GO
