@@ -34,7 +34,7 @@ Partial Public Class FormSolretor2TransfConsignacao
         Me.DataGridViewSSCCExpedidos.Columns.Item("Desc").DefaultCellStyle.WrapMode = Windows.Forms.DataGridViewTriState.True
         Me.DataGridViewSSCCExpedidos.Columns.Item("Lote").Width = 80
         Me.DataGridViewSSCCExpedidos.Columns.Item("Validade").Width = 80
-        Me.DataGridViewSSCCExpedidos.Columns.Item("obs").Width = 120
+        Me.DataGridViewSSCCExpedidos.Columns.Item("Obs").Width = 120
 
 
         ' The connection is opened outside the Try. If the query fails, the rows already added

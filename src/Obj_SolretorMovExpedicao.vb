@@ -412,7 +412,7 @@ Public Class Obj_SolretorMovExpedicao
             Corre(False, "INSERT INTO USR_Solretor2_M2010_MovExpConsignacao_Lin (intM2011IdMovimentoCab,intM2011IdEncLin,intM2011SSCCLinID,intM2011NumLinha,intM2011NumEncomenda,strM2011SSCC,strM2011LoteInterno,fltM2011Quantidade,dtmM2011DataRegisto,strM2011User,bitM2011SSCCDividido) " &
                   "VALUES (@Cab,@EncLin,@SSCCLin,@NumLinha,@NumEncomenda,@SSCC,@Lote,@Qtd,@DataRegisto,@User,@Dividido)",
                   "@Cab", intIdMovimentoCab, "@EncLin", intIdEncLin, "@SSCCLin", intSSCCLinID, "@NumLinha", intNumLinha, "@NumEncomenda", intNumEncomenda, "@SSCC", strSSCC,
-                  "@Lote", UCase(strLoteInterno), "@Qtd", fltQuantidade, "@DataRegisto", dtmDataRegisto, "@User", strUser, "@Dividido", bitDividido)
+                  "@Lote", strLoteInterno, "@Qtd", fltQuantidade, "@DataRegisto", dtmDataRegisto, "@User", strUser, "@Dividido", bitDividido)
             MudaArmazemSSCC(strSSCC, strArmDestino)
             intNumLinha = intNumLinha + 1
         Catch ex As Exception

@@ -98,30 +98,41 @@ Public Class ExpedicaoTests
         Return proposta
     End Function
 
+    ' The seeded order 100900 of 80 and its two SSCCs of 40 (lots L2601, L2602), from the menu.
     <Fact>
-    Public Sub PickingTiraDoisSsccImprimeAEtiquetaEGravaAGuiaComOsLotes()
-        Dados("CEX1", "OVEX1", S(1011), "LA", 40, S(1012), "LB", 40)
-        Dim f = Encomenda(410001, "CEX1", "OVEX1")
-        Assert.Equal("40", Tira(f, S(1011)))
-        Assert.Equal("40", Tira(f, S(1012)))
-        Assert.Equal(0.0, CDbl(Valor("SELECT SUM(fltM2003QtdActual) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVEX1'")))
+    Public Sub PickingDoMenuTiraDoisSsccImprimeAEtiquetaEGravaAGuiaComOsLotes()
+        Dados("CEX1", "OVEX1")
+        Dim f = Global.RENLENO.My.MyProject.Forms.FormSolretor1ArmazemExpedicao
+        Dim principal As New FormSolretor0Principal
+        f.TextBoxSolretorNumEncomenda.Text = "100900"
+        Sem(Sub()
+                principal.Show()
+                Corre(principal, "PreparaçãoToolStripMenuItem_Click", Nothing, EventArgs.Empty)
+                Corre(f, "TextBoxSolretorNumEncomenda_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+            End Sub)
+        Assert.Equal("Cliente de demonstração", f.LabelSolretorNomeCliente.Text)
+        Dim ssccs = {"356000000000900018", "356000000000900025"}
+        Assert.Equal("40", Tira(f, ssccs(0)))
+        Assert.Equal("40", Tira(f, ssccs(1)))
+        Assert.Equal(0.0, CDbl(Valor("SELECT SUM(fltM2003QtdActual) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVO-L12'")))
 
         Dim antes = EtiquetasImpressas()
         Sem(Sub()
-                Clica(f, "respondebotoesssccexp", Botao(f.FlowLayoutPanelSolretorSSCCExpedidos, S(1011)))
+                Clica(f, "respondebotoesssccexp", Botao(f.FlowLayoutPanelSolretorSSCCExpedidos, ssccs(0)))
                 Clica(f, "Button3_Click")
             End Sub)
         Dim etiqueta = Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta1
-        Assert.Equal({S(1011), "40", "LA", "410001"}, {etiqueta.LabelSolretorSSCC.Text, etiqueta.LabelSolretorQtd.Text, etiqueta.LabelSolretorLote.Text, etiqueta.LabelSolretorEncomenda.Text})
+        Assert.Equal({ssccs(0), "40", "L2601", "100900"}, {etiqueta.LabelSolretorSSCC.Text, etiqueta.LabelSolretorQtd.Text, etiqueta.LabelSolretorLote.Text, etiqueta.LabelSolretorEncomenda.Text})
         EsperaImpressas(antes + 1)
 
         Assert.Single(Responde(DialogResult.OK, Sub() Clica(f, "Button15_Click")))
-        Dim guia = CInt(Valor("SELECT DocEntry FROM ODLN WHERE CardCode = 'CEX1'"))
-        Assert.Equal(80.0, CDbl(Valor("SELECT Quantity FROM DLN1 WHERE DocEntry = @p0 AND BaseEntry = 10001 AND BaseType = 17 AND BaseLine = 0", guia)))
-        Assert.Equal("LA:40 LB:40", String.Join(" ", {"LA", "LB"}.Select(Function(l) l & ":" & CDbl(Valor("SELECT Quantity FROM IBT1 WHERE BaseType = 15 AND BaseEntry = @p0 AND BatchNum = @p1", guia, l)))))
+        Dim guia = CInt(Valor("SELECT DocEntry FROM ODLN WHERE CardCode = 'CLI900'"))
+        Assert.Equal(80.0, CDbl(Valor("SELECT Quantity FROM DLN1 WHERE DocEntry = @p0 AND BaseEntry = 900 AND BaseType = 17 AND BaseLine = 0", guia)))
+        Assert.Equal("L2601:40 L2602:40", String.Join(" ", {"L2601", "L2602"}.Select(Function(l) l & ":" & CDbl(Valor("SELECT Quantity FROM IBT1 WHERE BaseType = 15 AND BaseEntry = @p0 AND BatchNum = @p1", guia, l)))))
         Dim numGuia = Valor("SELECT DocNum FROM ODLN WHERE DocEntry = @p0", guia).ToString
-        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 410001 AND bitM2011Integrado = 1 AND strM2011DocSAP = @p0", numGuia)))
-        Assert.Equal("C", Valor("SELECT DocStatus FROM ORDR WHERE DocEntry = 10001"))
+        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 100900 AND bitM2011Integrado = 1 AND strM2011DocSAP = @p0", numGuia)))
+        Assert.Equal("C", Valor("SELECT DocStatus FROM ORDR WHERE DocEntry = 900"))
+        principal.Close()
     End Sub
 
     <Fact>
