@@ -436,11 +436,12 @@ Public Class Obj_SolretorMovExpedicao
     ''' <summary>
     ''' Takes an SSCC split from a parent out of the order's shipment: the quantity shipped goes back
     ''' to the parent (the origin of SSCC line intIdLinSSCC), the emptied SSCC and that line are
-    ''' flagged eliminated, and so are its shipment lines not yet integrated.
+    ''' flagged eliminated, and so are its shipment lines not yet integrated. The line must be one of
+    ''' that SSCC: another's changes nothing.
     ''' </summary>
     Public Sub EliminaMovExpLinSSCC(ByVal intNumEncomenda As Integer, ByVal intIdLinSSCC As Integer, ByVal fltQtdExpedida As Double, ByVal strSSCC As String)
         Try
-            Dim mae As String = Corre(True, "SELECT strM2004SSCCOrigem FROM USR_Solretor2_M2004_SSCC_Lin WHERE intM2004IdLinSSCC = @Lin", "@Lin", intIdLinSSCC).ToString
+            Dim mae As String = Corre(True, "SELECT strM2004SSCCOrigem FROM USR_Solretor2_M2004_SSCC_Lin WHERE intM2004IdLinSSCC = @Lin AND strM2003SSCCCab = @SSCC", "@Lin", intIdLinSSCC, "@SSCC", strSSCC).ToString
             Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = fltM2003QtdActual + @Qtd, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",
                   "@Qtd", fltQtdExpedida, "@Data", Now, "@User", GlobalUtilizador, "@SSCC", mae)
             If mae <> strSSCC Then Corre(False, "UPDATE USR_Solretor2_M2003_SSCC_Cab SET bitM2003Eliminado = 1, dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC",

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' J18 shipment picking and delivery note, SSCC removed from a shipment, J20 consignment transfer, and the rules they rest on.
+' J18 shipment picking and delivery note, SSCC removed from a shipment, J19 Primavera twin, J20 consignment transfer, and the rules they rest on.
 Public Class ExpedicaoTests
 
     Private Shared Function Corre(alvo As Object, metodo As String, ParamArray args As Object()) As Object
@@ -221,6 +221,28 @@ Public Class ExpedicaoTests
         Dim Armazem = Function(n As Integer) Valor("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(n))
         Assert.Equal({"01", "02"}, {Armazem(1061), Armazem(1062)})
         Assert.Equal(S(1062), Valor("SELECT strM2011SSCC FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE intM2011IdMovimentoCab = @p0 AND bitM2011Eliminado IS NULL", id))
+    End Sub
+
+    ' J19: the Primavera twin takes up a pending shipment, its order and lines, counts its pallets and loads a typed SSCC.
+    <Fact>
+    Public Sub PreparacaoPrimaveraRetomaAExpedicaoPendenteEContaAsPaletes()
+        Dados("CEX8", "OVEX8", S(1081), "LM", 24, S(1082), "LN", 24)
+        Valor("INSERT INTO USR_Solretor2PRI_View_GetDadosCliente_By_Enco ([Num Doc], Serie, Entidade, Nome) VALUES (480001, '', 'CEX8', 'Cliente Primavera')")
+        Valor("INSERT INTO USR_Solretor2PRI_View_GetLinhasEncomenda (Id, NumDoc, Serie, Artigo, Descricao, [Qtd.Dz], [Qtd.Satisfeita], Fechado) VALUES (8001, 480001, '', 'OVEX8', 'Ovos', 48, 0, 0)")
+        Dim mov As New Obj_SolretorMovExpedicao
+        Dim id, num, linha As Integer
+        Dim agora = Format(Now, "MM-dd-yyyy HH:mm:ss")
+        mov.NovoBDMovCab(id, 0, num, "0", 0, "CEX8", 0, agora, "expedicao", "", 0, agora, 480001)
+        For Each codigo In {S(1081), S(1082)}
+            mov.NovoBDMovLin(id, linha, 8001, 0, 480001, codigo, "L", 24, agora, "expedicao", False, "6.03")
+        Next
+        Dim f As New FormSolretor1ArmExpedicao
+        Sem(Sub() Clica(f, "respondebotoesExpPendentes", New Button With {.Tag = num}))
+        Assert.Equal({"Cliente Primavera", CStr(num), "2"}, {f.LabelSolretorNomeCliente.Text, f.LabelSolretorNumExpedicao.Text, f.TextBoxSolretorQtdPalete.Text})
+        Assert.Equal(1, f.FlowLayoutPanelSolretorLinEnc.Controls.Count)
+        f.TextBox1.Text = S(1082)
+        Sem(Sub() Clica(f, "respondebotoessscc"))
+        Assert.Equal({S(1082), "LN", "24"}, {f.LabelSolretorSSCCActivo.Text, f.LabelSSCCActivoLote.Text, f.LabelSolretorSSCCActivoStock.Text})
     End Sub
 
     <Fact>
