@@ -11,11 +11,11 @@ CREATE TABLE [dbo].[USR_Solretor2_M2005_Lotes] ([intM2005IdLote] int IDENTITY(1,
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2007_Lembretes] ([intM2007IdLembrete] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [IntM2007UserId] int, [strM2007User] nvarchar(50), [strM2007ToUser] nvarchar(50), [strM2007Tipo] nvarchar(50), [strM2007Titulo] nvarchar(255), [strM2007Lembrete] nvarchar(max), [dtmM2007DataLembrete] datetime, [dtmM2007DataRegisto] datetime, [bitM2007Concluido] bit, [bitM2007Lembrete] bit, [bitM2007email] bit, [bitM2007sms] bit)
 GO
-CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosExpedicao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [intM2010TipoDepartamento] int, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosExpedicao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [intM2010TipoDepartamento] int, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit, [intM2010NumEncomenda] int)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2011_MovimentosExpedicao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011Bonus] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
 GO
-CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit, [intM2010NumEncomenda] int)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011SSCCDividido] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
 GO
@@ -348,4 +348,27 @@ GO
 CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] AS SELECT ItemCode AS Artigo, OnHand AS QuantidadeStock FROM OITM
 GO
 CREATE VIEW [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] AS SELECT S.Artigo, I.ItemName AS Descricao, I.CodeBars AS CodBarras, S.LoteArtigo, S.Armazem, S.Armazem AS ArmERP, SUM(S.BT) AS StockBeTrace, SUM(S.ERP) AS StockERP FROM (SELECT strM2003ArtigoCodigo AS Artigo, strM2003IA_10_Lote AS LoteArtigo, strCodArmazem AS Armazem, fltM2003QtdActual AS BT, 0 AS ERP FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL UNION ALL SELECT ItemCode, BatchNum, WhsCode, 0, CASE WHEN BaseType IN (59, 67) THEN Quantity ELSE -Quantity END FROM IBT1 WHERE BaseType IN (15, 59, 60, 67) UNION ALL SELECT B.ItemCode, B.BatchNum, T.Filler, 0, -B.Quantity FROM IBT1 B INNER JOIN OWTR T ON T.DocEntry = B.BaseEntry WHERE B.BaseType = 67) S LEFT JOIN OITM I ON I.ItemCode = S.Artigo GROUP BY S.Artigo, I.ItemName, I.CodeBars, S.LoteArtigo, S.Armazem
+GO
+-- demonstration data for Expedição › Picking de Expedição: sales order 100900 of 80 dozen, two open SSCCs of 40 and their lots
+INSERT INTO [dbo].[OCRD] ([CardCode], [CardName], [Country]) VALUES ('CLI900', 'Cliente de demonstração', 'PT')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('OVO-L12', 'Ovos classe L (dúzia)', '01', 'Y', 80, 'N')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('PAL-EUR', 'Palete europeia', '01', 'N', 20, 'Y')
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('OVO-L12', '01', 80)
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('PAL-EUR', '01', 20)
+GO
+INSERT INTO [dbo].[ORDR] ([DocEntry], [DocNum], [CardCode], [CardName], [Address], [DocDueDate], [DocStatus]) VALUES (900, 100900, 'CLI900', 'Cliente de demonstração', 'Rua da Demonstração 1', '2026-12-31', 'O')
+GO
+INSERT INTO [dbo].[RDR1] ([DocEntry], [LineNum], [ItemCode], [Dscription], [Quantity], [OpenQty], [LineStatus], [WhsCode], [LineTotal]) VALUES (900, 0, 'OVO-L12', 'Ovos classe L (dúzia)', 80, 80, 'O', '01', 96)
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900018', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2601', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2601', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900025', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2602', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2602', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
 GO
