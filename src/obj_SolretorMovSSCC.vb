@@ -1592,12 +1592,12 @@ Public Class obj_SolretorMovSSCC
     ''' Splits a pallet: copies the origin header into a new one holding QtdRetirar, numbers it,
     ''' then records a line that moves QtdRetirar out of the origin. Example: origin 100 and
     ''' QtdRetirar 30 give a new pallet of 30 and leave the origin at 70. NovoSSCC returns the new
-    ''' number, NumItem the next item number of its lines. The origin must exist, not be eliminated
+    ''' number, IdLinhaNova the id of the line it records. The origin must exist, not be eliminated
     ''' and hold the quantity: taking more, nothing, or (unless Bonus) all of it is refused. Any
     ''' refusal or failure comes back as erro True with the reason in msg.
     ''' </summary>
     Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String, Optional ByVal UtilizadorNome As String = "", Optional ByVal Bonus As Boolean = False,
-                          Optional ByVal modulo As String = "", Optional ByRef NumItem As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
+                          Optional ByVal modulo As String = "", Optional ByRef IdLinhaNova As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
 
         erro = False : msg = ""
         Dim QtdOrigem As Double = -1
@@ -1760,9 +1760,12 @@ Public Class obj_SolretorMovSSCC
 
         Dim IdLinha As Integer = 0
         Dim NumLinhasSSCC As Integer = 0
-        ' NumItem comes back as the next item number. NumLinhasSSCC ends up holding the origin
-        ' header id. Article id and line number are recorded as 0.
-        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, NumItem, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        ' The literal 0 passed ByRef is copied to a temporary, so the item number starts at 0,
+        ' becomes 1, and the increment is discarded. NumLinhasSSCC ends up holding the origin
+        ' header id. Article id and line number are recorded as 0. The new line's id goes back to
+        ' the caller, which stores it as the shipment line's SSCC line.
+        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, 0, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        IdLinhaNova = IdLinha
 
         ' The copy above leaves out fltM2003QuantidadeActual, which the newer screens read; both
         ' pallets get it equal to their quantity.
