@@ -15,6 +15,9 @@ export RENLENO_SQL_SERVER="127.0.0.1,$port"
 data=$(mktemp -d)
 mono stubs/SqlServer/bin/Debug/SqlServer.exe src/Database "$data" "$port" 2>"$data/sqlserver.log" & SQLPID=$!
 trap 'kill $SQLPID ${XVFB:-} 2>/dev/null' EXIT
+# Label printer: CUPS with a PDF queue, the default (cups-pdf writes each label to ~/PDF)
+pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
+lpstat -e 2>/dev/null | grep -qx PDF || { lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E && lpadmin -d PDF; } 2>/dev/null
 sleep 1
 out=$(mktemp)
 mono ${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \

@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
-Imports System.Windows.Forms
 
 ' J7 printer choice, J9 articles and GTINs, J10 palletising labels, J11 SSCC lookup and reprint.
 Public Class EtiquetasTests
