@@ -11,11 +11,11 @@ CREATE TABLE [dbo].[USR_Solretor2_M2005_Lotes] ([intM2005IdLote] int IDENTITY(1,
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2007_Lembretes] ([intM2007IdLembrete] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [IntM2007UserId] int, [strM2007User] nvarchar(50), [strM2007ToUser] nvarchar(50), [strM2007Tipo] nvarchar(50), [strM2007Titulo] nvarchar(255), [strM2007Lembrete] nvarchar(max), [dtmM2007DataLembrete] datetime, [dtmM2007DataRegisto] datetime, [bitM2007Concluido] bit, [bitM2007Lembrete] bit, [bitM2007email] bit, [bitM2007sms] bit)
 GO
-CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosExpedicao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [intM2010TipoDepartamento] int, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovimentosExpedicao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [intM2010TipoDepartamento] int, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit, [intM2010NumEncomenda] int)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2011_MovimentosExpedicao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011Bonus] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
 GO
-CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit)
+CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Cab] ([intM2010Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2010NumDocumentoInterno] int, [intM2010IdTipoDocumentoInterno] int, [strM2010TipoDocumentoExterno] nvarchar(50), [intM2010NumDocumentoExterno] int, [strM2010CodCliente] nvarchar(50), [intM2010IdDirecao] int, [dtmM2010DataMovimento] datetime, [strM2010Utilizador] nvarchar(50), [strM2010Matricula] nvarchar(50), [dtmM2010DataRegisto] datetime, [bitM2010IntegradoEti] bit, [bitM2010Eliminado] bit, [intM2010NumEncomenda] int)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2010_MovExpConsignacao_Lin] ([intM2011Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2011IdMovimentoCab] int, [intM2011IdEncLin] int, [intM2011SSCCLinID] int, [intM2011NumLinha] int, [intM2011NumEncomenda] int, [strM2011SSCC] nvarchar(50), [strM2011LoteInterno] nvarchar(50), [fltM2011Quantidade] float, [dtmM2011DataRegisto] datetime, [strM2011User] nvarchar(50), [strM2011DocSAP] nvarchar(50), [bitM2011SSCCDividido] bit, [bitM2011Integrado] bit, [bitM2011Eliminado] bit)
 GO
@@ -28,6 +28,9 @@ GO
 CREATE TABLE [dbo].[USR_Solretor2_M2018_MovimentosDevolucaoFornecedor] ([intM2018Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2018CodFornecedor] nvarchar(50), [strM2018Obs] nvarchar(255), [strM2018SSCC] nvarchar(50), [strM2018CodArtigo] nvarchar(50), [strM2018Descricao] nvarchar(255), [strM2018Lote] nvarchar(50), [fltM2018Qtd] float, [bitM2018NaoConforme] bit, [strM2018CodArmazem] nvarchar(50), [strM2018User] nvarchar(50), [dtmM2018DataRegisto] datetime, [StrM2018CodMotivoDev] nvarchar(50), [dtmM2018DataAltercao] datetime, [strM2018UserAlteracao] nvarchar(50), [bitM2018Integrado] bit, [bitM2018Eliminado] bit)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_M2021_Historico] ([intM2021Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [intM2021IdSSCC] int, [intM2021IdAcao] int, [strM2021Modulo] nvarchar(50), [strM2021Posto] nvarchar(50), [strM2021Versao] nvarchar(50), [dtmM2021Registo] datetime, [strM2021User] nvarchar(50))
+GO
+-- reasons production SSCCs were undone (obj_SolretorMovSSCC.AdicionaMotivoEliminacaoSSCCProd)
+CREATE TABLE [dbo].[USR_Solretor2_M2022_SSCCProdEliminados] ([intM2022Id] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strM2022SSCC] nvarchar(50), [intM2022IdMotivo] int, [strM2022User] nvarchar(50), [dtmM2022DataRegisto] datetime)
 GO
 CREATE TABLE [dbo].[USR_Solretor2_T2006_Departamentos] ([intT2006IdDepartamento] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [strT2006Descricao] nvarchar(255))
 GO
@@ -97,10 +100,6 @@ GO
 CREATE TABLE [dbo].[USR_SOLRETOR2PRI_View_Integracao_Artigos] ([Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [Armazem] nvarchar(50), [Localizacao] nvarchar(50), [Lote] nvarchar(50), [cat] nvarchar(50), [cls] nvarchar(50), [b] nvarchar(50), [c] nvarchar(50), [Peso] float, [StkActual] float, [DataFabrico] datetime, [Validade] datetime)
 GO
 CREATE TABLE [dbo].[USR_Solretor2PRI_View_ListaComponentesArtigo] ([ArtigoComposto] nvarchar(50), [Componente] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [Armazem] nvarchar(50), [Quantidade] float)
-GO
-CREATE TABLE [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] ([Artigo] nvarchar(50), [Descricao] nvarchar(255), [CodBarras] nvarchar(50), [LoteArtigo] nvarchar(50), [Armazem] nvarchar(50), [ArmERP] nvarchar(50), [StockBeTrace] float, [StockERP] float)
-GO
-CREATE TABLE [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] ([Artigo] nvarchar(50) NOT NULL PRIMARY KEY, [QuantidadeStock] float)
 GO
 CREATE TABLE [dbo].[View_USR_Solretor2PRi_StockByArtigo] ([Cod.Artigo] nvarchar(50), [Arm] nvarchar(255), [DataEntrArm] datetime, [DataVal] nvarchar(50), [Qtd.Actual] float)
 GO
@@ -248,4 +247,128 @@ CREATE VIEW [dbo].[View_USR_Solretor2PRI_ListaLocalizacoesEntradas] AS SELECT st
 GO
 -- reads the users of the ScreenSistema database
 CREATE VIEW [dbo].[USR_Solretor2_View_LembreteToUser] AS SELECT L.strM2007Tipo, L.strM2007User, L.strM2007Titulo AS Titulo, L.strM2007Lembrete, L.bitM2007Lembrete AS Lembrete, L.bitM2007email AS email, L.bitM2007sms AS sms, P.Str1001email AS str1001email, P.Str1001telemovel AS Str1001Telemovel, D.Str1001email AS de_email, D.Str1001telemovel AS de_telemovel, D.Str1001voipuser AS de_voipuser, D.Str1001voippassword AS de_voippassword, 'smtp.empresa.example' AS smtpserver FROM USR_Solretor2_M2007_Lembretes L LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] P ON P.IntT1001IdUtilizador = L.strM2007ToUser LEFT JOIN [ScreenSistema].[dbo].[USR_SOLRETOR2_T1001Utilizadores] D ON D.StrT1001Login = L.strM2007User
+GO
+-- ERP (SAP Business One) tables of the company database that the program and the SAPbobsCOM stand-in read and write
+CREATE TABLE [dbo].[OITM] ([ItemCode] nvarchar(50) NOT NULL PRIMARY KEY, [ItemName] nvarchar(100), [CodeBars] nvarchar(50), [DfltWH] nvarchar(50), [ManBtchNum] nvarchar(1), [OnHand] float, [QryGroup1] nvarchar(1), [U_XX_ITF14] nvarchar(50), [U_MG_Alergeneos] nvarchar(254))
+GO
+CREATE TABLE [dbo].[OWHS] ([WhsCode] nvarchar(50) NOT NULL PRIMARY KEY, [WhsName] nvarchar(100))
+GO
+CREATE TABLE [dbo].[OITW] ([ItemCode] nvarchar(50) NOT NULL, [WhsCode] nvarchar(50) NOT NULL, [OnHand] float, PRIMARY KEY ([ItemCode], [WhsCode]))
+GO
+CREATE TABLE [dbo].[OCRD] ([CardCode] nvarchar(50) NOT NULL PRIMARY KEY, [CardName] nvarchar(100), [Country] nvarchar(3))
+GO
+CREATE TABLE [dbo].[CRD1] ([CardCode] nvarchar(50) NOT NULL, [Address] nvarchar(50) NOT NULL, [Street] nvarchar(100), [Block] nvarchar(100), [ZipCode] nvarchar(20), [City] nvarchar(100), PRIMARY KEY ([CardCode], [Address]))
+GO
+CREATE TABLE [dbo].[NNM1] ([Series] int NOT NULL PRIMARY KEY, [ObjectCode] nvarchar(20), [SeriesName] nvarchar(50), [NextNumber] int)
+GO
+CREATE TABLE [dbo].[ORDR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[RDR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OINV] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[INV1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[ODLN] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[DLN1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OIGE] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[IGE1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OIGN] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [ShipToCode] nvarchar(50), [Comments] nvarchar(254), [DocDate] datetime, [DocDueDate] datetime, [DocStatus] nvarchar(1), [SlpCode] int, [GroupNum] int, [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[IGN1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, [LineTotal] float, [SlpCode] int, [U_rsaDesconto1] float, [U_rsaDesconto2] float, [U_rsaDesconto3] float, [U_rsaDesconto4] float, [U_MG_DescGrupo] nvarchar(100), [U_MG_DescCliente] nvarchar(100), [U_XX_Motivo] nvarchar(50), [U_XX_Localizacao] nvarchar(50), [U_XX_SSCC] nvarchar(50), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWTQ] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [Comments] nvarchar(254), [DocDate] datetime, [DocStatus] nvarchar(1), [Filler] nvarchar(50), [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_ArmOrigem] nvarchar(50), [U_XX_ArmDestino] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WTQ1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWTR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [CardCode] nvarchar(50), [CardName] nvarchar(100), [Address] nvarchar(254), [Comments] nvarchar(254), [DocDate] datetime, [DocStatus] nvarchar(1), [Filler] nvarchar(50), [EDocStatus] int, [U_MG_CodUser] nvarchar(50), [U_XX_MTR] nvarchar(50), [U_XX_ArmOrigem] nvarchar(50), [U_XX_ArmDestino] nvarchar(50), [U_XX_PlAlg] nvarchar(50), [U_XX_NtDesc] nvarchar(254), [U_XX_Telefone] nvarchar(50), [U_XX_GLNOrigem] nvarchar(50), [U_XX_NrCont] nvarchar(50), [U_XX_NrPIP] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WTR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [Dscription] nvarchar(100), [Quantity] float, [OpenQty] float, [LineStatus] nvarchar(1), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLine] int, PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OWOR] ([DocEntry] int NOT NULL PRIMARY KEY, [DocNum] int, [Series] int, [ItemCode] nvarchar(50), [PlannedQty] float, [CmpltQty] float, [DueDate] datetime, [Status] nvarchar(1), [Type] nvarchar(1), [Warehouse] nvarchar(50))
+GO
+CREATE TABLE [dbo].[WOR1] ([DocEntry] int NOT NULL, [LineNum] int NOT NULL, [ItemCode] nvarchar(50), [BaseQty] float, [PlannedQty] float, [IssuedQty] float, [WhsCode] nvarchar(50), [IssueType] nvarchar(1), PRIMARY KEY ([DocEntry], [LineNum]))
+GO
+CREATE TABLE [dbo].[OITT] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Qauntity] float)
+GO
+CREATE TABLE [dbo].[ITT1] ([Father] nvarchar(50) NOT NULL, [Code] nvarchar(50) NOT NULL, [Quantity] float, [Warehouse] nvarchar(50))
+GO
+-- seed for receiving and production: a purchase order, a production order with its components in stock, a bill of materials
+INSERT INTO [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorCab] (NumDoc, Serie, Entidade, Nome, Morada, DataDoc, DataVencimento, Observacoes, StatusCab) VALUES ('1001', '2027', 'F001', N'Moagem do Norte, Lda', N'Rua da Fábrica 1, Porto', '01-12-2026', '31-12-2027', '', 0)
+GO
+INSERT INTO [dbo].[View_USR_Solretor2PRI_ENC_ComprasFornecedorLin] (IdLin, NumDoc, Serie, Artigo, Descricao, Armazem, Quantidade, PrecUnit, QtdPendenteEncLin, DataDoc, DataVencimento, Nome, Observacoes, StatusCab) VALUES (1001, '1001', '2027', 'MP001', N'Farinha de trigo T65', 'A01', 500, 0.45, 500, '01-12-2026', '31-12-2027', N'Moagem do Norte, Lda', '', 0)
+GO
+INSERT INTO [dbo].[USR_Solretor2PRI_View_Qtds_Encomenda_por_Linha] (Id, NumDoc, Artigo, Descricao, Armazem, DescArm, [Qtd.Dz], [Qtd.Satisfeita]) VALUES (1001, '1001', 'MP001', N'Farinha de trigo T65', 'A01', N'Armazém de matérias-primas', 500, 0)
+GO
+INSERT INTO [dbo].[USR_Solretor2PRI_View_DocumentosCompra] (Documento, Descricao) VALUES ('GR', 'Guia de Remessa')
+GO
+INSERT INTO [dbo].[View_USR_Solretor2PRI_Armazens] (Armazem, Descricao) VALUES ('A01', N'Armazém de matérias-primas')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2019_Localizacoes] (strT2019Codigo, strT2019Descricao) VALUES ('REC', N'Cais de receção')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2019_Localizacoes] (strT2019Codigo, strT2019Descricao) VALUES ('PRD', N'Linha de produção')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2008_LinhasDeProducao] (strT2008CodBotao, strT2008Abreviatura, strT2008Descricao) VALUES ('E1', 'L1', 'Linha 1')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2010_ModulosRastreio] ([strT2010Codigo], [strT2010Descrição]) VALUES ('2.01', N'Recepção - Entradas')
+GO
+INSERT INTO [dbo].[USR_Solretor2_T2010_ModulosRastreio] ([strT2010Codigo], [strT2010Descrição]) VALUES ('5.03', N'Produção Pesagens')
+GO
+INSERT INTO [dbo].[OWHS] (WhsCode, WhsName) VALUES ('01', N'Armazém geral')
+GO
+INSERT INTO [dbo].[OITM] (ItemCode, ItemName, CodeBars, DfltWH, ManBtchNum, OnHand, U_XX_ITF14) VALUES ('PA001', N'Pão de forma 500g', '5601234000123', '01', 'Y', 0, '15601234000120')
+GO
+INSERT INTO [dbo].[OITM] (ItemCode, ItemName, DfltWH, ManBtchNum, OnHand) VALUES ('MP001', N'Farinha de trigo T65', '01', 'Y', 100)
+GO
+INSERT INTO [dbo].[OITW] (ItemCode, WhsCode, OnHand) VALUES ('MP001', '01', 100)
+GO
+INSERT INTO [dbo].[OITT] (Code, Qauntity) VALUES ('PA001', 1)
+GO
+INSERT INTO [dbo].[ITT1] (Father, Code, Quantity, Warehouse) VALUES ('PA001', 'MP001', 0.3, '01')
+GO
+INSERT INTO [dbo].[NNM1] (Series, ObjectCode, SeriesName, NextNumber) VALUES (27202, '202', '27-PROD', 1)
+GO
+INSERT INTO [dbo].[OWOR] (DocEntry, DocNum, ItemCode, PlannedQty, CmpltQty, Status, Type, Warehouse) VALUES (1, 1, 'PA001', 100, 0, 'R', 'S', '01')
+GO
+INSERT INTO [dbo].[WOR1] (DocEntry, LineNum, ItemCode, BaseQty, PlannedQty, IssuedQty, WhsCode, IssueType) VALUES (1, 0, 'MP001', 0.3, 30, 0, '01', 'M')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] (strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_00_SSCC, strM2003IA_10_Lote, strM2003IA_15_DataMinimaValidade, fltM2003QuantidadeInicial, fltM2003QtdActual, strCodArmazem, strM2003Modulo, dtmM2003DataHoraEntArmazem) VALUES ('MP001', N'Farinha de trigo T65', '356099990000000017', 'LF-001', '271231', 100, 100, '01', '2.01', '20261201 08:00:00')
+GO
+CREATE TABLE [dbo].[IBT1] ([BatchNum] nvarchar(50), [ItemCode] nvarchar(50), [WhsCode] nvarchar(50), [BaseType] int, [BaseEntry] int, [BaseLinNum] int, [Quantity] float, [ExpDate] datetime)
+GO
+CREATE TABLE [dbo].[@XX_MOTIVODEVOLUCAO] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_MG_ClienteForn] nvarchar(1))
+GO
+CREATE TABLE [dbo].[@XX_ARMAZENSEXTERNOS] ([Code] nvarchar(50) NOT NULL PRIMARY KEY, [Name] nvarchar(100), [U_XX_CodPN] nvarchar(50), [U_XX_MoradaPN] nvarchar(50))
+GO
+-- stock reconciliation: Be-Trace pallets against the ERP's stock and batch movements (receipts and transfers in, issues, deliveries and transfers out)
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_QtdGeralArtigoERP] AS SELECT ItemCode AS Artigo, OnHand AS QuantidadeStock FROM OITM
+GO
+CREATE VIEW [dbo].[USR_Solretor2PRI_View_StockBeTraceERP] AS SELECT S.Artigo, I.ItemName AS Descricao, I.CodeBars AS CodBarras, S.LoteArtigo, S.Armazem, S.Armazem AS ArmERP, SUM(S.BT) AS StockBeTrace, SUM(S.ERP) AS StockERP FROM (SELECT strM2003ArtigoCodigo AS Artigo, strM2003IA_10_Lote AS LoteArtigo, strCodArmazem AS Armazem, fltM2003QtdActual AS BT, 0 AS ERP FROM USR_Solretor2_M2003_SSCC_Cab WHERE bitM2003Eliminado IS NULL UNION ALL SELECT ItemCode, BatchNum, WhsCode, 0, CASE WHEN BaseType IN (59, 67) THEN Quantity ELSE -Quantity END FROM IBT1 WHERE BaseType IN (15, 59, 60, 67) UNION ALL SELECT B.ItemCode, B.BatchNum, T.Filler, 0, -B.Quantity FROM IBT1 B INNER JOIN OWTR T ON T.DocEntry = B.BaseEntry WHERE B.BaseType = 67) S LEFT JOIN OITM I ON I.ItemCode = S.Artigo GROUP BY S.Artigo, I.ItemName, I.CodeBars, S.LoteArtigo, S.Armazem
+GO
+-- demonstration data for Expedição › Picking de Expedição: sales order 100900 of 80 dozen, two open SSCCs of 40 and their lots
+INSERT INTO [dbo].[OCRD] ([CardCode], [CardName], [Country]) VALUES ('CLI900', 'Cliente de demonstração', 'PT')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('OVO-L12', 'Ovos classe L (dúzia)', '01', 'Y', 80, 'N')
+GO
+INSERT INTO [dbo].[OITM] ([ItemCode], [ItemName], [DfltWH], [ManBtchNum], [OnHand], [QryGroup1]) VALUES ('PAL-EUR', 'Palete europeia', '01', 'N', 20, 'Y')
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('OVO-L12', '01', 80)
+GO
+INSERT INTO [dbo].[OITW] ([ItemCode], [WhsCode], [OnHand]) VALUES ('PAL-EUR', '01', 20)
+GO
+INSERT INTO [dbo].[ORDR] ([DocEntry], [DocNum], [CardCode], [CardName], [Address], [DocDueDate], [DocStatus]) VALUES (900, 100900, 'CLI900', 'Cliente de demonstração', 'Rua da Demonstração 1', '2026-12-31', 'O')
+GO
+INSERT INTO [dbo].[RDR1] ([DocEntry], [LineNum], [ItemCode], [Dscription], [Quantity], [OpenQty], [LineStatus], [WhsCode], [LineTotal]) VALUES (900, 0, 'OVO-L12', 'Ovos classe L (dúzia)', 80, 80, 'O', '01', 96)
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900018', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2601', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2601', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2003_SSCC_Cab] ([strM2003IA_00_SSCC], [strM2003ArtigoCodigo], [strM2003ArtigoDescricao], [intM2003ArtigoId], [strM2003IA_01_GTIN], [strM2003IA_10_Lote], [strM2003IA_15_DataMinimaValidade], [strM2003IA_30_Quantidade], [fltM2003QuantidadeInicial], [fltM2003QtdActual], [intM2003QtdUnCx], [intM2003QtdEmUnidades], [strCodArmazem], [dtmM2003DataRegisto], [dtmM2003Abertura]) VALUES ('356000000000900025', 'OVO-L12', 'Ovos classe L (dúzia)', 1, '05600000000900', 'L2602', '2026-12-31', '40', 40, 40, 12, 480, '01', '2026-01-05 08:00:00', '2026-01-05 08:00:00')
+GO
+INSERT INTO [dbo].[USR_Solretor2_M2005_Lotes] ([strM2005Lote], [StrM2005CodArtigo], [dtmM2005DataValidadeMin], [dtmM2005DataValidadeMax], [dtmM2005DataRegisto]) VALUES ('L2602', 'OVO-L12', '2026-12-31', '2026-12-31', '2026-01-05 08:00:00')
 GO
