@@ -382,8 +382,18 @@ Public Class FormSolretor0Principal
 
     End Sub
 
+    ''' <summary>
+    ''' Every 30 s counts the user's reminders pending today. When some appear, the reminders
+    ''' window opens once; it is not reopened while they stay pending.
+    ''' </summary>
     Private Sub TimerSolretorLembretes_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSolretorLembretes.Tick
-
+        Dim avisado As Boolean = ExisteLembretes
+        verificaQtdLembretes()
+        If ExisteLembretes And Not avisado Then
+            FormSolretor3Lembretes.MdiParent = Me
+            FormSolretor3Lembretes.Show()
+            FormSolretor3Lembretes.BringToFront()
+        End If
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_Calculadora.Click, Botao_Calculadora.Click
@@ -398,6 +408,9 @@ Public Class FormSolretor0Principal
 #Region "Testes"
 
     Private Sub Menu111ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_TreeView.Click
+        FormRstxTree.MdiParent = Me
+        FormRstxTree.Show()
+        FormRstxTree.BringToFront()
     End Sub
 
 
@@ -525,7 +538,7 @@ Public Class FormSolretor0Principal
 
     End Sub
 
-    Private Sub UtilitariosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UtilitariosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Utilitarios.Click
 
         FormSolretor2Utilitarios.MdiParent = Me
         FormSolretor2Utilitarios.Show()

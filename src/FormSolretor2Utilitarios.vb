@@ -21,6 +21,12 @@ Public Class FormSolretor2Utilitarios
         FormSolretor3Lembretes.BringToFront()
     End Sub
 
+    Private Sub ButtonSolretorUtil02_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSolretorUtil02.Click
+        FormSolretor3CentralMensagens.MdiParent = FormSolretor0Principal
+        FormSolretor3CentralMensagens.Show()
+        FormSolretor3CentralMensagens.BringToFront()
+    End Sub
+
     Private Sub FormSolretor2Utilitarios_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
 
     End Sub

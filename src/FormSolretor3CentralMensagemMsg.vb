@@ -158,9 +158,9 @@ Public Class FormSolretor3CentralMensagemMsg
 
     Function Enviaemail(senderaddress As String, fromaddress As String, subject As String, messagetext As String, smtpserver As String) As Boolean
 
-        ' MailMessage takes the sender first and the recipient second, so senderaddress is the
-        ' From address and fromaddress the To address.
-        Dim msg As New MailMessage(senderaddress, fromaddress, subject, messagetext)
+        ' The caller passes the recipient's address as senderaddress and the sender's (de_email) as
+        ' fromaddress; MailMessage takes From first, then To.
+        Dim msg As New MailMessage(fromaddress, senderaddress, subject, messagetext)
         Dim sc As New SmtpClient(smtpserver)
 
         sc.Send(msg)

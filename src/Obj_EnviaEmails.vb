@@ -158,9 +158,9 @@ Module Obj_EnviaEmails
             MensageMail.To.Add(EnderecoDestino)
             MensageMail.Subject = Assunto
 
-            ' Bcc.Add also throws on an empty string, so BCC must hold an address for the mail to
-            ' be sent.
-            MensageMail.Bcc.Add(BCC)
+            ' Bcc.Add throws on an empty string, and nothing fills Mail_BCC, so it is added only
+            ' when given.
+            If BCC <> "" Then MensageMail.Bcc.Add(BCC)
 
             Dim LinhaTitulo As String = "                      * B E  T R A C E     V 3 *"
             Dim LinhaTracos As String = "------------------------------------------------------------------------"

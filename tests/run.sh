@@ -10,6 +10,14 @@ if [ -z "${DISPLAY:-}" ]; then
   trap 'kill $XVFB 2>/dev/null' EXIT
   sleep 1
 fi
+# SMTP sink on 127.0.0.1:25 (the code's host names point here); mail lands in $RENLENO_MAILDIR/new
+export RENLENO_MAILDIR=${RENLENO_MAILDIR:-/tmp/renleno-mail}
+grep -q smtp.empresa.example /etc/hosts || echo "127.0.0.1 smtp.empresa.example mail.empresa.example" >> /etc/hosts
+if ! (exec 3<>/dev/tcp/127.0.0.1/25) 2>/dev/null; then
+  /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox "$RENLENO_MAILDIR" >/dev/null 2>&1 & SMTP=$!
+  trap 'kill ${XVFB:-} $SMTP 2>/dev/null' EXIT
+  sleep 1
+fi
 out=$(mktemp)
 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   tests/RENLENO.Tests/bin/Debug/RENLENO.Tests.dll -parallel none -noshadow 2>&1 | tee "$out"
