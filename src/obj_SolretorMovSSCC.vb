@@ -87,7 +87,8 @@ Public Class obj_SolretorMovSSCC
                         ByVal intM2003QtdEmUnidades As Integer, ByVal intM2003QtdUnCx As Integer, ByVal intM2003CodLocalizacaoArmazem As Integer,
                         ByVal intM2003CodTipoMovimento As Integer, ByVal fltM2003Peso As Double, ByVal dtmM2003DataRegisto As String, ByVal strM2003User As String,
                         ByVal ContemLinhasSSCC As Boolean, ByVal strM2003LinhaProducao As String, ByVal strM2003TipoSSCC As String, ByVal strM2003EstadoSSCC As String,
-                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, IntNumPalete As String, StrCodLocalizacao As String)
+                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, IntNumPalete As String, StrCodLocalizacao As String,
+                        Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing, Optional ByVal StrCodArmazem As String = Nothing, Optional ByRef IdSSCCNovo As Integer = 0)
 
         Dim IdSSCC As Integer
         Dim SqlStr As String = String.Empty
@@ -97,10 +98,7 @@ Public Class obj_SolretorMovSSCC
         'Inseri o Cabeçalho do Sscc
         Try
             ' Abre ligaçao a BD e insere Artigo
-            Dim Conn1 As New SqlConnection(conecçao)
-            Conn1.Open()
-            Dim Comand1 As New SqlCommand
-            Comand1.Connection = Conn1
+            Dim Comand1 As SqlCommand = Comando("", Ligacao, Transacao)
 
             Dim valueStart1 As String = "INSERT INTO dbo.USR_Solretor2_M2003_SSCC_Cab "
             Dim value1 As String = "(strM2003ArtigoCodigo,strM2003ArtigoDescricao,intM2003ArtigoId,dtmM2003DataMovimento," &
@@ -141,9 +139,11 @@ Public Class obj_SolretorMovSSCC
 
             Dim logmail As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
 
-            Conn1.Close()
+            If Ligacao Is Nothing Then Comand1.Connection.Close()
 
         Catch ex As Exception
+            ' Inside the caller's transaction the error goes back to the caller, which rolls back.
+            If Transacao IsNot Nothing Then Throw
             ' The message box is modal, so the SMS and e-mail wait until the user closes it.
             MsgBox("Erro: " & ex.Message & Chr(10) & "Fonte:" & ex.Source & Chr(10) & "Detalhe:" & ex.StackTrace)
             Dim MensagemErros As New obj_SolretorAlertaErros
@@ -162,19 +162,18 @@ Public Class obj_SolretorMovSSCC
 
         'Vai Buscar o numero do Sscc
         Try
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
             ' The id is the highest header id recorded for strM2003User, so this relies on the
             ' insert above being that user's latest header. When no row comes back, reading idSSCC
             ' throws and the Catch builds a fallback number.
-            Dim Comand As New SqlCommand("SELECT MAX(intM2003IdCabSSCC) AS idSSCC, strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab GROUP BY strM2003User HAVING (strM2003User = '" & SqlTexto(strM2003User) & "')", Conn)
+            Dim Comand As SqlCommand = Comando("SELECT MAX(intM2003IdCabSSCC) AS idSSCC, strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab GROUP BY strM2003User HAVING (strM2003User = '" & SqlTexto(strM2003User) & "')", Ligacao, Transacao)
            
             Dim reader As SqlDataReader = Comand.ExecuteReader()
 
             reader.Read()
             IdSSCC = reader("idSSCC")
             reader.Close()
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
+            IdSSCCNovo = IdSSCC
             strM2003IA_00_SSCC = IdSSCC
             Dim num, numZeros As Integer
 
@@ -217,20 +216,25 @@ Public Class obj_SolretorMovSSCC
         Try
             ' Unlike the insert, a failure here sends alerts without a message box and does not
             ' stop the method, so the caller still receives the built number.
-            Dim Conn As New SqlConnection(conecçao)
-
-            Dim Comand As New SqlCommand("update dbo.USR_Solretor2_M2003_SSCC_Cab set strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "' where intM2003IdCabSSCC = " & IdSSCC & "", Conn)
+            Dim Comand As SqlCommand = Comando("update dbo.USR_Solretor2_M2003_SSCC_Cab set strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "' where intM2003IdCabSSCC = " & IdSSCC & "", Ligacao, Transacao)
             SqlStr = Comand.CommandText
-            Conn.Open()
-            Comand.Connection = Conn
 
             Comand.ExecuteNonQuery()
 
             Dim logmail As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
 
-            Conn.Close()
+            ' The pallet's warehouse, when the caller gives one.
+            If StrCodArmazem IsNot Nothing Then
+                Comand.CommandText = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET strCodArmazem = @Armazem WHERE intM2003IdCabSSCC = @Id"
+                Comand.Parameters.AddWithValue("@Armazem", StrCodArmazem)
+                Comand.Parameters.AddWithValue("@Id", IdSSCC)
+                Comand.ExecuteNonQuery()
+            End If
+
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
         Catch ex As Exception
+            If Transacao IsNot Nothing Then Throw
 
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo " & strM2003Modulo & ", CodArtigo: " & strM2003ArtigoCodigo & " User: " & strM2003User & "."
@@ -343,7 +347,8 @@ Public Class obj_SolretorMovSSCC
     ''' </summary>
     Public Sub NovoSSCCLin(ByRef intM2004IdLinSSCC As Integer, ByRef intM2003IdCabSSCC As Integer, ByVal strM2003IA_00_SSCC As String, ByRef intM2004NumItem As Integer,
                            ByVal strM2004SSCCOrigem As String, ByVal strM2004CodArtigo As String, ByVal intM2004ArtigoId As Integer,
-                           ByVal strM2004Lote As String, ByVal fltM2004Quantidade As Double, ByVal dtmM2004DataRegisto As String, ByVal strM2004User As String, IntNumLinha As Integer)
+                           ByVal strM2004Lote As String, ByVal fltM2004Quantidade As Double, ByVal dtmM2004DataRegisto As String, ByVal strM2004User As String, IntNumLinha As Integer,
+                           Optional ByVal Ligacao As SqlConnection = Nothing, Optional ByVal Transacao As SqlTransaction = Nothing, Optional ByRef bitError As Boolean = False)
 
         Dim StrLote As String = UCase(strM2004Lote)
 
@@ -362,12 +367,9 @@ Public Class obj_SolretorMovSSCC
         Dim NumUnidades As Integer
         Try
 
-            Dim Conn11 As New SqlConnection(conecçao)
-            Conn11.Open()
-
             ' If the target SSCC is not found, intM2003IdCabSSCC keeps the value passed in and the
             ' line is inserted with it.
-            Dim Comand11 As New SqlCommand("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "'", Conn11)
+            Dim Comand11 As SqlCommand = Comando("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2003IA_00_SSCC) & "'", Ligacao, Transacao)
             Dim reader11 As SqlDataReader = Comand11.ExecuteReader()
             reader11.Read()
 
@@ -376,6 +378,8 @@ Public Class obj_SolretorMovSSCC
             Catch ex As Exception
 
             End Try
+            reader11.Close()
+            If Ligacao Is Nothing Then Comand11.Connection.Close()
 
         Catch ex As Exception
 
@@ -384,10 +388,7 @@ Public Class obj_SolretorMovSSCC
         Try
 
 
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
-
-            Dim Comand As New SqlCommand("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC,strM2003IA_30_Quantidade,fltM2003QuantidadeInicial,fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2004SSCCOrigem) & "'", Conn)
+            Dim Comand As SqlCommand = Comando("SELECT intM2003IdCabSSCC,strM2003IA_00_SSCC,strM2003IA_30_Quantidade,fltM2003QuantidadeInicial,fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = '" & SqlTexto(strM2004SSCCOrigem) & "'", Ligacao, Transacao)
             Dim reader As SqlDataReader = Comand.ExecuteReader()
 
             reader.Read()
@@ -432,17 +433,22 @@ Public Class obj_SolretorMovSSCC
             End Try
 
             reader.Close()
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
         Catch ex As Exception
 
         End Try
 
+        ' A line cannot take more than its origin pallet holds: nothing is written and bitError
+        ' tells the caller.
+        If Math.Round(QtdActual, 5) < Math.Round(fltM2004Quantidade, 5) Then
+            bitError = True
+            Exit Sub
+        End If
+
         Dim SqlstrLogNovoSSccLin As String = String.Empty
         Try
-            Dim Conn_ As New SqlConnection(conecçao)
-            Conn_.Open()
-            Dim Comand_ As New SqlCommand
+            Dim Comand_ As SqlCommand = Comando("", Ligacao, Transacao)
 
 
             ' Insere a linha do SSCC
@@ -456,7 +462,6 @@ Public Class obj_SolretorMovSSCC
 
             SqlstrLogNovoSSccLin = Comand_.CommandText
 
-            Comand_.Connection = Conn_
             Comand_.ExecuteNonQuery()
 
             ' incrementa numero d linha
@@ -465,8 +470,10 @@ Public Class obj_SolretorMovSSCC
             Dim logenviaEtiqueta As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand_.CommandText, False)
 
 
-            Conn_.Close()
+            If Ligacao Is Nothing Then Comand_.Connection.Close()
         Catch ex As Exception
+            bitError = True
+            If Transacao IsNot Nothing Then Throw
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo  Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "."
             Dim bodyStr As String = "Erro : " & ex.Message & " no modulo Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "." & Chr(13) & Chr(10) & "------------------------------------------------" & Chr(13) & Chr(10) &
@@ -484,12 +491,9 @@ Public Class obj_SolretorMovSSCC
 
         ' Opened outside any Try, so a failure here reaches the caller after the line is already
         ' inserted.
-        Dim Conn1 As New SqlConnection(conecçao)
-        Conn1.Open()
-
         ' Returns the highest line id for the target header; with no row in the view,
         ' intM2004IdLinSSCC keeps the caller's value.
-        Dim Comand1 As New SqlCommand("SELECT idcabsscc, idlinsscc FROM dbo.USR_Solretor2SAP_View_UltimoIDLinSSCC where idcabsscc = " & intM2003IdCabSSCC & "", Conn1)
+        Dim Comand1 As SqlCommand = Comando("SELECT idcabsscc, idlinsscc FROM dbo.USR_Solretor2SAP_View_UltimoIDLinSSCC where idcabsscc = " & intM2003IdCabSSCC & "", Ligacao, Transacao)
         Dim reader1 As SqlDataReader = Comand1.ExecuteReader()
         reader1.Read()
 
@@ -499,8 +503,8 @@ Public Class obj_SolretorMovSSCC
 
         End Try
 
-        Conn1.Close()
         reader1.Close()
+        If Ligacao Is Nothing Then Comand1.Connection.Close()
 
         ' vai buscar o numero do novo id das linhas e actuliza a Qtd Actual
         QtdActual = QtdActual - fltM2004Quantidade
@@ -512,10 +516,7 @@ Public Class obj_SolretorMovSSCC
         ' altera na cabeçalho a quantidade da palete.
         Try
 
-            Dim Conn As New SqlConnection(conecçao)
-            Conn.Open()
-            Dim Comand As New SqlCommand
-            Comand.Connection = Conn
+            Dim Comand As SqlCommand = Comando("", Ligacao, Transacao)
 
             ' Targets the origin header by id; when the origin was not found that id is 0.
             Dim SqlstrLOg As String = "update dbo.USR_Solretor2_M2003_SSCC_Cab set  " &
@@ -531,7 +532,7 @@ Public Class obj_SolretorMovSSCC
 
             Dim logSSCCCab As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
 
-            Conn.Close()
+            If Ligacao Is Nothing Then Comand.Connection.Close()
 
 
 
@@ -540,6 +541,7 @@ Public Class obj_SolretorMovSSCC
             intM2003IdCabSSCC = SSCCOrigem
             strM2004SSCCOrigem = SsccOrigemStr
         Catch ex As Exception
+            If Transacao IsNot Nothing Then Throw
 
             Dim MensagemErros As New obj_SolretorAlertaErros
             Dim AlertStr As String = "Erro : " & ex.Message & " no modulo  Expedição, CodArtigo: " & strM2004CodArtigo & " User: " & strM2004User & "."
@@ -558,9 +560,13 @@ Public Class obj_SolretorMovSSCC
     ''' <summary>
     ''' Soft delete: sets bitM2003Eliminado to TRUE and keeps the row. With GravaSAP the quantity is
     ''' first set to 0 through alteraQtdStockSSCC, which writes nothing when the stored quantity is
-    ''' already 0 or the pallet is missing.
+    ''' already 0 or the pallet is missing. The alert e-mail goes only with EnviaAlerta; its error
+    ''' comes back in Retorno when the caller gives one, otherwise in a message box. Utilizador
+    ''' (default the logged user) is recorded as the one who changed it; AlteradoSAP says the ERP
+    ''' was already changed by the caller.
     ''' </summary>
-    Public Sub eleminaSSCC(ByVal SSCC As String, ByVal GravaSAP As Boolean)
+    Public Sub eleminaSSCC(ByVal SSCC As String, ByVal GravaSAP As Boolean, Optional ByRef Retorno As String = Nothing, Optional ByVal EnviaAlerta As Boolean = True,
+                           Optional ByVal Modulo As String = "", Optional ByVal Utilizador As String = Nothing, Optional ByVal UtilizadorNome As String = "", Optional ByVal AlteradoSAP As Boolean = False)
 
         ' eliminas a quantidade do sscc
         If GravaSAP = True Then alteraQtdStockSSCC(SSCC, 0, True, "") ' Eliminando o SSCC QtdSCCC = 0
@@ -578,7 +584,7 @@ Public Class obj_SolretorMovSSCC
                 Comand1.Connection = Conn1
 
                 Dim Sql1 As String = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET bitM2003Eliminado = 'TRUE',dtmM2003DataAlteracao = '" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "', " &
-                "strM2003UserAlteracao = '" & SqlTexto(GlobalUtilizador) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
+                "strM2003UserAlteracao = '" & SqlTexto(If(Utilizador, GlobalUtilizador)) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
 
                 Comand1.CommandText = Sql1
 
@@ -588,13 +594,16 @@ Public Class obj_SolretorMovSSCC
 
                 Conn1.Close()
 
+                If Not EnviaAlerta Then Exit Sub
                 Dim Msg As String = String.Empty
 
                 Dim dadosmail As New Obj_EnviaEmails.ConfMail
                 Obj_EnviaEmails.CarregaDadosEnvioMails()
                 Obj_EnviaEmails.CarregaDestinatariosMail()
-                Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado o SSCC: " & SSCC & " - Alterou no SAP:" & GravaSAP, "BE TRACE - ALERTA", Msg)
-                If Msg = String.Empty Then
+                Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado o SSCC: " & SSCC & " - Alterou no SAP:" & (GravaSAP Or AlteradoSAP) & If(Modulo = "", "", " - Módulo: " & Modulo & " - " & UtilizadorNome), "BE TRACE - ALERTA", Msg)
+                If Retorno IsNot Nothing Then
+                    Retorno = Msg
+                ElseIf Msg = String.Empty Then
 
                 Else
                     MsgBox(Msg)
@@ -635,9 +644,10 @@ Public Class obj_SolretorMovSSCC
 
     ''' <summary>
     ''' Same steps as eleminaSSCC, but using alteraQtdStockSSCCDesperdicio and with no Try, so
-    ''' database and e-mail errors reach the caller.
+    ''' database and e-mail errors reach the caller. Motivo goes into the alert e-mail; the user and
+    ''' module into the log.
     ''' </summary>
-    Public Sub eleminaSSCCDesperdicio(ByVal SSCC As String, ByVal GravaSAP As Boolean) 
+    Public Sub eleminaSSCCDesperdicio(ByVal SSCC As String, ByVal GravaSAP As Boolean, Optional ByVal Motivo As String = "", Optional ByVal Utilizador As String = "", Optional ByVal modulo As String = "")
 
         ' eliminas a quantidade do sscc
         ' No desperdicio nao guardamos no SAP mas qdo for efectuada uma elctrofusao é que tem que ir desfazer.
@@ -659,7 +669,7 @@ Public Class obj_SolretorMovSSCC
 
             Comand1.ExecuteNonQuery()
 
-            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
+            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, modulo & " " & Utilizador & ": " & Comand1.CommandText, False)
 
             Conn1.Close()
 
@@ -668,7 +678,7 @@ Public Class obj_SolretorMovSSCC
             Dim dadosmail As New Obj_EnviaEmails.ConfMail
             Obj_EnviaEmails.CarregaDadosEnvioMails()
             Obj_EnviaEmails.CarregaDestinatariosMail()
-            Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado por Desperdicio o SSCC: " & SSCC, "BE TRACE - ALERTA", Msg)
+            Obj_EnviaEmails.EnviarMail(Mail_To, Mail_CC, Mail_BCC, "BeTrace - ALERTAS - Foi Eliminado o SSCC: " & SSCC, "ALERTA : Foi Eliminado por Desperdicio o SSCC: " & SSCC & vbNewLine & Motivo, "BE TRACE - ALERTA", Msg)
             If Msg = String.Empty Then
 
             Else
@@ -704,9 +714,10 @@ Public Class obj_SolretorMovSSCC
     ''' <summary>
     ''' Undoes a pallet's lines: adds each line's quantity back to its origin pallet, then flags
     ''' every line of SsccCab as eliminated. Only the origin's fltM2003QtdActual rises; its unit
-    ''' counts and strM2003IA_30_Quantidade stay as they are.
+    ''' counts and strM2003IA_30_Quantidade stay as they are. Modulo (the caller's form) goes to
+    ''' the log.
     ''' </summary>
-    Public Sub eliminaLinhasSSCC(ByVal SsccCab As String, ByVal GravaSAP As Boolean)
+    Public Sub eliminaLinhasSSCC(ByVal SsccCab As String, ByVal GravaSAP As Boolean, Optional ByVal Modulo As String = "")
 
         Dim ConnStock As New SqlConnection(Class_SolretorGlobais.conecçao)
         ConnStock.Open()
@@ -773,7 +784,7 @@ Public Class obj_SolretorMovSSCC
 
         Comand_.ExecuteNonQuery()
 
-        Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand_.CommandText, False)
+        Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Modulo & " " & Comand_.CommandText, False)
 
 
         Conn_.Close()
@@ -781,11 +792,20 @@ Public Class obj_SolretorMovSSCC
 
     End Sub
     ''' <summary>
-    ''' QtdValida is the new absolute quantity, not an amount to subtract. The header is updated
-    ''' only when QtdValida is strictly below the stored quantity: stored 50 with QtdValida 20 sets
-    ''' 20; QtdValida 50 or 60 writes nothing.
+    ''' The older four-argument form: the same change, never posted to SAP.
     ''' </summary>
     Public Sub alteraQtdStockSSCC(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
+        alteraQtdStockSSCC(SSCC, QtdValida, "", False, EtiDoc, "", modulo, GlobalUtilizador, GlobalUtilizadorNome)
+    End Sub
+
+    ''' <summary>
+    ''' QtdValida is the new absolute quantity, not an amount to subtract: stored 50 with QtdValida
+    ''' 20 sets 20. Nothing is written when the pallet is missing, QtdValida is negative or equal to
+    ''' the stored quantity. With GravaNoSAP the difference is first posted to SAP (goods issue when
+    ''' lowering, goods receipt when raising) with reason idMotivo, series EtiDoc and the remarks
+    ''' Motivo; if SAP refuses it, TemErro is set and the pallet is left as it was.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCC(ByVal SSCC As String, ByVal QtdValida As Double, ByVal idMotivo As String, GravaNoSAP As Boolean, ByVal EtiDoc As String, ByVal Motivo As String, ByVal modulo As String, ByVal Utilizador As String, ByVal UtilizadorNome As String)
 
         ' obtem a quntidade inicial da palete
         ' Calcula a nova quantidade na palete
@@ -817,8 +837,8 @@ Public Class obj_SolretorMovSSCC
 
             End Try
             Try
-                ' If the pallet is missing or the read fails, Qtd stays 0, so the check below
-                ' leaves without writing.
+                ' If the pallet is missing, Artigo stays empty and the check below leaves without
+                ' writing.
                 Qtd = Math.Round(reader1("fltM2003QtdActual"), 5)
             Catch ex As Exception
 
@@ -850,13 +870,20 @@ Public Class obj_SolretorMovSSCC
         ' Units follow the new quantity: 20 * 12 per box = 240, rounded to an Integer.
         QtdEmUnidades = QtdValida * EmUnidades
 
-        If NovaQtd > 0 Then ' Se não existir stock será negativo será necessário alertar
-        Else
+        If Artigo = "" Or QtdValida < 0 Or NovaQtd = 0 Then
             TemStock = False
             Exit Sub
         End If
 
         Dim ErroSAP As Boolean = False
+        If GravaNoSAP = True Then
+            Dim DocERP As String = String.Empty
+            ErroSAP = Not New Obj_SolretorERP().MovimentoStockERP(NovaQtd < 0, Artigo, strLote, Armazem, Math.Abs(NovaQtd), Motivo, UCase(EtiDoc), DocERP, StrErro, idMotivo, Utilizador)
+            If ErroSAP Then
+                TemErro = True
+                MsgBox("Erro ao gravar no SAP: " & StrErro, MsgBoxStyle.Critical, "SAP")
+            End If
+        End If
         If ErroSAP = False Then
 
             Dim Conn1 As New SqlConnection(conecçao)
@@ -876,7 +903,7 @@ Public Class obj_SolretorMovSSCC
 
             Comand1.ExecuteNonQuery()
 
-            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, Comand1.CommandText, False)
+            Dim logelimina As Integer = Class_SolretorGlobais.InsereNoLog(True, modulo & ": " & Comand1.CommandText, False)
 
             Conn1.Close()
 
@@ -886,6 +913,152 @@ Public Class obj_SolretorMovSSCC
 
     End Sub
 
+    ''' <summary>
+    ''' Quantity reserved on the pallets of the article and lot that are not eliminated (0 when
+    ''' there is none).
+    ''' </summary>
+    Public Sub ConsultaStockAExpedir(ByVal CodArtigo As String, ByVal Lote As String, ByRef StockAExpedir As Double)
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT SUM(fltM2003QtdReservada) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = @artigo AND strM2003IA_10_Lote = @lote AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@artigo", If(CodArtigo, ""))
+            cmd.Parameters.AddWithValue("@lote", If(Lote, ""))
+            Dim v As Object = cmd.ExecuteScalar()
+            StockAExpedir = If(v Is Nothing OrElse IsDBNull(v), 0, v)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Stock reconciliation on Be-Trace: the pallet takes the counted quantity Qtd, up or down.
+    ''' The ERP side is posted by the screen's own ERP adjustment, so nothing goes to SAP here.
+    ''' TemErro is set when the change is refused (see AcertaQtdSSCC).
+    ''' </summary>
+    Public Sub AcertosStockSSCC(ByVal SSCC As String, ByVal Qtd As Double, ByVal GravaSAP As Boolean, ByVal EtiDoc As String, ByVal DescMov As String)
+        TemErro = Not AcertaQtdSSCC(SSCC, Qtd, 0, DescMov, "", "", "")
+    End Sub
+
+    ''' <summary>
+    ''' Lowers the pallet to Qtd; FlagCorrecao comes back True, and nothing is written, when Qtd is
+    ''' above the pallet's quantity or negative, or the pallet is missing or eliminated. The
+    ''' pallet's article, lot and warehouse come back for the ERP document.
+    ''' </summary>
+    Public Sub AlteraQtdStockSSCCByAcertosNegativos(ByVal SSCC As String, ByVal Qtd As Double, ByRef Artigo As String, ByRef Lote As String, ByRef FlagCorrecao As Boolean, ByRef Armazem As String)
+        FlagCorrecao = Not AcertaQtdSSCC(SSCC, Qtd, -1, "Acerto negativo", Artigo, Lote, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Raises the pallet to Qtd; same results as AlteraQtdStockSSCCByAcertosNegativos, refused
+    ''' when Qtd is below the pallet's quantity.
+    ''' </summary>
+    Public Sub AlteraQtdStockSSCCByAcertosPositivos(ByVal SSCC As String, ByVal Qtd As Double, ByRef Artigo As String, ByRef Lote As String, ByRef FlagCorrecao As Boolean, ByRef Armazem As String)
+        FlagCorrecao = Not AcertaQtdSSCC(SSCC, Qtd, 1, "Acerto positivo", Artigo, Lote, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Sets both quantity columns, the GS1 quantity and the units of a pallet that is not
+    ''' eliminated to Qtd. Sentido -1 allows only lowering, 1 only raising, 0 both; a negative Qtd
+    ''' is never written. Returns False when nothing was written.
+    ''' </summary>
+    Private Function AcertaQtdSSCC(ByVal SSCC As String, ByVal Qtd As Double, ByVal Sentido As Integer, ByVal Descricao As String, ByRef Artigo As String, ByRef Lote As String, ByRef Armazem As String) As Boolean
+        Dim Actual As Double, UnCx As Integer
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT strM2003ArtigoCodigo, strM2003IA_10_Lote, strCodArmazem, fltM2003QtdActual, intM2003QtdUnCx FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@sscc", If(SSCC, ""))
+            Using rd As SqlDataReader = cmd.ExecuteReader()
+                If Not rd.Read() Then Return False
+                Artigo = rd("strM2003ArtigoCodigo").ToString : Lote = rd("strM2003IA_10_Lote").ToString : Armazem = rd("strCodArmazem").ToString
+                If Not IsDBNull(rd("fltM2003QtdActual")) Then Actual = rd("fltM2003QtdActual")
+                If Not IsDBNull(rd("intM2003QtdUnCx")) Then UnCx = rd("intM2003QtdUnCx")
+            End Using
+            If Qtd < 0 Or Sentido * (Qtd - Actual) < 0 Then Return False
+            cmd = New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = @qtd, fltM2003QuantidadeActual = @qtd, strM2003IA_30_Quantidade = @texto, intM2003QtdEmUnidades = @un, " &
+                                 "strM2003IA_37_QtdNumeroUnidades = @un, dtmM2003DataAlteracao = @data, strM2003UserAlteracao = @user WHERE strM2003IA_00_SSCC = @sscc", con)
+            cmd.Parameters.AddWithValue("@qtd", Math.Round(Qtd, 5))
+            cmd.Parameters.AddWithValue("@texto", CStr(Math.Round(Qtd, 5)))
+            cmd.Parameters.AddWithValue("@un", CInt(Qtd * UnCx))
+            cmd.Parameters.AddWithValue("@data", Now)
+            cmd.Parameters.AddWithValue("@user", GlobalUtilizador)
+            cmd.Parameters.AddWithValue("@sscc", SSCC)
+            cmd.ExecuteNonQuery()
+        End Using
+        Class_SolretorGlobais.InsereNoLog(True, Descricao & " - SSCC " & SSCC & ": " & Actual & " -> " & Qtd, False)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Creates a pallet from stock entered by hand, inside the caller's transaction: the header is
+    ''' inserted with the values given (NovoSSCC's, plus the warehouse, the lot's expiry and the
+    ''' production fields), then numbered as NovoSSCC does ("3", CodPaisEAN, CodRegCodipor, the id
+    ''' in 9 digits, check digit), the number coming back in strM2003IA_00_SSCC. Errors reach the
+    ''' caller, which rolls the transaction back.
+    ''' </summary>
+    Public Sub NovoSSCCInsercaoStock(ByVal strM2003ArtigoCodigo As String, ByVal strM2003ArtigoDescricao As String, ByVal intM2003ArtigoId As Integer,
+                        ByVal dtmM2003DataMovimento As String, ByRef strM2003IA_00_SSCC As String, ByVal strM2003IA_01_GTIN As String,
+                        ByVal strM2003IA_02_EAN As String, ByVal strM2003IA_03_ As String, ByVal strM2003IA_04_ As String,
+                        ByVal strM2003IA_10_Lote As String, ByVal strM2003IA_11_DataProducao As String, ByVal strM2003IA_13_DataEmbalagem As String,
+                        ByVal strM2003IA_14_ As String, ByVal strM2003IA_15_DataMinimaValidade As String, ByVal strM2003IA_16_ As String,
+                        ByVal strM2003IA_17_DataMaximaValidade As String, ByVal strM2003IA_18_ As String, ByVal strM2003IA_19_ As String,
+                        ByVal strM2003IA_20_VarianteDoProduto As String, ByVal strM2003IA_21_NumeroSerie As String, ByVal strM2003IA_22_HIBCC As String,
+                        ByVal strM2003IA_30_Quantidade As String, ByVal strM2003IA_31_ As String, ByVal strM2003IA_32_ As String,
+                        ByVal strM2003IA_33_ As String, ByVal strM2003IA_34_ As String, ByVal strM2003IA_35_ As String, ByVal strM2003IA_36_ As String,
+                        ByVal strM2003IA_37_QtdNumeroUnidades As String, ByVal strM2003IA_41_ As String, ByVal strM2003IA_400_NumRequesicao As String, ByVal strM2003IA_401_NumConsignacao As String,
+                        ByVal strM2003IA_402_NumEncomenda As String, ByVal strM2003IA_403_CodRota As String, ByVal strM2003IA_422_PaisOrigem As String,
+                        ByVal strM2003Modulo As String, ByVal fltM2003QuantidadeInicial As Double, ByVal fltM2003QtdReservada As Double, ByVal fltM2003QtdActual As Double,
+                        ByVal intM2003QtdEmUnidades As Integer, ByVal intM2003QtdUnCx As Integer, ByVal strCodArmazem As String, ByVal intM2003CodLocalizacaoArmazem As Integer,
+                        ByVal intM2003CodTipoMovimento As Integer, ByVal fltM2003Peso As Double, ByVal dtmM2003DataRegisto As String, ByVal strM2003User As String,
+                        ByVal ContemLinhasSSCC As Boolean, ByVal strM2003LinhaProducao As String, ByVal strM2003TipoSSCC As String, ByVal strM2003EstadoSSCC As String,
+                        ByVal strM2003Natureza As String, ByVal bitM2003SSCCMisto As Boolean, ByVal IntNumPalete As String, ByVal StrCodLocalizacao As String,
+                        ByVal dtmM2003ValidadeLote As String, ByVal Categoria As String, ByVal Classe As String, ByVal DestinoId As Integer, ByVal maquina As Integer,
+                        ByVal linhaProducao_Maquina As Integer, ByVal tipoProduto As Integer, ByVal intTipoOvo As Integer, ByVal intPavilhao As Integer,
+                        ByVal dtm_DataPostura As String, ByVal intProdutor As Integer, ByVal intLoteId As Integer, ByVal Caixa As String, ByVal Base As String,
+                        ByVal con As SqlConnection, ByVal trans As SqlTransaction)
+
+        Dim Colunas() As String = {"strM2003ArtigoCodigo", "strM2003ArtigoDescricao", "intM2003ArtigoId", "dtmM2003DataMovimento", "strM2003IA_00_SSCC", "strM2003IA_01_GTIN", "strM2003IA_02_EAN",
+            "strM2003IA_03_", "strM2003IA_04_", "strM2003IA_10_Lote", "strM2003IA_11_DataProducao", "strM2003IA_13_DataEmbalagem", "strM2003IA_14_", "strM2003IA_15_DataMinimaValidade",
+            "strM2003IA_16_", "strM2003IA_17_DataMaximaValidade", "strM2003IA_18_", "strM2003IA_19_", "strM2003IA_20_VarianteDoProduto", "strM2003IA_21_NumeroSerie", "strM2003IA_22_HIBCC",
+            "strM2003IA_30_Quantidade", "strM2003IA_31_", "strM2003IA_32_", "strM2003IA_33_", "strM2003IA_34_", "strM2003IA_35_", "strM2003IA_36_", "strM2003IA_37_QtdNumeroUnidades",
+            "strM2003IA_41_", "strM2003IA_400_NumRequesicao", "strM2003IA_401_NumConsignacao", "strM2003IA_402_NumEncomenda", "strM2003IA_403_CodRota", "strM2003IA_422_PaisOrigem",
+            "strM2003Modulo", "fltM2003QuantidadeInicial", "fltM2003QtdReservada", "fltM2003QtdActual", "fltM2003QuantidadeActual", "intM2003QtdEmUnidades", "intM2003QtdUnCx", "strCodArmazem",
+            "intM2003CodLocalizacaoArmazem", "intM2003CodTipoMovimento", "fltM2003Peso", "dtmM2003DataRegisto", "strM2003User", "strM2003LinhaProducao", "strM2003TipoPalete",
+            "strM2003EstadoPalete", "strM2003Natureza", "bitM2003SSCCMisto", "intM2003DocEntrySAP", "StrM2003Localizacao", "dtmM2003DataHoraEntArmazem", "dtmM2003ValidadeLote",
+            "Categoria", "Classe", "DestinoId", "maquina", "linhaProducao_Maquina", "tipoProduto", "intTipoOvo", "intPavilhao", "dtm_DataPostura", "intProdutor", "intLoteId", "Caixa", "Base"}
+        Dim Valores() As Object = {strM2003ArtigoCodigo, strM2003ArtigoDescricao, intM2003ArtigoId, DataSql(dtmM2003DataMovimento), strM2003IA_00_SSCC, strM2003IA_01_GTIN, strM2003IA_02_EAN,
+            strM2003IA_03_, strM2003IA_04_, UCase(strM2003IA_10_Lote), strM2003IA_11_DataProducao, strM2003IA_13_DataEmbalagem, strM2003IA_14_, strM2003IA_15_DataMinimaValidade,
+            strM2003IA_16_, strM2003IA_17_DataMaximaValidade, strM2003IA_18_, strM2003IA_19_, strM2003IA_20_VarianteDoProduto, strM2003IA_21_NumeroSerie, strM2003IA_22_HIBCC,
+            strM2003IA_30_Quantidade, strM2003IA_31_, strM2003IA_32_, strM2003IA_33_, strM2003IA_34_, strM2003IA_35_, strM2003IA_36_, strM2003IA_37_QtdNumeroUnidades,
+            strM2003IA_41_, strM2003IA_400_NumRequesicao, strM2003IA_401_NumConsignacao, strM2003IA_402_NumEncomenda, strM2003IA_403_CodRota, strM2003IA_422_PaisOrigem,
+            strM2003Modulo, Math.Round(fltM2003QuantidadeInicial, 5), Math.Round(fltM2003QtdReservada, 5), Math.Round(fltM2003QtdActual, 5), Math.Round(fltM2003QtdActual, 5), intM2003QtdEmUnidades, intM2003QtdUnCx, strCodArmazem,
+            intM2003CodLocalizacaoArmazem, intM2003CodTipoMovimento, fltM2003Peso, DataSql(dtmM2003DataRegisto), strM2003User, strM2003LinhaProducao, strM2003TipoSSCC,
+            strM2003EstadoSSCC, strM2003Natureza, bitM2003SSCCMisto, IntNumPalete, StrCodLocalizacao, Now, DataSql(dtmM2003ValidadeLote),
+            Categoria, Classe, DestinoId, maquina, linhaProducao_Maquina, tipoProduto, intTipoOvo, intPavilhao, DataSql(dtm_DataPostura), intProdutor, intLoteId, Caixa, Base}
+        Dim Cmd As New SqlCommand("", con, trans)
+        For i As Integer = 0 To Colunas.Length - 1
+            Cmd.Parameters.AddWithValue("@p" & i, If(Valores(i), ""))
+        Next
+        Cmd.CommandText = "INSERT INTO USR_Solretor2_M2003_SSCC_Cab (" & String.Join(",", Colunas) & ") VALUES (@p" & String.Join(",@p", Enumerable.Range(0, Colunas.Length)) & "); SELECT SCOPE_IDENTITY()"
+        Dim IdSSCC As Integer = CInt(Cmd.ExecuteScalar())
+
+        Dim TextCheckDiditSSCC As String = "3" & CodPaisEAN & CodRegCodipor & Format(IdSSCC, "000000000")
+        Dim Digito As Integer
+        calculaCheckDiditSSCC(TextCheckDiditSSCC, Digito)
+        strM2003IA_00_SSCC = TextCheckDiditSSCC & Digito
+
+        Cmd = New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET strM2003IA_00_SSCC = @sscc WHERE intM2003IdCabSSCC = @id", con, trans)
+        Cmd.Parameters.AddWithValue("@sscc", strM2003IA_00_SSCC)
+        Cmd.Parameters.AddWithValue("@id", IdSSCC)
+        Cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' A date written as text by the screens ("MM-dd-yyyy HH:mm:ss" or "yyyy-MM-dd") as a Date;
+    ''' NULL when empty or in another form.
+    ''' </summary>
+    Private Shared Function DataSql(ByVal Texto As String) As Object
+        Dim d As Date
+        If Date.TryParseExact(Texto, {"MM-dd-yyyy HH:mm:ss", "yyyy-MM-dd"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
+        Return DBNull.Value
+    End Function
     ''' <summary>
     ''' alteraQtdStockSSCC for the handheld terminals; flag tells whether the quantity was written.
     ''' </summary>
@@ -905,7 +1078,7 @@ Public Class obj_SolretorMovSSCC
     End Sub
 
     ''' <summary>
-    ''' Same reads, rules and writes as alteraQtdStockSSCC.
+    ''' Same reads and writes as the older alteraQtdStockSSCC: only a lower quantity is written.
     ''' </summary>
     Public Sub alteraQtdStockSSCCDesperdicio(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
 
@@ -1034,6 +1207,168 @@ Public Class obj_SolretorMovSSCC
 
         End Try
 
+    End Sub
+
+    ' A command on the caller's connection and transaction, or on a new open connection of its own.
+    Private Function Comando(ByVal Sql As String, ByVal Ligacao As SqlConnection, ByVal Transacao As SqlTransaction) As SqlCommand
+        If Ligacao Is Nothing Then
+            Ligacao = New SqlConnection(conecçao)
+            Ligacao.Open()
+        End If
+        Return New SqlCommand(Sql, Ligacao, Transacao)
+    End Function
+
+    ''' <summary>
+    ''' Production weighing's form of NovoSSCC: the new header's id comes back first, and the
+    ''' pallet's warehouse comes where the pallet number was.
+    ''' </summary>
+    Public Sub NovoSSCC(ByRef IdSSCC As Integer, ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
+                        GTIN As String, EAN As String, Ia03 As String, Ia04 As String, Lote As String, Ia11 As String, Ia13 As String, Ia14 As String, Ia15 As String, Ia16 As String,
+                        Ia17 As String, Ia18 As String, Ia19 As String, Ia20 As String, Ia21 As String, Ia22 As String, Ia30 As String, Ia31 As String, Ia32 As String, Ia33 As String,
+                        Ia34 As String, Ia35 As String, Ia36 As String, Ia37 As String, Ia41 As String, Ia400 As String, Ia401 As String, Ia402 As String, Ia403 As String, Ia422 As String,
+                        Modulo As String, QtdInicial As Double, QtdReservada As Double, QtdActual As Double, QtdEmUnidades As Integer, QtdUnCx As Integer, CodLocalArm As Integer,
+                        CodTipoMovimento As Integer, Peso As Double, DataRegisto As String, User As String, ContemLinhas As Boolean, LinhaProducao As String, TipoSSCC As String,
+                        EstadoSSCC As String, Natureza As String, SSCCMisto As Boolean, Armazem As String, Localizacao As String)
+        NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
+                 Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
+                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, "0", Localizacao, Nothing, Nothing, Armazem, IdSSCC)
+    End Sub
+
+    ''' <summary>
+    ''' Receipt's form of NovoSSCC (the sorting screen's NovoSSCC1 shape): the warehouse after the
+    ''' current quantity and the caller's connection and transaction at the end. The sorting fields
+    ''' (category to base) are NovoSSCC1's and are not kept here; the pallet number column is a
+    ''' number, so text that is not one counts as 0.
+    ''' </summary>
+    Public Sub NovoSSCC(ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
+                        GTIN As String, EAN As String, Ia03 As String, Ia04 As String, Lote As String, Ia11 As String, Ia13 As String, Ia14 As String, Ia15 As String, Ia16 As String,
+                        Ia17 As String, Ia18 As String, Ia19 As String, Ia20 As String, Ia21 As String, Ia22 As String, Ia30 As String, Ia31 As String, Ia32 As String, Ia33 As String,
+                        Ia34 As String, Ia35 As String, Ia36 As String, Ia37 As String, Ia41 As String, Ia400 As String, Ia401 As String, Ia402 As String, Ia403 As String, Ia422 As String,
+                        Modulo As String, QtdInicial As Double, QtdReservada As Double, QtdActual As Double, Armazem As String, QtdEmUnidades As Integer, QtdUnCx As Integer,
+                        CodLocalArm As Integer, CodTipoMovimento As Integer, Peso As Double, DataRegisto As String, User As String, ContemLinhas As Boolean, LinhaProducao As String,
+                        TipoSSCC As String, EstadoSSCC As String, Natureza As String, SSCCMisto As Boolean, NumPalete As String, Localizacao As String,
+                        Categoria As String, Classe As String, Destino As Integer, Maquina As Integer, LinhaMaquina As Integer, TipoProducao As Integer, TipoOvo As Integer,
+                        Pavilhao As Integer, DataCriacao As String, Produtor As Integer, LoteId As Integer, Caixa As String, Base As String, Ligacao As SqlConnection, Transacao As SqlTransaction)
+        NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
+                 Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
+                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, CStr(Val(NumPalete)), Localizacao, Ligacao, Transacao, Armazem)
+    End Sub
+
+    ''' <summary>
+    ''' Production weighing's form of NovoSSCCLin: the user's name and the module come with the line
+    ''' (the line keeps only the user's code); bitError comes back True when the line was not
+    ''' written, as when the origin pallet holds less than the quantity.
+    ''' </summary>
+    Public Sub NovoSSCCLin(ByRef IdLin As Integer, ByRef IdCab As Integer, ByVal SSCC As String, ByRef NumItem As Integer, ByVal Origem As String, ByVal CodArtigo As String,
+                           ByVal ArtigoId As Integer, ByVal Lote As String, ByVal Qtd As Double, ByVal Data As String, ByVal User As String, ByVal UserNome As String,
+                           ByVal NumLinha As Integer, ByVal Modulo As String, ByRef bitError As Boolean)
+        bitError = False
+        NovoSSCCLin(IdLin, IdCab, SSCC, NumItem, Origem, CodArtigo, ArtigoId, Lote, Qtd, Data, User, NumLinha, Nothing, Nothing, bitError)
+    End Sub
+
+    ''' <summary>
+    ''' Numbers again header IdSSCC when NovoSSCC could not: the number is built from the id as
+    ''' NovoSSCC builds it and comes back in SSCC. SqlErr says why when it cannot be done.
+    ''' </summary>
+    Public Sub RecriaSSCC(ByRef IdSSCC As Integer, ByRef SSCC As String, ByRef SqlErr As String)
+        If IdSSCC = 0 Then
+            SqlErr = "Não foi possível criar o SSCC."
+            Exit Sub
+        End If
+        Dim Numero As String = "3" & CodPaisEAN & CodRegCodipor & Format(IdSSCC, "000000000")
+        Dim Digito As Integer
+        calculaCheckDiditSSCC(Numero, Digito)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET strM2003IA_00_SSCC = @SSCC WHERE intM2003IdCabSSCC = @Id", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", Numero & Digito)
+                Comand.Parameters.AddWithValue("@Id", IdSSCC)
+                If Comand.ExecuteNonQuery() = 0 Then
+                    SqlErr = "Não existe o SSCC com o id " & IdSSCC & "."
+                    Exit Sub
+                End If
+                Class_SolretorGlobais.InsereNoLog(True, "RecriaSSCC " & IdSSCC & ": " & Numero & Digito, False)
+            End Using
+            SSCC = Numero & Digito
+        Catch ex As Exception
+            SqlErr = ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The module (form Tag) that made the SSCC, its description with the date (ModData) and its
+    ''' user; they stay as passed when the SSCC is not found.
+    ''' </summary>
+    Public Sub ValidaModulo(ByVal SSCC As String, ByRef Modulo As String, ByRef ModData As String, ByRef ModUser As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT C.strM2003Modulo, M.[strT2010Descrição] AS Descricao, C.dtmM2003DataRegisto, C.strM2003User FROM dbo.USR_Solretor2_M2003_SSCC_Cab C " &
+                    "LEFT JOIN dbo.USR_Solretor2_T2010_ModulosRastreio M ON M.strT2010Codigo = C.strM2003Modulo WHERE C.strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Using reader As SqlDataReader = Comand.ExecuteReader()
+                    If Not reader.Read() Then Exit Sub
+                    Modulo = reader("strM2003Modulo") & ""
+                    ModData = Trim(Modulo & " " & reader("Descricao") & " " & reader("dtmM2003DataRegisto"))
+                    ModUser = reader("strM2003User") & ""
+                End Using
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "ValidaModulo " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' True when the SSCC is already flagged eliminated; Erro is True when it could not be read.
+    ''' </summary>
+    Public Function ValidaSSCCProdEliminado(ByVal SSCC As String, ByRef Erro As Boolean) As Boolean
+        Erro = False
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT COUNT(*) FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC AND bitM2003Eliminado = 1", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Return CInt(Comand.ExecuteScalar()) > 0
+            End Using
+        Catch ex As Exception
+            Erro = True
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' True when the SSCC has moved since it was made: taken into another pallet or shipped (lines
+    ''' not eliminated).
+    ''' </summary>
+    Public Function VerificaMovimentos(ByVal SSCC As String) As Boolean
+        Using Conn As New SqlConnection(conecçao)
+            Conn.Open()
+            Dim Comand As New SqlCommand("SELECT (SELECT COUNT(*) FROM dbo.USR_Solretor2_M2004_SSCC_Lin WHERE strM2004SSCCOrigem = @SSCC AND bitM2004Eliminado IS NULL) + " &
+                "(SELECT COUNT(*) FROM dbo.USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE strM2011SSCC = @SSCC AND bitM2011Eliminado IS NULL)", Conn)
+            Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+            Return CInt(Comand.ExecuteScalar()) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Records why a production SSCC is undone (USR_Solretor2_M2022_SSCCProdEliminados): the reason
+    ''' id, the user and now.
+    ''' </summary>
+    Public Sub AdicionaMotivoEliminacaoSSCCProd(ByVal SSCC As String, ByVal IdMotivo As Integer, ByVal Utilizador As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2022_SSCCProdEliminados (strM2022SSCC, intM2022IdMotivo, strM2022User, dtmM2022DataRegisto) VALUES (@SSCC, @Motivo, @User, @Data)", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.Parameters.AddWithValue("@Motivo", IdMotivo)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "AdicionaMotivoEliminacaoSSCCProd " & SSCC & ": " & ex.Message, True)
+        End Try
     End Sub
     ''' <summary>
     ''' Sums fltM2003QtdActual over USR_Solretor2_View_SSCCEmStock for one article. When the article has
@@ -1175,10 +1510,30 @@ Public Class obj_SolretorMovSSCC
     ''' Splits a pallet: copies the origin header into a new one holding QtdRetirar, numbers it,
     ''' then records a line that moves QtdRetirar out of the origin. Example: origin 100 and
     ''' QtdRetirar 30 give a new pallet of 30 and leave the origin at 70. NovoSSCC returns the new
-    ''' number.
+    ''' number, NumItem the next item number of its lines. The origin must exist, not be eliminated
+    ''' and hold the quantity: taking more, nothing, or (unless Bonus) all of it is refused. Any
+    ''' refusal or failure comes back as erro True with the reason in msg.
     ''' </summary>
-    Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String)
+    Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String, Optional ByVal UtilizadorNome As String = "", Optional ByVal Bonus As Boolean = False,
+                          Optional ByVal modulo As String = "", Optional ByRef NumItem As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
 
+        erro = False : msg = ""
+        Dim QtdOrigem As Double = -1
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc AND bitM2003Eliminado IS NULL", con)
+            cmd.Parameters.AddWithValue("@sscc", If(SSCCOrigem, ""))
+            Dim v As Object = cmd.ExecuteScalar()
+            If v IsNot Nothing AndAlso Not IsDBNull(v) Then QtdOrigem = v
+        End Using
+        If QtdOrigem < 0 Then
+            erro = True : msg = "O SSCC " & SSCCOrigem & " não existe ou foi eliminado."
+            Exit Sub
+        End If
+        If QtdRetirar <= 0 Or QtdRetirar > QtdOrigem Or (QtdRetirar = QtdOrigem And Not Bonus) Then
+            erro = True : msg = "Não é possível retirar " & QtdRetirar & " do SSCC " & SSCCOrigem & " com " & QtdOrigem & "."
+            Exit Sub
+        End If
 
         ' Vai criar uma cabeçalho de um SSCC a partir de uma ja existente com a quantidade a retirar
 
@@ -1228,7 +1583,8 @@ Public Class obj_SolretorMovSSCC
         Catch ex As Exception
 
 
-            ' Failures in this method exit silently: no message box, SMS or e-mail.
+            ' Failures end the method with erro and msg set: no message box, SMS or e-mail.
+            erro = True : msg = ex.Message
             Exit Sub
 
         End Try
@@ -1290,6 +1646,7 @@ Public Class obj_SolretorMovSSCC
             Conn.Close()
 
         Catch ex As Exception
+            erro = True : msg = ex.Message
             Exit Sub
         End Try
 
@@ -1321,10 +1678,19 @@ Public Class obj_SolretorMovSSCC
 
         Dim IdLinha As Integer = 0
         Dim NumLinhasSSCC As Integer = 0
-        ' The literal 0 passed ByRef is copied to a temporary, so the item number starts at 0,
-        ' becomes 1, and the increment is discarded. NumLinhasSSCC ends up holding the origin
+        ' NumItem comes back as the next item number. NumLinhasSSCC ends up holding the origin
         ' header id. Article id and line number are recorded as 0.
-        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, 0, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, NumItem, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+
+        ' The copy above leaves out fltM2003QuantidadeActual, which the newer screens read; both
+        ' pallets get it equal to their quantity.
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QuantidadeActual = fltM2003QtdActual WHERE strM2003IA_00_SSCC = @origem OR strM2003IA_00_SSCC = @novo", con)
+            cmd.Parameters.AddWithValue("@origem", SSCCOrigem)
+            cmd.Parameters.AddWithValue("@novo", NovoSSCC)
+            cmd.ExecuteNonQuery()
+        End Using
 
     End Sub
 
