@@ -192,7 +192,7 @@ Public Class Db
                 Case "getdate" : rep = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
                 Case "isnull" : rep = "ifnull(" & inner & ")"
                 Case "len" : rep = "length(rtrim(" & inner & "))"
-                Case "convert" : rep = Conv(g(0), g(1))
+                Case "convert" : rep = If(g.Count > 2 AndAlso Val(g(2)) = 105, "strftime('%d-%m-%Y'," & g(1) & ")", Conv(g(0), g(1)))
                 Case "cast"
                     Dim x = Regex.Match(inner, "^([\s\S]*)\bas\s+([\s\S]+)$", RO)
                     rep = Conv(x.Groups(2).Value, x.Groups(1).Value)
