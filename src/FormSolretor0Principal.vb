@@ -270,6 +270,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub Menu21ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rec_Entradas.Click, Botao_Entradas.Click
+        FormSolretor1Entradas.MdiParent = Me
+        FormSolretor1Entradas.Show()
+        FormSolretor1Entradas.BringToFront()
     End Sub
 
 #End Region
@@ -384,8 +387,18 @@ Public Class FormSolretor0Principal
 
     End Sub
 
+    ''' <summary>
+    ''' Every 30 s counts the user's reminders pending today. When some appear, the reminders
+    ''' window opens once; it is not reopened while they stay pending.
+    ''' </summary>
     Private Sub TimerSolretorLembretes_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerSolretorLembretes.Tick
-
+        Dim avisado As Boolean = ExisteLembretes
+        verificaQtdLembretes()
+        If ExisteLembretes And Not avisado Then
+            FormSolretor3Lembretes.MdiParent = Me
+            FormSolretor3Lembretes.Show()
+            FormSolretor3Lembretes.BringToFront()
+        End If
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_Calculadora.Click, Botao_Calculadora.Click
@@ -400,6 +413,9 @@ Public Class FormSolretor0Principal
 #Region "Testes"
 
     Private Sub Menu111ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestesDev_TreeView.Click
+        FormRstxTree.MdiParent = Me
+        FormRstxTree.Show()
+        FormRstxTree.BringToFront()
     End Sub
 
 
@@ -407,7 +423,9 @@ Public Class FormSolretor0Principal
 
 
     Private Sub PreparaçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Picking_Expedicao.Click, Exp_Expedicao.Click
-
+        FormSolretor1ArmazemExpedicao.MdiParent = Me
+        FormSolretor1ArmazemExpedicao.Show()
+        FormSolretor1ArmazemExpedicao.BringToFront()
     End Sub
 
     Private Sub StocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Botao_Consulta_Stocks.Click, Arm_ConsultaStocks.Click
@@ -427,7 +445,9 @@ Public Class FormSolretor0Principal
     End Sub
 
     Private Sub ExpediçãoToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Util_X64.Click, Botao_X64.Click
-
+        FormSolretor1X64Comunications.MdiParent = Me
+        FormSolretor1X64Comunications.Show()
+        FormSolretor1X64Comunications.BringToFront()
     End Sub
 
     Private Sub ProduçãoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Prod_Producao.Click, Botao_Producao.Click
@@ -535,7 +555,7 @@ Public Class FormSolretor0Principal
 
     End Sub
 
-    Private Sub UtilitariosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UtilitariosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Utilitarios.Click
 
         FormSolretor2Utilitarios.MdiParent = Me
         FormSolretor2Utilitarios.Show()

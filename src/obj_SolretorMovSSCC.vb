@@ -279,6 +279,88 @@ Public Class obj_SolretorMovSSCC
         If QtdStockSscc < QtdRetirada Then TemStock = False Else TemStock = True
 
     End Sub
+
+    ''' <summary>
+    ''' An SSCC shipped whole gets a line of its own (it is its own origin) recording the quantity
+    ''' taken; IdLinSSCC gives its id, which the shipment line keeps. The quantity is left alone.
+    ''' </summary>
+    Public Sub AdicionaLinEnc(ByVal SSCC As String, ByVal CodArtigo As String, ByVal Lote As String, ByVal Qtd As Double, ByVal Utilizador As String, ByRef IdLinSSCC As Integer)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2004_SSCC_Lin (intM2003IdCabSSCC,intM2004LineNum,strM2003SSCCCab,intM2004NumItem,strM2004SSCCOrigem,strM2004CodArtigo,intM2004ArtigoId,strM2004Lote,fltM2004Quantidade,dtmM2004DataRegisto,strM2004User) " &
+                    "SELECT intM2003IdCabSSCC,0,@SSCC,1,@SSCC,@Artigo,intM2003ArtigoId,@Lote,@Qtd,@Data,@User FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC; SELECT SCOPE_IDENTITY()", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.Parameters.AddWithValue("@Artigo", If(CodArtigo, ""))
+                Comand.Parameters.AddWithValue("@Lote", If(Lote, ""))
+                Comand.Parameters.AddWithValue("@Qtd", Math.Round(Qtd, 5))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                IdLinSSCC = CInt(Comand.ExecuteScalar())
+                Class_SolretorGlobais.InsereNoLog(True, Comand.CommandText, False)
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "AdicionaLinEnc " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Takes Qtd out of the SSCC's current quantity, units in step (an SSCC shipped whole ends at
+    ''' 0). Nothing is written when the SSCC holds less than Qtd. Obs goes to the log.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCCAtual(ByVal SSCC As String, ByVal Qtd As Double, ByVal EtiDoc As String, ByVal Obs As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("SELECT fltM2003QtdActual, intM2003QtdUnCx FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Dim NovaQtd As Double = -1
+                Dim UnCx As Integer = 0
+                Using reader As SqlDataReader = Comand.ExecuteReader()
+                    If reader.Read() Then
+                        NovaQtd = Math.Round(CDbl(reader("fltM2003QtdActual")) - Qtd, 5)
+                        If Not IsDBNull(reader("intM2003QtdUnCx")) Then UnCx = reader("intM2003QtdUnCx")
+                    End If
+                End Using
+                If NovaQtd < 0 Then Exit Sub
+                Comand.CommandText = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET fltM2003QtdActual = @Qtd, strM2003IA_30_Quantidade = @QtdTexto, intM2003QtdEmUnidades = @Unidades, strM2003IA_37_QtdNumeroUnidades = @Unidades, " &
+                    "dtmM2003DataAlteracao = @Data, strM2003UserAlteracao = @User WHERE strM2003IA_00_SSCC = @SSCC"
+                Comand.Parameters.AddWithValue("@Qtd", NovaQtd)
+                Comand.Parameters.AddWithValue("@QtdTexto", CStr(NovaQtd))
+                Comand.Parameters.AddWithValue("@Unidades", CInt(NovaQtd * UnCx))
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(GlobalUtilizador, ""))
+                Comand.ExecuteNonQuery()
+                Class_SolretorGlobais.InsereNoLog(True, Obs & vbNewLine & Comand.CommandText, False)
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "alteraQtdStockSSCCAtual " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes an event of the SSCC's history (USR_Solretor2_M2021_Historico): the action, the
+    ''' module (form Tag), this machine, the program's version, now and the user.
+    ''' </summary>
+    Public Sub CriaHistorico(ByVal SSCC As String, ByVal IdAcao As Integer, ByVal Modulo As String, ByVal Utilizador As String)
+        Try
+            Using Conn As New SqlConnection(conecçao)
+                Conn.Open()
+                Dim Comand As New SqlCommand("INSERT INTO dbo.USR_Solretor2_M2021_Historico (intM2021IdSSCC,intM2021IdAcao,strM2021Modulo,strM2021Posto,strM2021Versao,dtmM2021Registo,strM2021User) " &
+                    "SELECT intM2003IdCabSSCC,@Acao,@Modulo,@Posto,@Versao,@Data,@User FROM dbo.USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @SSCC", Conn)
+                Comand.Parameters.AddWithValue("@Acao", IdAcao)
+                Comand.Parameters.AddWithValue("@Modulo", If(Modulo, ""))
+                Comand.Parameters.AddWithValue("@Posto", Environment.MachineName)
+                Comand.Parameters.AddWithValue("@Versao", Reflection.Assembly.GetExecutingAssembly.GetName.Version.ToString)
+                Comand.Parameters.AddWithValue("@Data", Now)
+                Comand.Parameters.AddWithValue("@User", If(Utilizador, ""))
+                Comand.Parameters.AddWithValue("@SSCC", If(SSCC, ""))
+                Comand.ExecuteNonQuery()
+            End Using
+        Catch ex As Exception
+            Class_SolretorGlobais.InsereNoLog(True, "CriaHistorico " & SSCC & ": " & ex.Message, True)
+        End Try
+    End Sub
     ''' <summary>
     ''' Computes the mod-10 check digit of a digit string. Weights 3 and 1 alternate from the
     ''' leftmost digit, and the digit is whatever brings the weighted sum up to a multiple of ten.
@@ -1060,6 +1142,24 @@ Public Class obj_SolretorMovSSCC
         Return DBNull.Value
     End Function
     ''' <summary>
+    ''' alteraQtdStockSSCC for the handheld terminals; flag tells whether the quantity was written.
+    ''' </summary>
+    Public Sub alteraQtdStockSSCC_X64(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String, ByRef flag As Boolean)
+        Dim Qtd As Double
+        Dim Conn1 As New SqlConnection(conecçao)
+        Conn1.Open()
+        Dim Comand1 As New SqlCommand("SELECT fltM2003QtdActual FROM dbo.USR_Solretor2_M2003_SSCC_Cab where strM2003IA_00_SSCC = @sscc", Conn1)
+        Comand1.Parameters.AddWithValue("@sscc", If(SSCC, ""))
+        Try
+            Qtd = Math.Round(CDbl(Comand1.ExecuteScalar()), 5)
+        Catch ex As Exception
+        End Try
+        Conn1.Close()
+        flag = Qtd - QtdValida > 0
+        If flag Then alteraQtdStockSSCC(SSCC, QtdValida, GravaNoSAP, EtiDoc)
+    End Sub
+
+    ''' <summary>
     ''' Same reads and writes as the older alteraQtdStockSSCC: only a lower quantity is written.
     ''' </summary>
     Public Sub alteraQtdStockSSCCDesperdicio(ByVal SSCC As String, ByVal QtdValida As Double, GravaNoSAP As Boolean, ByVal EtiDoc As String)
@@ -1492,12 +1592,12 @@ Public Class obj_SolretorMovSSCC
     ''' Splits a pallet: copies the origin header into a new one holding QtdRetirar, numbers it,
     ''' then records a line that moves QtdRetirar out of the origin. Example: origin 100 and
     ''' QtdRetirar 30 give a new pallet of 30 and leave the origin at 70. NovoSSCC returns the new
-    ''' number, NumItem the next item number of its lines. The origin must exist, not be eliminated
+    ''' number, IdLinhaNova the id of the line it records. The origin must exist, not be eliminated
     ''' and hold the quantity: taking more, nothing, or (unless Bonus) all of it is refused. Any
     ''' refusal or failure comes back as erro True with the reason in msg.
     ''' </summary>
     Public Sub DivideSSCC(ByVal SSCCOrigem As String, ByVal QtdRetirar As Double, ByRef NovoSSCC As String, ByVal Utilizador As String, Optional ByVal UtilizadorNome As String = "", Optional ByVal Bonus As Boolean = False,
-                          Optional ByVal modulo As String = "", Optional ByRef NumItem As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
+                          Optional ByVal modulo As String = "", Optional ByRef IdLinhaNova As Integer = 0, Optional ByRef erro As Boolean = False, Optional ByRef msg As String = "")
 
         erro = False : msg = ""
         Dim QtdOrigem As Double = -1
@@ -1660,9 +1760,12 @@ Public Class obj_SolretorMovSSCC
 
         Dim IdLinha As Integer = 0
         Dim NumLinhasSSCC As Integer = 0
-        ' NumItem comes back as the next item number. NumLinhasSSCC ends up holding the origin
-        ' header id. Article id and line number are recorded as 0.
-        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, NumItem, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        ' The literal 0 passed ByRef is copied to a temporary, so the item number starts at 0,
+        ' becomes 1, and the increment is discarded. NumLinhasSSCC ends up holding the origin
+        ' header id. Article id and line number are recorded as 0. The new line's id goes back to
+        ' the caller, which stores it as the shipment line's SSCC line.
+        NovoSSCCLin(IdLinha, NumLinhasSSCC, NovoSSCC, 0, SSCCOrigem, ArtigoStr, 0, LoteStr, QtdRetirar, DataRegisto, Utilizador, 0)
+        IdLinhaNova = IdLinha
 
         ' The copy above leaves out fltM2003QuantidadeActual, which the newer screens read; both
         ' pallets get it equal to their quantity.

@@ -14,7 +14,14 @@ port=${RENLENO_SQL_PORT:-1433}
 export RENLENO_SQL_SERVER="127.0.0.1,$port"
 data=$(mktemp -d)
 mono stubs/SqlServer/bin/Debug/SqlServer.exe src/Database "$data" "$port" 2>"$data/sqlserver.log" & SQLPID=$!
-trap 'kill $SQLPID ${XVFB:-} 2>/dev/null' EXIT
+# Label printer: CUPS with a PDF queue, the default (cups-pdf writes each label to ~/PDF)
+pgrep -x cupsd >/dev/null || /usr/sbin/cupsd
+lpstat -e 2>/dev/null | grep -qx PDF || { lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E && lpadmin -d PDF; } 2>/dev/null
+# SMTP sink on 127.0.0.1:25 (the code's host names point here); mail lands in $RENLENO_MAILDIR/new
+export RENLENO_MAILDIR=${RENLENO_MAILDIR:-/tmp/renleno-mail} SMTP=
+grep -q smtp.empresa.example /etc/hosts || echo "127.0.0.1 smtp.empresa.example mail.empresa.example" >> /etc/hosts
+(exec 3<>/dev/tcp/127.0.0.1/25) 2>/dev/null || { /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox "$RENLENO_MAILDIR" >/dev/null 2>&1 & SMTP=$!; }
+trap 'kill $SQLPID ${XVFB:-} $SMTP 2>/dev/null' EXIT
 sleep 1
 out=$(mktemp)
 mono ${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
