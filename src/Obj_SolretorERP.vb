@@ -110,7 +110,7 @@ Public Class Obj_SolretorERP
     ''' </summary>
     Public Sub RetirarProdutoAcabadoERP(ByRef numDocErp As String, ByRef ErrorGravaDocErp As String, ByRef Erro As Boolean, ByVal sscc As String, ByVal Artigo As String,
                                         ByVal Lote As String, ByVal Qtd As String, ByVal Armazem As String, ByVal modulo As String)
-        Erro = Not MovimentoStockERP(False, Artigo, Lote, Armazem, Val(Qtd), modulo & " - SSCC: " & sscc, "", numDocErp, ErrorGravaDocErp)
+        Erro = Not MovimentoStockERP(False, Artigo, Lote, Armazem, CDbl(Qtd), modulo & " - SSCC: " & sscc, "", numDocErp, ErrorGravaDocErp)
         If Erro Then MsgBox("Erro ao gravar no ERP: " & ErrorGravaDocErp, MsgBoxStyle.Exclamation, tituloMensagem)
     End Sub
 

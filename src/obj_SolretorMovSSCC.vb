@@ -1841,7 +1841,8 @@ Public Class obj_SolretorMovSSCC
     ''' fields (category, class, box and base by description, their ids looked up from the tables of
     ''' the same names), destination, machine and its line, production and egg type, poultry house,
     ''' laying date, producer and lot id, all in the caller's transaction. The current quantity also
-    ''' goes to fltM2003QuantidadeActual, which sorting reads to pick and withdraw pallets.
+    ''' goes to fltM2003QuantidadeActual, which sorting reads to pick and withdraw pallets; the
+    ''' weight goes as a parameter (NovoSSCC writes it as text, which a decimal comma breaks).
     ''' IdSSCCNovo comes back with the new header's id.
     ''' </summary>
     Public Sub NovoSSCC1(ByRef Codigo As String, ByRef Descricao As String, ByRef ArtigoId As Integer, ByRef DataMovimento As String, ByRef SSCC As String,
@@ -1856,13 +1857,13 @@ Public Class obj_SolretorMovSSCC
                          Optional ByRef IdSSCCNovo As Integer = 0)
         NovoSSCC(Codigo, Descricao, ArtigoId, DataMovimento, SSCC, GTIN, EAN, Ia03, Ia04, Lote, Ia11, Ia13, Ia14, Ia15, Ia16, Ia17, Ia18, Ia19, Ia20, Ia21, Ia22, Ia30, Ia31, Ia32, Ia33,
                  Ia34, Ia35, Ia36, Ia37, Ia41, Ia400, Ia401, Ia402, Ia403, Ia422, Modulo, QtdInicial, QtdReservada, QtdActual, QtdEmUnidades, QtdUnCx, CodLocalArm, CodTipoMovimento,
-                 Peso, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, CStr(Val(NumPalete)), Localizacao, Ligacao, Transacao, Armazem, IdSSCCNovo)
-        Dim cmd As SqlCommand = Comando("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003QuantidadeActual = @Qtd, Categoria = @Cat, Classe = @Classe, Caixa = @Caixa, Base = @Base, " &
+                 0, DataRegisto, User, ContemLinhas, LinhaProducao, TipoSSCC, EstadoSSCC, Natureza, SSCCMisto, CStr(Val(NumPalete)), Localizacao, Ligacao, Transacao, Armazem, IdSSCCNovo)
+        Dim cmd As SqlCommand = Comando("UPDATE USR_Solretor2_M2003_SSCC_Cab SET fltM2003Peso = @Peso, fltM2003QuantidadeActual = @Qtd, Categoria = @Cat, Classe = @Classe, Caixa = @Caixa, Base = @Base, " &
             "intCategoria = (SELECT MAX(CategoriaId) FROM Categoria WHERE Descricao = @Cat), intClasse = (SELECT MAX(ClasseId) FROM Classe WHERE Descricao = @Classe), " &
             "intCaixa = (SELECT MAX(CaixaId) FROM Caixa WHERE Descricao = @Caixa), intBase = (SELECT MAX(BaseId) FROM Base WHERE Descricao = @Base), DestinoId = @Destino, " &
             "maquina = @Maquina, linhaProducao_Maquina = @Linha, tipoProduto = @TipoProducao, intTipoOvo = @TipoOvo, intPavilhao = @Pavilhao, dtm_DataPostura = @Postura, " &
             "intProdutor = @Produtor, intLoteId = @LoteId WHERE intM2003IdCabSSCC = @Id", Ligacao, Transacao)
-        Dim valores As Object() = {"@Qtd", Math.Round(QtdActual, 5), "@Cat", Categoria, "@Classe", Classe, "@Caixa", Caixa, "@Base", Base, "@Destino", Destino, "@Maquina", Maquina,
+        Dim valores As Object() = {"@Peso", Peso, "@Qtd", Math.Round(QtdActual, 5), "@Cat", Categoria, "@Classe", Classe, "@Caixa", Caixa, "@Base", Base, "@Destino", Destino, "@Maquina", Maquina,
             "@Linha", LinhaMaquina, "@TipoProducao", TipoProducao, "@TipoOvo", TipoOvo, "@Pavilhao", Pavilhao, "@Postura", If(DataCriacao = "", CObj(DBNull.Value), DataCriacao),
             "@Produtor", Produtor, "@LoteId", LoteId, "@Id", IdSSCCNovo}
         For i As Integer = 0 To valores.Length - 1 Step 2

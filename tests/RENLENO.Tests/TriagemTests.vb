@@ -72,7 +72,7 @@ Public Class TriagemTests
             Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta3.Close()
             Assert.Empty(dlg.Titulos)
             Assert.Equal(2, f.dgvRecolha_Lin.Rows.Count)
-            Dim sscc = CStr(Sql("SELECT strM2003IA_00_SSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVR' AND intPavilhao = @p0 AND fltM2003QuantidadeActual = 30 AND strCodArmazem = 'R01' AND intM2003DocumentoERP IS NOT NULL", pav))
+            Dim sscc = CStr(Sql("SELECT strM2003IA_00_SSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVR' AND intPavilhao = @p0 AND fltM2003QuantidadeActual = 30 AND strCodArmazem = 'R01' AND fltM2003Peso = 19.5 AND intM2003DocumentoERP IS NOT NULL", pav))
             Assert.StartsWith("35601234", sscc)
             Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM Recolhas_Lin WHERE RecolhaCabId = @p0", f.tbRecolha.Text)))
             Assert.Equal(19.5, CDbl(Sql("SELECT Peso FROM USR_Solretor2_HistoricoPesagem WHERE strIA_00_SSCC = @p0", sscc)))
