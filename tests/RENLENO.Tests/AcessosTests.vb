@@ -16,16 +16,7 @@ Public Class AcessosTests
         Return login.ValidaLogin()
     End Function
 
-    Private Shared Function Valor(sql As String, Optional bd As String = Nothing) As Object
-        Using conn As New SqlConnection(If(bd, Class_SolretorGlobais.conecçaolog))
-            conn.Open()
-            Return New SqlCommand(sql, conn).ExecuteScalar()
-        End Using
-    End Function
 
-    Private Shared Sub Clica(form As Form, handler As String)
-        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub LoginRefusesAWrongPasswordAndOpensTheSessionWithTheRightOne()
@@ -43,7 +34,7 @@ Public Class AcessosTests
     <Fact>
     Public Sub AnInactiveAccessRowDisablesTheMenuItemAndItsToolbarButton()
         TestDb.Liga()
-        Valor("UPDATE USR_SOLRETOR2_T1002AcessosMenus SET BitT1002activo=0 WHERE IntT1002IdPerfil=1 AND Strt1002NomeMenu='ArtigosToolStripMenuItem'")
+        SqlLog("UPDATE USR_SOLRETOR2_T1002AcessosMenus SET BitT1002activo=0 WHERE IntT1002IdPerfil=1 AND Strt1002NomeMenu='ArtigosToolStripMenuItem'")
         Try
             Dim principal As New FormSolretor0Principal
             principal.ActivaMenu(1, 1)
@@ -51,7 +42,7 @@ Public Class AcessosTests
             Assert.False(principal.Botao_TabArtigos.Enabled)
             Assert.True(principal.Adm_Gestao_de_Utilizadores.Enabled)
         Finally
-            Valor("UPDATE USR_SOLRETOR2_T1002AcessosMenus SET BitT1002activo=1 WHERE IntT1002IdPerfil=1 AND Strt1002NomeMenu='ArtigosToolStripMenuItem'")
+            SqlLog("UPDATE USR_SOLRETOR2_T1002AcessosMenus SET BitT1002activo=1 WHERE IntT1002IdPerfil=1 AND Strt1002NomeMenu='ArtigosToolStripMenuItem'")
         End Try
     End Sub
 
@@ -75,10 +66,10 @@ Public Class AcessosTests
         Using New Dialogos
             Clica(mudaPassword, "ButtonSolretorGravar_Click")
         End Using
-        Assert.Equal("m2", Valor("SELECT StrT1001password FROM USR_SOLRETOR2_T1001Utilizadores WHERE StrT1001Login='maria'"))
+        Assert.Equal("m2", SqlLog("SELECT StrT1001password FROM USR_SOLRETOR2_T1001Utilizadores WHERE StrT1001Login='maria'"))
 
         novo.Remove()
-        Assert.Equal(0, Valor("SELECT COUNT(*) FROM USR_SOLRETOR2_T1001Utilizadores WHERE StrT1001Login='maria'"))
+        Assert.Equal(0, SqlLog("SELECT COUNT(*) FROM USR_SOLRETOR2_T1001Utilizadores WHERE StrT1001Login='maria'"))
     End Sub
 
     <Fact>
@@ -87,7 +78,7 @@ Public Class AcessosTests
         ' Fechar Aplicação logs this before Application.Exit, which would end every later test's dialogs.
         Class_SolretorGlobais.InsereNoLog(False, "LOGIN", False)
         Assert.False(New Class_SolretorUtilizador With {.IdUtilizador = Class_SolretorGlobais.GlobalIDUtilizador}.Online)
-        Assert.Equal("RENLENO", Valor("SELECT TOP 1 StrT1000bd FROM USR_SOLRETOR2_T000_Logs ORDER BY IntT1000Id DESC"))
+        Assert.Equal("RENLENO", SqlLog("SELECT TOP 1 StrT1000bd FROM USR_SOLRETOR2_T000_Logs ORDER BY IntT1000Id DESC"))
     End Sub
 
     <Fact>
@@ -100,7 +91,7 @@ Public Class AcessosTests
         Using New Dialogos
             Clica(perfis, "ButtonSolretorGravar_Click")
         End Using
-        Assert.Equal(perfis.DataGridViewSolretorAcessos.Rows.Count, Valor("SELECT COUNT(*) FROM USR_SOLRETOR2_T1002AcessosMenus WHERE IntT1002IdPerfil=7"))
-        Assert.Equal(1, Valor("SELECT COUNT(*) FROM USR_SOLRETOR2_T1002AcessosMenus WHERE IntT1002IdPerfil=7 AND BitT1002activo=1"))
+        Assert.Equal(perfis.DataGridViewSolretorAcessos.Rows.Count, SqlLog("SELECT COUNT(*) FROM USR_SOLRETOR2_T1002AcessosMenus WHERE IntT1002IdPerfil=7"))
+        Assert.Equal(1, SqlLog("SELECT COUNT(*) FROM USR_SOLRETOR2_T1002AcessosMenus WHERE IntT1002IdPerfil=7 AND BitT1002activo=1"))
     End Sub
 End Class

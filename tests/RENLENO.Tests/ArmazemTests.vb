@@ -5,24 +5,11 @@ Imports System.Windows.Forms
 ' J21 warehouse transfer, J22 stock enquiry and split, J23 stock maintenance, J24 reconciliation, J25 manual stock entry.
 Public Class ArmazemTests
 
-    Private Shared Function Sql(texto As String, ParamArray valores As Object()) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Dim cmd As New SqlCommand(texto, conn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Qtd(sscc As String) As Double
         Return Sql("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)
     End Function
 
-    Private Shared Function Corre(alvo As Object, metodo As String, ParamArray args As Object()) As Object
-        Return alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
-    End Function
 
     Private Shared Sub Enter(alvo As Object, metodo As String)
         Corre(alvo, metodo, Nothing, New KeyEventArgs(Keys.Enter))

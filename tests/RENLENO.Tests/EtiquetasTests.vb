@@ -4,24 +4,8 @@ Imports System.Reflection
 ' J7 printer choice, J9 articles and GTINs, J10 palletising labels, J11 SSCC lookup and reprint.
 Public Class EtiquetasTests
 
-    Private Shared Function Corre(alvo As Object, metodo As String, ParamArray args As Object()) As Object
-        Return alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
-    End Function
 
-    Private Shared Sub Clica(alvo As Object, metodo As String)
-        Corre(alvo, metodo, Nothing, EventArgs.Empty)
-    End Sub
 
-    Private Shared Function Valor(sql As String, ParamArray valores As Object()) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Dim cmd As New SqlCommand(sql, conn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Digito(corpo As String) As Integer
         Dim d As Integer
@@ -29,25 +13,13 @@ Public Class EtiquetasTests
         Return d
     End Function
 
-    ' The number of the last job the PDF queue finished.
-    Private Shared Function Impressos() As Integer
-        Dim p = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Return Text.RegularExpressions.Regex.Matches(p.StandardOutput.ReadToEnd(), "PDF-(\d+)").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value)).DefaultIfEmpty(0).Max()
-    End Function
 
-    Private Shared Sub EsperaImpressos(n As Integer)
-        For i = 1 To 100
-            If Impressos() >= n Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(Impressos() >= n)
-    End Sub
 
     ' The article and GTIN the palletising tests label.
     Private Shared Sub Artigo(codigo As String, gtin As String)
         TestDb.Liga()
-        Valor("INSERT INTO USR_Solretor2_T2019_Artigos (StrCodigo, StrDescricao, StrCodInt, StrEAN13) VALUES (@p0, 'Ovos classe L', 'INT-7', '5601234000017')", codigo)
-        Valor("INSERT INTO USR_Solretor2_T2020_GTIN (StrCodArtigo, StrGTIN, FltQtdCX, FltQtdPalete) VALUES (@p0, @p1, 12, 40)", codigo, gtin)
+        Sql("INSERT INTO USR_Solretor2_T2019_Artigos (StrCodigo, StrDescricao, StrCodInt, StrEAN13) VALUES (@p0, 'Ovos classe L', 'INT-7', '5601234000017')", codigo)
+        Sql("INSERT INTO USR_Solretor2_T2020_GTIN (StrCodArtigo, StrGTIN, FltQtdCX, FltQtdPalete) VALUES (@p0, @p1, 12, 40)", codigo, gtin)
         Class_SolretorGlobais.CodPaisEAN = "560" : Class_SolretorGlobais.CodRegCodipor = "1234"
     End Sub
 
@@ -81,17 +53,17 @@ Public Class EtiquetasTests
         f.LimpaGrelhaGTIN()
         f.DataGridViewGTIN.Rows.Add(Nothing, "15601234000021", 6, 120)
         Clica(f, "Button4_Click")
-        Dim id = CInt(Valor("SELECT MAX(IntId) FROM USR_Solretor2_T2019_Artigos WHERE StrCodigo = 'OV-J9'"))
-        Assert.Equal(120.0, CDbl(Valor("SELECT FltQtdPalete FROM USR_Solretor2_T2020_GTIN WHERE StrCodArtigo = 'OV-J9'")))
+        Dim id = CInt(Sql("SELECT MAX(IntId) FROM USR_Solretor2_T2019_Artigos WHERE StrCodigo = 'OV-J9'"))
+        Assert.Equal(120.0, CDbl(Sql("SELECT FltQtdPalete FROM USR_Solretor2_T2020_GTIN WHERE StrCodArtigo = 'OV-J9'")))
 
         Clica(f, "Button7_Click")
         Assert.Equal("OV-J9", f.TextBoxSolretorArtigoCodigo.Text)
         Assert.Equal("15601234000021", f.DataGridViewGTIN.Item("GTIN", 0).Value)
         f.TextBoxSolretorArtigoDescricao.Text = "Ovos J9 editado"
         Clica(f, "Button4_Click")
-        Assert.Equal("Ovos J9 editado", Valor("SELECT StrDescricao FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
+        Assert.Equal("Ovos J9 editado", Sql("SELECT StrDescricao FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
         Clica(f, "Button6_Click")
-        Assert.Equal(CInt(Valor("SELECT MIN(IntId) FROM USR_Solretor2_T2019_Artigos WHERE BitEliminado IS NULL")), CInt(f.TextBoxSolretorArtigoID.Text))
+        Assert.Equal(CInt(Sql("SELECT MIN(IntId) FROM USR_Solretor2_T2019_Artigos WHERE BitEliminado IS NULL")), CInt(f.TextBoxSolretorArtigoID.Text))
 
         Clica(f, "Button7_Click")
         f.TextBoxSolretorArtigoEAN13.Text = "560123400002"
@@ -100,12 +72,12 @@ Public Class EtiquetasTests
             Clica(f, "Button4_Click")
             Assert.Single(d.Titulos)
         End Using
-        Assert.Equal("5601234000024", Valor("SELECT StrEAN13 FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
+        Assert.Equal("5601234000024", Sql("SELECT StrEAN13 FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id))
 
         Using d As New Dialogos
             Clica(f, "ButtonSolretorEliminaArtigo_Click")
         End Using
-        Assert.True(CBool(Valor("SELECT BitEliminado FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id)))
+        Assert.True(CBool(Sql("SELECT BitEliminado FROM USR_Solretor2_T2019_Artigos WHERE IntId = @p0", id)))
         Clica(f, "Button7_Click")
         Assert.NotEqual("OV-J9", f.TextBoxSolretorArtigoCodigo.Text)
     End Sub
@@ -156,8 +128,8 @@ Public Class EtiquetasTests
             Assert.Equal(sscc & " 00" & sscc & " L2601", lida)
             Assert.Matches("^35601234\d{10}$", sscc)
             Assert.Equal(Digito(sscc.Substring(0, 17)).ToString(), sscc.Substring(17))
-            Assert.Equal("OV-J10", Valor("SELECT strM2003ArtigoCodigo FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
-            Assert.Equal(40.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)))
+            Assert.Equal("OV-J10", Sql("SELECT strM2003ArtigoCodigo FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
+            Assert.Equal(40.0, CDbl(Sql("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)))
         Next
 
         Clica(f, "ButtonCx_Click")
@@ -179,7 +151,7 @@ Public Class EtiquetasTests
         Artigo("OV-J11", "05601234000038")
         Dim sscc As String = ""
         Call New obj_SolretorMovSSCC().NovoSSCC("OV-J11", "Ovos J11", 0, Format(Now, "MM-dd-yyyy HH:mm:ss"), sscc, "05601234000038", "", "", "", "L11", "", "", "", "261231", "", "12-31-2026 00:00:00", "", "", "00", "", "", 40, "", "", "", "", "", "", 480, "", "R11", "", "", "", "", "", 40, 0, 40, 480, 12, 1, 1, 0, Format(Now, "MM-dd-yyyy HH:mm:ss"), "reimpressao", False, "", "", "", "", False, "1", "")
-        Dim id = CInt(Valor("SELECT intM2003IdCabSSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
+        Dim id = CInt(Sql("SELECT intM2003IdCabSSCC FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc))
         Dim corpo = "35601234" & id.ToString("000000000")
         Assert.Equal(corpo & Digito(corpo), sscc)
 

@@ -5,24 +5,8 @@ Imports System.Windows.Forms
 ' J18 shipment picking and delivery note, SSCC removed from a shipment, J19 Primavera twin, J20 consignment transfer, and the rules they rest on.
 Public Class ExpedicaoTests
 
-    Private Shared Function Corre(alvo As Object, metodo As String, ParamArray args As Object()) As Object
-        Return alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
-    End Function
 
-    Private Shared Sub Clica(alvo As Object, metodo As String, Optional botao As Object = Nothing)
-        Corre(alvo, metodo, botao, EventArgs.Empty)
-    End Sub
 
-    Private Shared Function Valor(sql As String, ParamArray valores As Object()) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Dim cmd As New SqlCommand(sql, conn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Runs a click answering every message box it opens with resposta; gives their captions.
     Private Shared Function Responde(resposta As DialogResult, acao As Action) As List(Of String)
@@ -62,20 +46,20 @@ Public Class ExpedicaoTests
         TestDb.Liga()
         Assert.Equal(0, Module2.LigaSAP())
         Class_SolretorGlobais.GlobalUtilizador = "expedicao"
-        Valor("INSERT INTO OCRD (CardCode, CardName, Country) VALUES (@p0, 'Cliente ' + @p0, 'PT')", cliente)
-        Valor("INSERT INTO OITM (ItemCode, ItemName, DfltWH, ManBtchNum, OnHand) VALUES (@p0, 'Ovos ' + @p0, '01', 'Y', 80)", artigo)
-        Valor("INSERT INTO OITW (ItemCode, WhsCode, OnHand) VALUES (@p0, '01', 80)", artigo)
+        Sql("INSERT INTO OCRD (CardCode, CardName, Country) VALUES (@p0, 'Cliente ' + @p0, 'PT')", cliente)
+        Sql("INSERT INTO OITM (ItemCode, ItemName, DfltWH, ManBtchNum, OnHand) VALUES (@p0, 'Ovos ' + @p0, '01', 'Y', 80)", artigo)
+        Sql("INSERT INTO OITW (ItemCode, WhsCode, OnHand) VALUES (@p0, '01', 80)", artigo)
         For i = 0 To ssccs.Length - 1 Step 3
-            Valor("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, intM2003ArtigoId, strM2003IA_10_Lote, strM2003IA_15_DataMinimaValidade, fltM2003QuantidadeInicial, fltM2003QtdActual, intM2003QtdUnCx, strCodArmazem, dtmM2003DataRegisto, dtmM2003Abertura) " &
+            Sql("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, intM2003ArtigoId, strM2003IA_10_Lote, strM2003IA_15_DataMinimaValidade, fltM2003QuantidadeInicial, fltM2003QtdActual, intM2003QtdUnCx, strCodArmazem, dtmM2003DataRegisto, dtmM2003Abertura) " &
                   "VALUES (@p0, @p1, 'Ovos', 1, @p2, '2026-12-31', @p3, @p3, 12, '01', @p4, @p4)", ssccs(i), artigo, ssccs(i + 1), ssccs(i + 2), Now)
-            Valor("INSERT INTO USR_Solretor2_M2005_Lotes (strM2005Lote, StrM2005CodArtigo, dtmM2005DataValidadeMax) VALUES (@p0, @p1, '2026-12-31')", ssccs(i + 1), artigo)
+            Sql("INSERT INTO USR_Solretor2_M2005_Lotes (strM2005Lote, StrM2005CodArtigo, dtmM2005DataValidadeMax) VALUES (@p0, @p1, '2026-12-31')", ssccs(i + 1), artigo)
         Next
     End Sub
 
     ' A sales order of 80 of the article (line total 0: a bonus line), open on the screen.
     Private Shared Function Encomenda(numero As Integer, cliente As String, artigo As String, Optional total As Double = 96) As FormSolretor1ArmazemExpedicao
-        Valor("INSERT INTO ORDR (DocEntry, DocNum, CardCode, CardName, Address, DocStatus) VALUES (@p0, @p1, @p2, 'Cliente', 'Rua 1', 'O')", numero - 400000, numero, cliente)
-        Valor("INSERT INTO RDR1 (DocEntry, LineNum, ItemCode, Dscription, Quantity, OpenQty, LineStatus, WhsCode, LineTotal) VALUES (@p0, 0, @p1, 'Ovos', 80, 80, 'O', '01', @p2)", numero - 400000, artigo, total)
+        Sql("INSERT INTO ORDR (DocEntry, DocNum, CardCode, CardName, Address, DocStatus) VALUES (@p0, @p1, @p2, 'Cliente', 'Rua 1', 'O')", numero - 400000, numero, cliente)
+        Sql("INSERT INTO RDR1 (DocEntry, LineNum, ItemCode, Dscription, Quantity, OpenQty, LineStatus, WhsCode, LineTotal) VALUES (@p0, 0, @p1, 'Ovos', 80, 80, 'O', '01', @p2)", numero - 400000, artigo, total)
         Dim f As New FormSolretor1ArmazemExpedicao
         f.TextBoxSolretorNumEncomenda.Text = CStr(numero)
         Sem(Sub()
@@ -114,24 +98,24 @@ Public Class ExpedicaoTests
         Dim ssccs = {"356000000000900018", "356000000000900025"}
         Assert.Equal("40", Tira(f, ssccs(0)))
         Assert.Equal("40", Tira(f, ssccs(1)))
-        Assert.Equal(0.0, CDbl(Valor("SELECT SUM(fltM2003QtdActual) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVO-L12'")))
+        Assert.Equal(0.0, CDbl(Sql("SELECT SUM(fltM2003QtdActual) FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003ArtigoCodigo = 'OVO-L12'")))
 
-        Dim antes = EtiquetasImpressas()
+        Dim antes = Impressos()
         Sem(Sub()
                 Clica(f, "respondebotoesssccexp", Botao(f.FlowLayoutPanelSolretorSSCCExpedidos, ssccs(0)))
                 Clica(f, "Button3_Click")
             End Sub)
         Dim etiqueta = Global.RENLENO.My.MyProject.Forms.FormSolretor9Etiqueta1
         Assert.Equal({ssccs(0), "40", "L2601", "100900"}, {etiqueta.LabelSolretorSSCC.Text, etiqueta.LabelSolretorQtd.Text, etiqueta.LabelSolretorLote.Text, etiqueta.LabelSolretorEncomenda.Text})
-        EsperaImpressas(antes + 1)
+        EsperaImpressos(antes + 1)
 
         Assert.Single(Responde(DialogResult.OK, Sub() Clica(f, "Button15_Click")))
-        Dim guia = CInt(Valor("SELECT DocEntry FROM ODLN WHERE CardCode = 'CLI900'"))
-        Assert.Equal(80.0, CDbl(Valor("SELECT Quantity FROM DLN1 WHERE DocEntry = @p0 AND BaseEntry = 900 AND BaseType = 17 AND BaseLine = 0", guia)))
-        Assert.Equal("L2601:40 L2602:40", String.Join(" ", {"L2601", "L2602"}.Select(Function(l) l & ":" & CDbl(Valor("SELECT Quantity FROM IBT1 WHERE BaseType = 15 AND BaseEntry = @p0 AND BatchNum = @p1", guia, l)))))
-        Dim numGuia = Valor("SELECT DocNum FROM ODLN WHERE DocEntry = @p0", guia).ToString
-        Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 100900 AND bitM2011Integrado = 1 AND strM2011DocSAP = @p0", numGuia)))
-        Assert.Equal("C", Valor("SELECT DocStatus FROM ORDR WHERE DocEntry = 900"))
+        Dim guia = CInt(Sql("SELECT DocEntry FROM ODLN WHERE CardCode = 'CLI900'"))
+        Assert.Equal(80.0, CDbl(Sql("SELECT Quantity FROM DLN1 WHERE DocEntry = @p0 AND BaseEntry = 900 AND BaseType = 17 AND BaseLine = 0", guia)))
+        Assert.Equal("L2601:40 L2602:40", String.Join(" ", {"L2601", "L2602"}.Select(Function(l) l & ":" & CDbl(Sql("SELECT Quantity FROM IBT1 WHERE BaseType = 15 AND BaseEntry = @p0 AND BatchNum = @p1", guia, l)))))
+        Dim numGuia = Sql("SELECT DocNum FROM ODLN WHERE DocEntry = @p0", guia).ToString
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 100900 AND bitM2011Integrado = 1 AND strM2011DocSAP = @p0", numGuia)))
+        Assert.Equal("C", Sql("SELECT DocStatus FROM ORDR WHERE DocEntry = 900"))
         principal.Close()
     End Sub
 
@@ -140,14 +124,14 @@ Public Class ExpedicaoTests
         Dados("CEX3", "OVEX3", S(1031), "LE", 30)
         Dim f = Encomenda(430001, "CEX3", "OVEX3")
         Tira(f, S(1031))
-        Dim Qtd = Function() CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0 AND bitM2003Eliminado IS NULL", S(1031)))
+        Dim Qtd = Function() CDbl(Sql("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0 AND bitM2003Eliminado IS NULL", S(1031)))
         Assert.Equal(0.0, Qtd())
         Sem(Sub() Clica(f, "respondebotoesssccexp", Botao(f.FlowLayoutPanelSolretorSSCCExpedidos, S(1031))))
         Assert.NotEmpty(Responde(DialogResult.Yes, Sub() Clica(f, "Button16_Click")))
 
         Assert.Equal(30.0, Qtd())
-        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE strM2011SSCC = @p0 AND bitM2011Eliminado IS NULL", S(1031))))
-        Assert.Equal("6.01", Valor("SELECT H.strM2021Modulo FROM USR_Solretor2_M2021_Historico H INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.intM2003IdCabSSCC = H.intM2021IdSSCC WHERE S.strM2003IA_00_SSCC = @p0 AND H.intM2021IdAcao = 7", S(1031)))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE strM2011SSCC = @p0 AND bitM2011Eliminado IS NULL", S(1031))))
+        Assert.Equal("6.01", Sql("SELECT H.strM2021Modulo FROM USR_Solretor2_M2021_Historico H INNER JOIN USR_Solretor2_M2003_SSCC_Cab S ON S.intM2003IdCabSSCC = H.intM2021IdSSCC WHERE S.strM2003IA_00_SSCC = @p0 AND H.intM2021IdAcao = 7", S(1031)))
     End Sub
 
     <Fact>
@@ -160,8 +144,8 @@ Public Class ExpedicaoTests
             End Sub)
         Assert.Equal("80", f.TextBoxSolretorQtdRetirada.Text)
         Tira(f, S(1042), "25")
-        Assert.Equal(20.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(1042))))
-        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 440001")))
+        Assert.Equal(20.0, CDbl(Sql("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(1042))))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2011_MovimentosExpedicao_Lin WHERE intM2011NumEncomenda = 440001")))
     End Sub
 
     <Fact>
@@ -172,16 +156,16 @@ Public Class ExpedicaoTests
         Assert.Equal("20", Tira(f, S(1052), "40"))
         Assert.Equal(Drawing.Color.Red, f.FlowLayoutPanelSolretorLinEnc.Controls(0).BackColor)
         Assert.Equal({"Be-Trace"}, Responde(DialogResult.No, Sub() Clica(f, "Button15_Click")))
-        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM ODLN WHERE CardCode = 'CEX5'")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM ODLN WHERE CardCode = 'CEX5'")))
     End Sub
 
     <Fact>
     Public Sub TransferenciaDeConsignacaoGravaATransferenciaDeStockComOLote()
         Dados("CEX2", "OVEX2", S(1021), "LC", 40)
-        Valor("INSERT INTO CRD1 (CardCode, Address, Street, Block, ZipCode, City) VALUES ('CEX2', 'Consigna', 'Rua 2', 'Bloco', '1000', 'Lisboa')")
-        Valor("INSERT INTO [@XX_ARMAZENSEXTERNOS] (Code, Name, U_XX_CodPN, U_XX_MoradaPN) VALUES ('02', 'Consignação CEX2', 'CEX2', 'Consigna')")
-        Valor("INSERT INTO OWTQ (DocEntry, DocNum, CardCode, CardName, Address, DocStatus, U_XX_ArmOrigem, U_XX_ArmDestino) VALUES (20001, 420001, 'CEX2', 'Cliente', 'Rua 2', 'O', '01', '02')")
-        Valor("INSERT INTO WTQ1 (DocEntry, LineNum, ItemCode, Dscription, Quantity, OpenQty, LineStatus, WhsCode) VALUES (20001, 0, 'OVEX2', 'Ovos', 40, 40, 'O', '02')")
+        Sql("INSERT INTO CRD1 (CardCode, Address, Street, Block, ZipCode, City) VALUES ('CEX2', 'Consigna', 'Rua 2', 'Bloco', '1000', 'Lisboa')")
+        Sql("INSERT INTO [@XX_ARMAZENSEXTERNOS] (Code, Name, U_XX_CodPN, U_XX_MoradaPN) VALUES ('02', 'Consignação CEX2', 'CEX2', 'Consigna')")
+        Sql("INSERT INTO OWTQ (DocEntry, DocNum, CardCode, CardName, Address, DocStatus, U_XX_ArmOrigem, U_XX_ArmDestino) VALUES (20001, 420001, 'CEX2', 'Cliente', 'Rua 2', 'O', '01', '02')")
+        Sql("INSERT INTO WTQ1 (DocEntry, LineNum, ItemCode, Dscription, Quantity, OpenQty, LineStatus, WhsCode) VALUES (20001, 0, 'OVEX2', 'Ovos', 40, 40, 'O', '02')")
         Dim f As New FormSolretor2TransfConsignacao
         f.TextBoxSolretorNumEncomenda.Text = "420001"
         Sem(Sub()
@@ -191,15 +175,15 @@ Public Class ExpedicaoTests
                 Clica(f, "respondebotoessscc", Botao(f.FlowLayoutPanelSolretorSCCStock, S(1021)))
                 Clica(f, "Button9_Click")
             End Sub)
-        Assert.Equal("02", Valor("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(1021)))
+        Assert.Equal("02", Sql("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(1021)))
         Assert.True(f.ButtonSolretorGravar.Enabled)
 
         Assert.Single(Responde(DialogResult.OK, Sub() Clica(f, "GravaParaSap")))
-        Dim transf = CInt(Valor("SELECT DocEntry FROM OWTR WHERE CardCode = 'CEX2' AND Filler = '01'"))
-        Assert.Equal(40.0, CDbl(Valor("SELECT Quantity FROM WTR1 WHERE DocEntry = @p0 AND WhsCode = '02' AND BaseEntry = 20001 AND BaseLine = 0", transf)))
-        Assert.Equal(40.0, CDbl(Valor("SELECT Quantity FROM IBT1 WHERE BaseType = 67 AND BaseEntry = @p0 AND BatchNum = 'LC'", transf)))
-        Assert.Equal(40.0, CDbl(Valor("SELECT OnHand FROM OITW WHERE ItemCode = 'OVEX2' AND WhsCode = '02'")))
-        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE strM2011SSCC = @p0 AND bitM2011Integrado = 1", S(1021))))
+        Dim transf = CInt(Sql("SELECT DocEntry FROM OWTR WHERE CardCode = 'CEX2' AND Filler = '01'"))
+        Assert.Equal(40.0, CDbl(Sql("SELECT Quantity FROM WTR1 WHERE DocEntry = @p0 AND WhsCode = '02' AND BaseEntry = 20001 AND BaseLine = 0", transf)))
+        Assert.Equal(40.0, CDbl(Sql("SELECT Quantity FROM IBT1 WHERE BaseType = 67 AND BaseEntry = @p0 AND BatchNum = 'LC'", transf)))
+        Assert.Equal(40.0, CDbl(Sql("SELECT OnHand FROM OITW WHERE ItemCode = 'OVEX2' AND WhsCode = '02'")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE strM2011SSCC = @p0 AND bitM2011Integrado = 1", S(1021))))
     End Sub
 
     <Fact>
@@ -215,20 +199,20 @@ Public Class ExpedicaoTests
         For Each codigo In {S(1061), S(1062)}
             mov.NovoBDMovLinExpCons(id, linha, 0, 0, 460001, codigo, "L", 10, Format(Now, "MM-dd-yyyy HH:mm:ss"), "expedicao", False, "02", "6.02")
         Next
-        Valor("UPDATE USR_Solretor2_M2010_MovExpConsignacao_Lin SET bitM2011Integrado = 1 WHERE strM2011SSCC = @p0", S(1062))
+        Sql("UPDATE USR_Solretor2_M2010_MovExpConsignacao_Lin SET bitM2011Integrado = 1 WHERE strM2011SSCC = @p0", S(1062))
         mov.RemoveSSCCExpConsignacao(id, S(1061), "01", "6.02")
         mov.RemoveSSCCExpConsignacao(id, S(1062), "01", "6.02")
-        Dim Armazem = Function(n As Integer) Valor("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(n))
+        Dim Armazem = Function(n As Integer) Sql("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", S(n))
         Assert.Equal({"01", "02"}, {Armazem(1061), Armazem(1062)})
-        Assert.Equal(S(1062), Valor("SELECT strM2011SSCC FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE intM2011IdMovimentoCab = @p0 AND bitM2011Eliminado IS NULL", id))
+        Assert.Equal(S(1062), Sql("SELECT strM2011SSCC FROM USR_Solretor2_M2010_MovExpConsignacao_Lin WHERE intM2011IdMovimentoCab = @p0 AND bitM2011Eliminado IS NULL", id))
     End Sub
 
     ' J19: the Primavera twin takes up a pending shipment, its order and lines, counts its pallets and loads a typed SSCC.
     <Fact>
     Public Sub PreparacaoPrimaveraRetomaAExpedicaoPendenteEContaAsPaletes()
         Dados("CEX8", "OVEX8", S(1081), "LM", 24, S(1082), "LN", 24)
-        Valor("INSERT INTO USR_Solretor2PRI_View_GetDadosCliente_By_Enco ([Num Doc], Serie, Entidade, Nome) VALUES (480001, '', 'CEX8', 'Cliente Primavera')")
-        Valor("INSERT INTO USR_Solretor2PRI_View_GetLinhasEncomenda (Id, NumDoc, Serie, Artigo, Descricao, [Qtd.Dz], [Qtd.Satisfeita], Fechado) VALUES (8001, 480001, '', 'OVEX8', 'Ovos', 48, 0, 0)")
+        Sql("INSERT INTO USR_Solretor2PRI_View_GetDadosCliente_By_Enco ([Num Doc], Serie, Entidade, Nome) VALUES (480001, '', 'CEX8', 'Cliente Primavera')")
+        Sql("INSERT INTO USR_Solretor2PRI_View_GetLinhasEncomenda (Id, NumDoc, Serie, Artigo, Descricao, [Qtd.Dz], [Qtd.Satisfeita], Fechado) VALUES (8001, 480001, '', 'OVEX8', 'Ovos', 48, 0, 0)")
         Dim mov As New Obj_SolretorMovExpedicao
         Dim id, num, linha As Integer
         Dim agora = Format(Now, "MM-dd-yyyy HH:mm:ss")
@@ -248,24 +232,12 @@ Public Class ExpedicaoTests
     <Fact>
     Public Sub AbrePaleteListaOSsccEntreOsAbertos()
         TestDb.Liga()
-        Valor("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, fltM2003QtdActual, strCodArmazem) VALUES (@p0, 'OVEX7', 12, '01')", S(1071))
+        Sql("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, fltM2003QtdActual, strCodArmazem) VALUES (@p0, 'OVEX7', 12, '01')", S(1071))
         Dim abre As New FormSolretorAberturaSSCC
         abre.TextBoxSolretorSSCC.Text = S(1071)
         Sem(Sub() Clica(abre, "ButtonSolretorAbrir_Click"))
-        Assert.Equal(12.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2SAP_View_SSCCAbertos WHERE strM2003IA_00_SSCC = @p0", S(1071))))
+        Assert.Equal(12.0, CDbl(Sql("SELECT fltM2003QtdActual FROM USR_Solretor2SAP_View_SSCCAbertos WHERE strM2003IA_00_SSCC = @p0", S(1071))))
     End Sub
 
-    ' The number of the last job the PDF queue finished.
-    Private Shared Function EtiquetasImpressas() As Integer
-        Dim p = Process.Start(New ProcessStartInfo("lpstat", "-W completed -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Return Text.RegularExpressions.Regex.Matches(p.StandardOutput.ReadToEnd(), "PDF-(\d+)").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value)).DefaultIfEmpty(0).Max()
-    End Function
 
-    Private Shared Sub EsperaImpressas(n As Integer)
-        For i = 1 To 100
-            If EtiquetasImpressas() >= n Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.True(EtiquetasImpressas() >= n)
-    End Sub
 End Class

@@ -6,24 +6,10 @@ Imports System.Reflection
 ' J3 reminders, J34-J36 and the alert e-mails; e-mails land in the SMTP sink tests/run.sh starts.
 Public Class MensagensTests
 
-    Friend Shared Sub Chama(ByVal alvo As Object, ByVal nome As String, Optional ByVal sender As Object = Nothing)
-        alvo.GetType().GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, {sender, EventArgs.Empty})
-    End Sub
-
-    ' Runs texto with @p0, @p1... bound to valores; gives the first value.
-    Friend Shared Function Sql(ByVal cadeia As String, ByVal texto As String, ParamArray valores() As Object) As Object
-        Using c As New SqlClient.SqlConnection(cadeia)
-            c.Open()
-            Dim cmd As New SqlClient.SqlCommand(texto, c)
-            For i As Integer = 0 To valores.Length - 1 : cmd.Parameters.AddWithValue("@p" & i, valores(i)) : Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' A new user logged in (globals only); gives its id.
     Private Shared Function Utilizador(ByVal login As String) As Integer
         TestDb.Liga()
-        Dim id As Integer = CInt(Sql(conecçaolog, "INSERT INTO USR_SOLRETOR2_T1001Utilizadores (StrT1001Login, StrT1001Utilizador, Str1001email, IntT1001IDPerfil) VALUES (@p0, @p0, @p1, 1); SELECT SCOPE_IDENTITY()", login, login & "@empresa.example"))
+        Dim id As Integer = CInt(SqlLog("INSERT INTO USR_SOLRETOR2_T1001Utilizadores (StrT1001Login, StrT1001Utilizador, Str1001email, IntT1001IDPerfil) VALUES (@p0, @p0, @p1, 1); SELECT SCOPE_IDENTITY()", login, login & "@empresa.example"))
         Class_SolretorGlobais.GlobalUtilizador = login
         Class_SolretorGlobais.GlobalIDUtilizador = id
         Return id
@@ -39,7 +25,7 @@ Public Class MensagensTests
     <Fact>
     Public Sub UtilitariosTestEmailReachesTheSmtpServer()
         Dim antes As Integer = Correio("destinatario@correio.example").Count
-        Chama(New FormSolretor2Utilitarios, "Button17_Click")
+        Clica(New FormSolretor2Utilitarios, "Button17_Click")
         Assert.Equal(antes + 1, Correio("destinatario@correio.example").Count)
     End Sub
 
@@ -62,16 +48,16 @@ Public Class MensagensTests
         f.Show()
         f.TextBoxSolretorTituloLembrete.Text = "Ligar ao fornecedor"
         f.TextBoxSolretorLembrete.Text = "Confirmar a entrega"
-        Chama(f, "Button2_Click")
+        Clica(f, "Button2_Click")
         Assert.Equal(1, f.FlowLayoutPanel1.Controls.Count)
         Dim p As New FormSolretor0Principal
-        Chama(p, "TimerSolretorLembretes_Tick")
+        Clica(p, "TimerSolretorLembretes_Tick")
         Assert.Single(p.MdiChildren.OfType(Of FormSolretor3Lembretes))
         ' Marked as done, it is no longer pending.
-        Chama(f, "respondebotoes", f.FlowLayoutPanel1.Controls(0))
-        Chama(f, "ButtonSolretorConcluido_Click")
+        Clica(f, "respondebotoes", f.FlowLayoutPanel1.Controls(0))
+        Clica(f, "ButtonSolretorConcluido_Click")
         Assert.Equal(0, f.FlowLayoutPanel1.Controls.Count)
-        Assert.Equal(0, CInt(Sql(conecçao, "SELECT COUNT(*) FROM USR_Solretor2_View_NumeroLembretesPendentes WHERE utilizador = @p0", CStr(GlobalIDUtilizador))))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_View_NumeroLembretesPendentes WHERE utilizador = @p0", CStr(GlobalIDUtilizador))))
         p.Close() : f.Close()
     End Sub
 
@@ -82,21 +68,21 @@ Public Class MensagensTests
         Dim c As New FormSolretor3CentralMensagens
         c.Show()
         For Each b As Control In c.FlowLayoutPanel3.Controls
-            If b.Text = "ana" & marca OrElse b.Text = "rui" & marca Then Chama(c, "User_click", b)
+            If b.Text = "ana" & marca OrElse b.Text = "rui" & marca Then Clica(c, "User_click", b)
         Next
         c.TextBoxSolretorTituloLembrete.Text = "Aviso " & marca
         c.TextBoxSolretorLembrete.Text = "Reunião amanhã"
-        Chama(c, "ButtonSolretorConcluido_Click")
+        Clica(c, "ButtonSolretorConcluido_Click")
         Dim m As FormSolretor3CentralMensagemMsg = Application.OpenForms.OfType(Of FormSolretor3CentralMensagemMsg).Last()
-        Chama(m, "ButtonSolretorLembrete_Click", m.ButtonSolretorEmail)
-        Chama(m, "ButtonSolretorConcluido_Click")
-        Assert.Equal(2, CInt(Sql(conecçao, "SELECT COUNT(*) FROM USR_Solretor2_M2007_Lembretes WHERE strM2007Titulo = @p0 AND strM2007Tipo = 'ENVIADO'", "Aviso " & marca)))
+        Clica(m, "ButtonSolretorLembrete_Click", m.ButtonSolretorEmail)
+        Clica(m, "ButtonSolretorConcluido_Click")
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2007_Lembretes WHERE strM2007Titulo = @p0 AND strM2007Tipo = 'ENVIADO'", "Aviso " & marca)))
         Dim mails As List(Of String) = Correio("Aviso " & marca)
         Assert.Equal(2, mails.Count)
         Assert.Single(mails, Function(x) x.Contains("To: ana" & marca & "@empresa.example"))
         Assert.All(mails, Sub(x) Assert.Contains("From: eva" & marca & "@empresa.example", x))
         ' Sent by e-mail only, it is not a reminder for the recipients.
-        Assert.Equal(0, CInt(Sql(conecçao, "SELECT COUNT(*) FROM USR_Solretor2_View_LembretesPendentes WHERE strM2007Titulo = @p0", "Aviso " & marca)))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_View_LembretesPendentes WHERE strM2007Titulo = @p0", "Aviso " & marca)))
         c.Close()
     End Sub
 End Class

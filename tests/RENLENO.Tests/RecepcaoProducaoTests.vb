@@ -43,20 +43,7 @@ Public Class RecepcaoProducaoTests
         End Sub
     End Class
 
-    Private Shared Function Chama(alvo As Object, metodo As String, ParamArray args As Object()) As Object
-        Return alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
-    End Function
 
-    Private Shared Function Sql(texto As String, ParamArray valores As Object()) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Dim cmd As New SqlCommand(texto, conn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Prepara()
         TestDb.Liga()
@@ -79,7 +66,7 @@ Public Class RecepcaoProducaoTests
     Private Function Abre(handler As String, ecra As String) As Form
         Principal = New FormSolretor0Principal
         Principal.Show()
-        Chama(Principal, handler, Nothing, EventArgs.Empty)
+        Corre(Principal, handler, Nothing, EventArgs.Empty)
         Return GetType(Global.RENLENO.My.MyProject.MyForms).GetProperty(ecra).GetValue(Global.RENLENO.My.MyProject.Forms)
     End Function
 
@@ -88,9 +75,9 @@ Public Class RecepcaoProducaoTests
         Dim f As FormSolretor1Entradas = Abre("Menu21ToolStripMenuItem_Click", "FormSolretor1Entradas")
         f.cbSerie.Text = "S6"
         f.TextBoxSolretorNossaEncomenda.Text = CStr(n)
-        Chama(f, "CarregaEncomenda")
-        Chama(f, "respondebotoes", f.FlowLayoutPanelSolretorLinhasEncomenda.Controls(0), EventArgs.Empty)
-        Chama(f, "ComboBoxSolretorTiposDocumento_DropDown", Nothing, EventArgs.Empty)
+        Corre(f, "CarregaEncomenda")
+        Corre(f, "respondebotoes", f.FlowLayoutPanelSolretorLinhasEncomenda.Controls(0), EventArgs.Empty)
+        Corre(f, "ComboBoxSolretorTiposDocumento_DropDown", Nothing, EventArgs.Empty)
         f.ComboBoxSolretorTiposDocumento.SelectedIndex = 0
         f.TextBoxSolretorNumDocumento.Text = CStr(n)
         f.TextBoxSolretorLoteFor.Text = "LF" & n
@@ -105,9 +92,9 @@ Public Class RecepcaoProducaoTests
         Encomenda(6101, "MP6A")
         Sql("INSERT INTO USR_Solretor2PRI_View_DocumentosCompra (Documento, Descricao) VALUES ('G6', 'Guia 6')")
         Using f = Entradas(6101, Today.AddDays(30)), r As New Responde
-            Chama(f, "Button1_Click_1", Nothing, EventArgs.Empty)
+            Corre(f, "Button1_Click_1", Nothing, EventArgs.Empty)
             Assert.True(f.TimerEtiquetasMultiplas.Enabled)
-            Chama(f, "TimerEtiquetasMultiplas_Tick", Nothing, EventArgs.Empty)
+            Corre(f, "TimerEtiquetasMultiplas_Tick", Nothing, EventArgs.Empty)
             Dim sscc = f.LabelSolretorSSCC.Text
             Assert.Equal(18, sscc.Length)
             Assert.Equal("A6", Sql("SELECT strCodArmazem FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0 AND strM2003Modulo = '2.01'", sscc))
@@ -120,7 +107,7 @@ Public Class RecepcaoProducaoTests
 
             ' "Elimina Etiqueta": the super user types the last digits of the SSCC's number.
             r.Respostas.Enqueue(sscc.Substring(14, 3))
-            Chama(f, "ButtonSolretorTools_Click", Nothing, EventArgs.Empty)
+            Corre(f, "ButtonSolretorTools_Click", Nothing, EventArgs.Empty)
             Assert.True(CBool(Sql("SELECT bitM2003Eliminado FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @p0", sscc)))
             Assert.True(CBool(Sql("SELECT bitM2002Eliminado FROM USR_Solretor2_M2002_MovimentosEntrada_Lin WHERE strM2002SSCC = @p0", sscc)))
             Assert.Equal(0, f.FlowLayoutPanelSolretorSSCCRecepcionados.Controls.Count)
@@ -139,7 +126,7 @@ Public Class RecepcaoProducaoTests
         Dim f As New FormSolretor1ProducaoPesagens
         f.Show()
         f.TextBoxSolretorNumOrdemProducao.Text = CStr(n)
-        Chama(f, "carregaOrdProd")
+        Corre(f, "carregaOrdProd")
         f.TextBoxSolretor2Qtd.Text = "4"
         f.TextBoxSolretor2Lote.Text = "LP" & n
         f.DateTimePickerSolretor2Validade.Value = Today.AddDays(20)
@@ -152,7 +139,7 @@ Public Class RecepcaoProducaoTests
     Public Sub ProducaoPostaASaidaEAEntradaDaPesagemNumaTransacao()
         Prepara()
         Using f = OrdemProducao(6201, "PA6A", "CP6A"), r As New Responde
-            Chama(f, "ButtonSolretorPrint_Click", Nothing, EventArgs.Empty)
+            Corre(f, "ButtonSolretorPrint_Click", Nothing, EventArgs.Empty)
             Dim sscc = f.LabelSolretorGeral00SSCC.Text
             Dim saida = Sql("SELECT DocEntry FROM OIGE WHERE Comments = @p0", sscc)
             Dim entrada = Sql("SELECT DocEntry FROM OIGN WHERE Comments = @p0", sscc)
@@ -183,16 +170,16 @@ Public Class RecepcaoProducaoTests
         Sql("INSERT INTO NNM1 (Series, ObjectCode, SeriesName, NextNumber) VALUES (6301, '202', 'T6-PLAN', 630)")
         Using f As FormSolretor1Planeamento = Abre("ExpedToolStripMenuItem_Click", "FormSolretor1Planeamento"), r As New Responde
             f.TextBoxCodArtigo.Text = "PF6"
-            Chama(f, "TextBoxCodArtigo_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+            Corre(f, "TextBoxCodArtigo_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
             Assert.Equal("W7", f.TextBoxArmazem1.Text)
             Assert.Equal(3.0, CDbl(f.DataGridViewComponentes.Rows(0).Cells("Qtd").Value))
             f.TextBoxQtdArtigo.Text = "10"
             f.ComboBoxSeries.Text = "T6-PLAN"
-            Chama(f, "Button13_Click", Nothing, EventArgs.Empty)
+            Corre(f, "Button13_Click", Nothing, EventArgs.Empty)
             Assert.Equal("R", Sql("SELECT Status FROM OWOR WHERE DocNum = 630 AND Series = 6301 AND ItemCode = 'PF6' AND Warehouse = 'W7'"))
             Assert.Equal(30.0, CDbl(Sql("SELECT L.PlannedQty FROM WOR1 L INNER JOIN OWOR O ON O.DocEntry = L.DocEntry WHERE O.DocNum = 630 AND L.ItemCode = 'MC6'")))
             f.TextBoxNumOrdProd.Text = "630"
-            Chama(f, "Button2_Click", Nothing, EventArgs.Empty)
+            Corre(f, "Button2_Click", Nothing, EventArgs.Empty)
             Assert.Equal("L", Sql("SELECT Status FROM OWOR WHERE DocNum = 630"))
         End Using
     End Sub
@@ -208,7 +195,7 @@ Public Class RecepcaoProducaoTests
                     f.TextBoxSolretorNumDocumento.Text = "G1" : f.LabelSolretorCodigoArtigo.Text = "MP" : f.TextBoxSolretorArmazemDestino.Text = "A6"
                     f.TextBoxSolretorLoteFor.Text = "L1" : f.TextBoxSolretorQtdSSCC.Text = "5" : f.TextBoxGrau.Text = "0"
                     f.DateTimePickerSolretorDataValidade.Value = caso.Item1
-                    Chama(f, "Button1_Click_1", Nothing, EventArgs.Empty)
+                    Corre(f, "Button1_Click_1", Nothing, EventArgs.Empty)
                     Assert.Equal(caso.Item2, f.TimerEtiquetasMultiplas.Enabled)
                 End Using
             Next
@@ -220,7 +207,7 @@ Public Class RecepcaoProducaoTests
         Prepara()
         Using f = OrdemProducao(6202, "PA6B", "CP6B"), r As New Responde
             Sql("DELETE FROM OITM WHERE ItemCode = 'PA6B'")
-            Chama(f, "ButtonSolretorPrint_Click", Nothing, EventArgs.Empty)
+            Corre(f, "ButtonSolretorPrint_Click", Nothing, EventArgs.Empty)
             Dim sscc = f.LabelSolretorGeral00SSCC.Text
             Assert.NotEqual("", sscc)
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM OIGE WHERE Comments = @p0", sscc)))

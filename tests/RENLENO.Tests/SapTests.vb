@@ -4,12 +4,6 @@ Imports System.Reflection
 ' ERP link: Module2.oCompany connected after login, Obj_SolretorSAP's series, partner type, production undo and order close.
 Public Class SapTests
 
-    Private Shared Function Sql(texto As String) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Return New SqlCommand(texto, conn).ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Liga()
         TestDb.Liga()

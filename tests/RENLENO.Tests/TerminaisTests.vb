@@ -6,22 +6,13 @@ Imports System.Windows.Forms
 ' J32: a stock count taken on a handheld terminal, typed on the simulated terminal (TCP 127.0.0.1:6400 + COM port).
 Public Class TerminaisTests
 
-    Private Shared Function Valor(sql As String) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Return New SqlCommand(sql, conn).ExecuteScalar()
-        End Using
-    End Function
 
-    Private Shared Sub Chama(f As Form, metodo As String)
-        f.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
-    End Sub
 
     ' An SSCC of 50 in warehouse A01 and an open stock count of this year.
     Private Shared Sub Dados(sscc As String, inventario As String, Optional fechado As Integer = 0)
         TestDb.Liga()
-        Valor("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, fltM2003QtdActual, fltM2003QuantidadeActual, intM2003QtdUnCx, strCodArmazem) VALUES ('" & sscc & "', 'OVO-M', 'Ovos M', 'L1', 50, 50, 12, 'A01')")
-        Valor("INSERT INTO USR_Solretor2_M2013_Inventarios_Cab (strM2013CodInventario, strM2013Descricao, strM2013Exercicio, bitM2013Fechado, bitM2013Eliminado) VALUES ('" & inventario & "', 'Contagem', '" & Class_SolretorGlobais.BdSolretor & "', " & fechado & ", 0)")
+        Sql("INSERT INTO USR_Solretor2_M2003_SSCC_Cab (strM2003IA_00_SSCC, strM2003ArtigoCodigo, strM2003ArtigoDescricao, strM2003IA_10_Lote, fltM2003QtdActual, fltM2003QuantidadeActual, intM2003QtdUnCx, strCodArmazem) VALUES ('" & sscc & "', 'OVO-M', 'Ovos M', 'L1', 50, 50, 12, 'A01')")
+        Sql("INSERT INTO USR_Solretor2_M2013_Inventarios_Cab (strM2013CodInventario, strM2013Descricao, strM2013Exercicio, bitM2013Fechado, bitM2013Eliminado) VALUES ('" & inventario & "', 'Contagem', '" & Class_SolretorGlobais.BdSolretor & "', " & fechado & ", 0)")
     End Sub
 
     ' The form open on COM 9 with the stock count chosen and a terminal logged in, at "Acerto de Stock".
@@ -37,7 +28,7 @@ Public Class TerminaisTests
             Form.ComboBoxSolretorInventarios.SelectedIndex = Form.ComboBoxSolretorInventarios.FindString(inventario & " <-> ")
             Form.TextBoxArmazem.Text = "A01"
             Form.ComboBox1.SelectedItem = "9"
-            Chama(Form, "Button19_Click")
+            Clica(Form, "Button19_Click")
             terminal = New TcpClient("127.0.0.1", 6409)
             Tecla("RASTREIO")
             Tecla("USER OK", "", "admin", "admin")
@@ -52,7 +43,7 @@ Public Class TerminaisTests
             Saida.Clear()
             Dim fim = Now.AddSeconds(15), buf(4095) As Byte
             Do Until Saida.ToString().Contains(texto) OrElse Now > fim
-                Chama(Form, "Timer1_Tick")
+                Clica(Form, "Timer1_Tick")
                 Threading.Thread.Sleep(50)
                 Do While s.DataAvailable
                     Saida.Append(Text.Encoding.UTF8.GetString(buf, 0, s.Read(buf, 0, buf.Length)))
@@ -63,7 +54,7 @@ Public Class TerminaisTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             terminal.Close()
-            Chama(Form, "Button18_Click")
+            Clica(Form, "Button18_Click")
             Form.Close()
         End Sub
     End Class
@@ -83,9 +74,9 @@ Public Class TerminaisTests
         Finally
             Environment.CurrentDirectory = antes
         End Try
-        Dim idInv = Valor("SELECT intM2013Id FROM USR_Solretor2_M2013_Inventarios_Cab WHERE strM2013CodInventario = 'INV32'")
-        Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2014_Inventarios_Lin WHERE strM2014SSCC = '003560000000000321' AND intM2014IdCab = " & idInv & " AND strM2014User = 'admin' AND strM2014CodArmazem = 'A01' AND fltM2014QtdActual = 50")))
-        Assert.Equal(40.0, CDbl(Valor("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = '003560000000000321'")))
+        Dim idInv = Sql("SELECT intM2013Id FROM USR_Solretor2_M2013_Inventarios_Cab WHERE strM2013CodInventario = 'INV32'")
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2014_Inventarios_Lin WHERE strM2014SSCC = '003560000000000321' AND intM2014IdCab = " & idInv & " AND strM2014User = 'admin' AND strM2014CodArmazem = 'A01' AND fltM2014QtdActual = 50")))
+        Assert.Equal(40.0, CDbl(Sql("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = '003560000000000321'")))
         Assert.Contains("admin - 003560000000000321 - Qtd: 50", IO.File.ReadAllText(IO.Path.Combine(pasta.FullName, "C:", "INV32.txt")))
         Assert.Contains("003560000000000321 - Qtd: 50 -> 40", IO.File.ReadAllText(IO.Path.Combine(pasta.FullName, "C:", "Alter_INV32.txt")))
         pasta.Delete(True)
@@ -97,7 +88,7 @@ Public Class TerminaisTests
         Using t As New Sessao("INV33")
             t.Tecla("SSCC não Encontrado", "003569999999999999", "", "")
         End Using
-        Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM USR_Solretor2_M2014_Inventarios_Lin WHERE strM2014SSCC = '003569999999999999'")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM USR_Solretor2_M2014_Inventarios_Lin WHERE strM2014SSCC = '003569999999999999'")))
     End Sub
 
     <Fact>

@@ -4,16 +4,6 @@ Imports System.Reflection
 ' J26 egg collection, J27 sorting and packing, J28 weighing history, J29 poultry-house activity, J33 master tables.
 Public Class TriagemTests
 
-    Private Shared Function Sql(texto As String, ParamArray valores As Object()) As Object
-        Using conn As New SqlConnection(Class_SolretorGlobais.conecçao)
-            conn.Open()
-            Dim cmd As New SqlCommand(texto, conn)
-            For i = 0 To valores.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, valores(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Inserts a row with this description into a master table and returns its id.
     Private Shared Function Novo(tabela As String, coluna As String, descricao As String) As Integer
@@ -21,9 +11,6 @@ Public Class TriagemTests
         Return CInt(Sql("SELECT MAX(" & coluna & ") FROM " & tabela))
     End Function
 
-    Private Shared Sub Corre(alvo As Object, metodo As String, ParamArray args As Object())
-        alvo.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(alvo, args)
-    End Sub
 
     Private Shared Sub Liga()
         TestDb.Liga()
