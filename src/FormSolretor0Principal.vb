@@ -47,10 +47,10 @@ Public Class FormSolretor0Principal
                             If tagbotao = "" Then
                             Else
                                 If Not IsDBNull(tagbotao) Then
-                                    ' The string key lookup in ToolStripItemCollection ignores
-                                    ' case, so the Tag Botao_Paletizacao finds the button
-                                    ' Botao_paletizacao. If a Tag names no button, the lookup
-                                    ' gives Nothing and the walk stops here.
+                                    ' Mono's string key lookup in ToolStripItemCollection matches
+                                    ' case, so each Tag is spelled as its button's Name. If a Tag
+                                    ' names no button, the lookup gives Nothing and the walk stops
+                                    ' here.
                                     Me.ToolStrip1.Items(tagbotao).Enabled = True
                                 End If
                             End If
@@ -329,9 +329,9 @@ Public Class FormSolretor0Principal
         End If
 
         acturalizaconecçao()
+        PictureBoxSAPLinkOFF.Visible = True
         ' The ERP link follows the login: the lit picture shows when oCompany connected.
-        PictureBoxSAPLinkON.Visible = (Module2.LigaSAP() = 0)
-        PictureBoxSAPLinkOFF.Visible = Not PictureBoxSAPLinkON.Visible
+        If Module2.LigaSAP() = 0 Then PictureBoxSAPLinkON.Visible = True : PictureBoxSAPLinkOFF.Visible = False
 
         FormSolretor0Login.Close()
 

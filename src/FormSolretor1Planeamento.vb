@@ -2,8 +2,8 @@ Imports SAPbobsCOM
 Public Class FormSolretor1Planeamento
 
     ''' <summary>
-    ''' Other methods look these columns up by name ("Qtd", "codigo", "Arm", "Desc"), written as
-    ''' created (Mono matches names by case); renaming a column breaks them.
+    ''' Other methods look these columns up by name ("Qtd", "codigo", "Arm", "Desc"). Those lookups
+    ''' ignore case, but renaming a column breaks them.
     ''' </summary>
     Private Sub CriaDataGridView()
         '------------------------------------------------
@@ -432,8 +432,8 @@ Public Class FormSolretor1Planeamento
             Dim quantidade As Double = 0.0
             oPrr.Lines.SetCurrentLine(indLn)                                                    ' define a linha actual
             oPrr.Lines.ItemNo = Me.DataGridViewComponentes.Rows(indexer).Cells("codigo").Value           ' define o codigo do componente
-            oPrr.Lines.Warehouse = Me.DataGridViewComponentes.Rows(indexer).Cells("Arm").Value           ' define o armazem do componente
-            quantidade = Me.DataGridViewComponentes.Rows(indexer).Cells("Qtd").Value
+            oPrr.Lines.Warehouse = Me.DataGridViewComponentes.Rows(indexer).Cells("arm").Value           ' define o armazem do componente
+            quantidade = Me.DataGridViewComponentes.Rows(indexer).Cells("qtd").Value
             oPrr.Lines.BaseQuantity = quantidade                                                        ' define a quantidade de componente à base
             indLn += 1
         Next
@@ -513,9 +513,9 @@ Public Class FormSolretor1Planeamento
         End If
         ' Relies on the row index that the cell click stored in Tag.
         Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("codigo").Value = TextBoxCodComponente.Text
-        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("Qtd").Value = TextBoxQtdComponente.Text
-        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("Desc").Value = LabelProdDescComponente.Text
-        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("Arm").Value = TextBoxArmazemComponente.Text
+        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("qtd").Value = TextBoxQtdComponente.Text
+        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("desc").Value = LabelProdDescComponente.Text
+        Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).Cells("arm").Value = TextBoxArmazemComponente.Text
         ' Edited rows are marked LightCoral, while manually added rows are Beige.
         Me.DataGridViewComponentes.Rows(TextBoxCodComponente.Tag).DefaultCellStyle.BackColor = Color.LightCoral
     End Sub

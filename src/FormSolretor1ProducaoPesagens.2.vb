@@ -80,8 +80,8 @@ Partial Public Class FormSolretor1ProducaoPesagens
         Private Sub respondebotoesLotesSSCC(sender As System.Object, e As System.EventArgs)
         Dim obj As Button = sender
             ' This needs a current row in DataGridView1.
-            DataGridView1.CurrentRow.Cells("SSCC").Value = obj.Tag
-            CarregaSSCC(obj.Tag, DataGridView1.CurrentRow.Cells("QtdSSCC").Value, DataGridView1.CurrentRow.Cells("Validade").Value, DataGridView1.CurrentRow.Cells("Lote").Value, DataGridView1.CurrentRow.Cells("QtdPend").Value, DataGridView1.CurrentRow.Cells("QtdUtilizada").Value, DataGridView1.CurrentRow.Cells("Qtd").Value)
+            DataGridView1.CurrentRow.Cells("sscc").Value = obj.Tag
+            CarregaSSCC(obj.Tag, DataGridView1.CurrentRow.Cells("QtdSSCC").Value, DataGridView1.CurrentRow.Cells("validade").Value, DataGridView1.CurrentRow.Cells("Lote").Value, DataGridView1.CurrentRow.Cells("QtdPend").Value, DataGridView1.CurrentRow.Cells("QtdUtilizada").Value, DataGridView1.CurrentRow.Cells("Qtd").Value)
         End Sub
 
     Private Sub carregaOrdProd()

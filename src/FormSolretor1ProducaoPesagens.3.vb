@@ -292,7 +292,7 @@ Partial Public Class FormSolretor1ProducaoPesagens
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         FlowLayoutPanelSolretor2Lotes.Controls.Clear()
 
-        CarregaLotesSSCCDisponiveis(Me.DataGridView1.CurrentRow.Cells("codigo").Value, Me.DataGridView1.CurrentRow.Cells("Arm").Value)
+        CarregaLotesSSCCDisponiveis(Me.DataGridView1.CurrentRow.Cells("codigo").Value, Me.DataGridView1.CurrentRow.Cells("arm").Value)
 
     End Sub
 

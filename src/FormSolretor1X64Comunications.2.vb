@@ -75,7 +75,7 @@ Partial Public Class FormSolretor1X64Comunications
                     AskScreen(TerminalId, If(Check = "STK_1", "STK_2", "STK_4"))
                 End If
             Case "STK_2", "STK_4"
-                ' The new quantity must be below the SSCC's (alteraQtdStockSSCC's rule).
+                ' The new quantity must be below the SSCC's (alteraQtdStockSSCC_X64's rule).
                 ActualizaQtdSSCC(flag)
                 If flag Then
                     AskScreen(TerminalId, If(Check = "STK_2", "STK_1", "STK_3"))

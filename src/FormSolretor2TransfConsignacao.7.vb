@@ -219,14 +219,14 @@ Partial Public Class FormSolretor2TransfConsignacao
 
             ' Only rows flagged nv = "S" have their SSCC lines and the SSCC itself deleted. Every
             ' confirmed row is still removed from the shipment below.
-            If DataGridViewSSCCExpedidos.CurrentRow.Cells("Nv").Value = "S" Then
-                ObjMovSSCC.eliminaLinhasSSCC(DataGridViewSSCCExpedidos.CurrentRow.Cells("SSCC").Value, False, Me.Tag)
-                ObjMovSSCC.eleminaSSCC(DataGridViewSSCCExpedidos.CurrentRow.Cells("SSCC").Value, False, valorretorno, False, Me.Tag, GlobalUtilizador, GlobalUtilizadorNome, False)
+            If DataGridViewSSCCExpedidos.CurrentRow.Cells("nv").Value = "S" Then
+                ObjMovSSCC.eliminaLinhasSSCC(DataGridViewSSCCExpedidos.CurrentRow.Cells("sscc").Value, False, Me.Tag)
+                ObjMovSSCC.eleminaSSCC(DataGridViewSSCCExpedidos.CurrentRow.Cells("sscc").Value, False, valorretorno, False, Me.Tag, GlobalUtilizador, GlobalUtilizadorNome, False)
             End If
 
             ' This runs for any row once Yes is chosen. It uses the shipment id kept in the label
             ' Tag, not the label text.
-            ObjMovExpedicao.RemoveSSCCExpConsignacao(LabelSolretorNumExpedicao.Tag, DataGridViewSSCCExpedidos.CurrentRow.Cells("SSCC").Value, LabelArmOrigemCodigo.Text, Me.Tag)
+            ObjMovExpedicao.RemoveSSCCExpConsignacao(LabelSolretorNumExpedicao.Tag, DataGridViewSSCCExpedidos.CurrentRow.Cells("sscc").Value, LabelArmOrigemCodigo.Text, Me.Tag)
             'regrava historico do SSCC com a introducao no stock lógico do armazem de destino
             Dim ObjMovsccHistorico As New obj_SolretorMovSSCC
             ' The history entry uses the header SSCC label, not the grid row, with event code 7.
@@ -246,7 +246,7 @@ Partial Public Class FormSolretor2TransfConsignacao
 
             'activa envio de email depois de carregar os destinatários
             EnviarMail(Mail_To, Mail_CC, Mail_BCC, "MG BeTrace - ALERTAS - SSCC Retirado da Expedição de Consignação", _
-            "ALERTA : Foi Retirado o SSCC " & DataGridViewSSCCExpedidos.CurrentRow.Cells("SSCC").Value & " da Expedição: " & LabelSolretorNumExpedicao.Tag & " da Encomenda: " & TextBoxSolretorNumEncomenda.Text & vbNewLine & _
+            "ALERTA : Foi Retirado o SSCC " & DataGridViewSSCCExpedidos.CurrentRow.Cells("sscc").Value & " da Expedição: " & LabelSolretorNumExpedicao.Tag & " da Encomenda: " & TextBoxSolretorNumEncomenda.Text & vbNewLine & _
         "Armazem Atual: " & LabelArmOrigemCodigo.Text & vbNewLine & vbNewLine & "Alterou no SAP: False", "BE TRACE - ALERTA", valorretornomail)
 
             ' An empty return string shows no message. Any text returned by EnviarMail is shown to
@@ -287,7 +287,7 @@ Partial Public Class FormSolretor2TransfConsignacao
         Dim Seleccionadobotao As System.Windows.Forms.Button = DirectCast(sender, System.Windows.Forms.Button)
 
         ' This reads the grid's current row, which the cell click that showed this button has set.
-        FormSolretor9EtiquetaReimprimir.TextBoxSolretorSSCCConsulta.Text = DataGridViewSSCCExpedidos.CurrentRow.Cells("SSCC").Value
+        FormSolretor9EtiquetaReimprimir.TextBoxSolretorSSCCConsulta.Text = DataGridViewSSCCExpedidos.CurrentRow.Cells("sscc").Value
     End Sub
 
 

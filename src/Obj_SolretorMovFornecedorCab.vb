@@ -29,8 +29,8 @@ Public Class Obj_SolretorMovFornecedorCab
         Dim oLog As Class_SolretorGlobais
         ' A nonzero number means the header is already numbered, so nothing is written.
         If intM2001NumDocumentoInterno = 0 Then
-            ' If the type has no headers yet, the lookup fails before assigning, so the number
-            ' stays 0 and the first document becomes 1.
+            ' If the type has no headers yet, the lookup finds no row, so the number stays 0 and
+            ' the first document becomes 1.
             ProcuraNumDocInterno(intM2001TipoDocumentointerno, intM2001NumDocumentoInterno, intM2001Id, Ligacao, Transacao)
             intM2001NumDocumentoInterno += 1
 
@@ -126,7 +126,7 @@ Public Class Obj_SolretorMovFornecedorCab
             cmd.Parameters.AddWithValue("@NumDocInterno", If(intM2001NumDocumentoInterno, String.Empty))
             cmd.Transaction = Transacao
             dr = cmd.ExecuteReader()
-            ' When no row matches, reading the item throws and the empty handler swallows it,
+            ' When no row matches, reading the item throws and the handler closes the reader,
             ' leaving every ByRef argument as passed.
             dr.Read()
 

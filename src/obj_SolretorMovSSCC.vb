@@ -521,13 +521,6 @@ Public Class obj_SolretorMovSSCC
 
         End Try
 
-        ' A line cannot take more than its origin pallet holds: nothing is written and bitError
-        ' tells the caller.
-        If Math.Round(QtdActual, 5) < Math.Round(fltM2004Quantidade, 5) Then
-            bitError = True
-            Exit Sub
-        End If
-
         Dim SqlstrLogNovoSSccLin As String = String.Empty
         Try
             Dim Comand_ As SqlCommand = Comando("", Ligacao, Transacao)
@@ -666,7 +659,7 @@ Public Class obj_SolretorMovSSCC
                 Comand1.Connection = Conn1
 
                 Dim Sql1 As String = "UPDATE dbo.USR_Solretor2_M2003_SSCC_Cab SET bitM2003Eliminado = 'TRUE',dtmM2003DataAlteracao = '" & Format(Now, "MM-dd-yyyy HH:mm:ss") & "', " &
-                "strM2003UserAlteracao = '" & SqlTexto(If(Utilizador, GlobalUtilizador)) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
+                "strM2003UserAlteracao = '" & SqlTexto(GlobalUtilizador) & "' WHERE strM2003IA_00_SSCC = '" & SqlTexto(SSCC) & "'"
 
                 Comand1.CommandText = Sql1
 
@@ -1344,7 +1337,16 @@ Public Class obj_SolretorMovSSCC
     Public Sub NovoSSCCLin(ByRef IdLin As Integer, ByRef IdCab As Integer, ByVal SSCC As String, ByRef NumItem As Integer, ByVal Origem As String, ByVal CodArtigo As String,
                            ByVal ArtigoId As Integer, ByVal Lote As String, ByVal Qtd As Double, ByVal Data As String, ByVal User As String, ByVal UserNome As String,
                            ByVal NumLinha As Integer, ByVal Modulo As String, ByRef bitError As Boolean)
-        bitError = False
+        ' A line cannot take more than its origin pallet holds: nothing is written and bitError
+        ' tells the caller.
+        Using con As New SqlConnection(conecçao)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT fltM2003QtdActual FROM USR_Solretor2_M2003_SSCC_Cab WHERE strM2003IA_00_SSCC = @sscc", con)
+            cmd.Parameters.AddWithValue("@sscc", If(Origem, ""))
+            Dim v As Object = cmd.ExecuteScalar()
+            bitError = v Is Nothing OrElse IsDBNull(v) OrElse Math.Round(CDbl(v), 5) < Math.Round(Qtd, 5)
+        End Using
+        If bitError Then Exit Sub
         NovoSSCCLin(IdLin, IdCab, SSCC, NumItem, Origem, CodArtigo, ArtigoId, Lote, Qtd, Data, User, NumLinha, Nothing, Nothing, bitError)
     End Sub
 
